@@ -168,7 +168,7 @@ Public Class ModelItem
         Return sqL
     End Function
     'Bao cao doanh thu
-    Public Function LoadStocksIn(ByVal InvoiceNo As String, ByVal chkDaily, ByVal chkMonthly, Dttime) As String
+    Public Function LoadStocksIn(ByVal InvoiceNo As String, ByVal chkDaily As Object, ByVal chkMonthly As Object, Dttime As Object) As String
         ' chkDaily and chkMonthly are untyped and read late-bound, so they must expose
         ' CheckState. Rows with ItemNo 0 are always excluded. The search here matches anywhere
         ' in the code or name, not only the prefix.

@@ -1,6 +1,6 @@
 Imports RenraVo.ModConVar
 Public Class modelLoadInvoid
-    Public Function LoadInvoidSearch(ByVal InvoiceNo As String, ByVal chkDaily, ByVal chkMonthly, Dttime) As String
+    Public Function LoadInvoidSearch(ByVal InvoiceNo As String, ByVal chkDaily As Object, ByVal chkMonthly As Object, Dttime As Object) As String
         ' TongtienTT sums each invoice's line totals with the same two formulas as
         ' LoadSoldItems, then applies Posgiamgia as a percent: lines of 209 and 104.5 with
         ' Posgiamgia 10 give 282.15. An invoice with no detail lines gets Null. A line whose

@@ -91,6 +91,18 @@ Namespace My
                 Me("setbgHome") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8765/")>  _
+        Public Property urlHosting() As String
+            Get
+                Return CType(Me("urlHosting"),String)
+            End Get
+            Set
+                Me("urlHosting") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

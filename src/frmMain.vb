@@ -1,0 +1,20 @@
+Public Class frmMain
+    Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' The same names frmSetbg stores.
+        If My.Settings.setbgHome = "anhbg2" Then
+            PictureBox1.Image = Template.iconImgbgHome2
+        ElseIf My.Settings.setbgHome = "anhbg3" Then
+            PictureBox1.Image = Template.iconImgbgHome3
+        Else
+            PictureBox1.Image = Template.iconImgbgHome1
+        End If
+    End Sub
+
+    Private Sub frmMain_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        Application.Exit()
+    End Sub
+
+    Private Sub btnSetbg_Click(sender As Object, e As EventArgs) Handles btnSetbg.Click
+        frmSetbg.ShowDialog()
+    End Sub
+End Class
