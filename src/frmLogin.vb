@@ -10,7 +10,8 @@ Public Class frmLogin
                 frmMain.lblEmployeeNo.Text = dr("StaffID")
                 frmMain.lblEmployeeName.Text = dr("Fullname")
                 frmMain.Show()
-                Me.Close()
+                ' The start form stays, hidden: the program ends when frmMain closes.
+                Me.Hide()
             Else
                 MsgBox("Sai tên đăng nhập hoặc mật khẩu", MsgBoxStyle.Critical, "Thông báo")
                 txtPassword.Text = ""

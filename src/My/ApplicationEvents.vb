@@ -1,0 +1,9 @@
+Namespace My
+    Partial Friend Class MyApplication
+        ' Mono's application framework never raises Shutdown, where the settings are saved on exit.
+        Protected Overrides Sub OnRun()
+            MyBase.OnRun()
+            If SaveMySettingsOnExit Then My.Settings.Save()
+        End Sub
+    End Class
+End Namespace
