@@ -4,7 +4,7 @@ Public Class frmCuaHang
     Dim fileNameLogo As String
     Dim filePathLogo As String
     Dim filePathLogoOld As String
-    Dim saveDirectory As String = "C:\\Welmemex.WELLALIN\avata\"
+    Dim saveDirectory As String = "C:\\Welmemex.WELLALIN\avata/"
     Dim fileName As String
     Dim fileNameDb As String
     Dim model As New ModelCuaHang()

@@ -21,6 +21,10 @@ Partial Class frmMain
     Private Sub InitializeComponent()
         Me.pnlMenu = New System.Windows.Forms.FlowLayoutPanel()
         Me.btnSetbg = New System.Windows.Forms.Button()
+        Me.btnReportStocksIn = New System.Windows.Forms.Button()
+        Me.btnSoldItems = New System.Windows.Forms.Button()
+        Me.btnAvailableStocks = New System.Windows.Forms.Button()
+        Me.btnCuaHang = New System.Windows.Forms.Button()
         Me.pnlUser = New System.Windows.Forms.Panel()
         Me.lblEmployeeName = New System.Windows.Forms.Label()
         Me.lblEmployeeNo = New System.Windows.Forms.Label()
@@ -34,6 +38,10 @@ Partial Class frmMain
         'pnlMenu
         '
         Me.pnlMenu.AutoSize = True
+        Me.pnlMenu.Controls.Add(Me.btnCuaHang)
+        Me.pnlMenu.Controls.Add(Me.btnAvailableStocks)
+        Me.pnlMenu.Controls.Add(Me.btnSoldItems)
+        Me.pnlMenu.Controls.Add(Me.btnReportStocksIn)
         Me.pnlMenu.Controls.Add(Me.btnSetbg)
         Me.pnlMenu.Dock = System.Windows.Forms.DockStyle.Top
         Me.pnlMenu.Name = "pnlMenu"
@@ -44,6 +52,30 @@ Partial Class frmMain
         Me.btnSetbg.Name = "btnSetbg"
         Me.btnSetbg.Size = New System.Drawing.Size(110, 40)
         Me.btnSetbg.Text = "Hình nền"
+        '
+        'btnCuaHang
+        '
+        Me.btnCuaHang.Name = "btnCuaHang"
+        Me.btnCuaHang.Size = New System.Drawing.Size(110, 40)
+        Me.btnCuaHang.Text = "Cửa hàng"
+        '
+        'btnAvailableStocks
+        '
+        Me.btnAvailableStocks.Name = "btnAvailableStocks"
+        Me.btnAvailableStocks.Size = New System.Drawing.Size(110, 40)
+        Me.btnAvailableStocks.Text = "Tồn kho"
+        '
+        'btnSoldItems
+        '
+        Me.btnSoldItems.Name = "btnSoldItems"
+        Me.btnSoldItems.Size = New System.Drawing.Size(110, 40)
+        Me.btnSoldItems.Text = "Hàng đã bán"
+        '
+        'btnReportStocksIn
+        '
+        Me.btnReportStocksIn.Name = "btnReportStocksIn"
+        Me.btnReportStocksIn.Size = New System.Drawing.Size(110, 40)
+        Me.btnReportStocksIn.Text = "Nhập kho"
         '
         'pnlUser
         '
@@ -100,6 +132,10 @@ Partial Class frmMain
 
     Friend WithEvents pnlMenu As FlowLayoutPanel
     Friend WithEvents btnSetbg As Button
+    Friend WithEvents btnCuaHang As Button
+    Friend WithEvents btnAvailableStocks As Button
+    Friend WithEvents btnSoldItems As Button
+    Friend WithEvents btnReportStocksIn As Button
     Friend WithEvents pnlUser As Panel
     Friend WithEvents Label1 As Label
     Friend WithEvents lblEmployeeNo As Label

@@ -17,4 +17,20 @@ Public Class frmMain
     Private Sub btnSetbg_Click(sender As Object, e As EventArgs) Handles btnSetbg.Click
         frmSetbg.ShowDialog()
     End Sub
+
+    Private Sub btnCuaHang_Click(sender As Object, e As EventArgs) Handles btnCuaHang.Click
+        frmCuaHang.Show()
+    End Sub
+
+    Private Sub btnAvailableStocks_Click(sender As Object, e As EventArgs) Handles btnAvailableStocks.Click
+        frmAvailableStocks.Show()
+    End Sub
+
+    Private Sub btnSoldItems_Click(sender As Object, e As EventArgs) Handles btnSoldItems.Click
+        frmSoldItems.Show()
+    End Sub
+
+    Private Sub btnReportStocksIn_Click(sender As Object, e As EventArgs) Handles btnReportStocksIn.Click
+        frmReportStocksIn.Show()
+    End Sub
 End Class

@@ -78,7 +78,7 @@ Public Class frmPrintReceipt
         End If
     End Sub
     Private Sub LoadInfoCuahang()
-        Dim PathAvata As String = "C:\\" & "Welmemex." & "WELLALIN" & "\avata\"
+        Dim PathAvata As String = "C:\\" & "Welmemex." & "WELLALIN" & "\avata/"
         cmd3 = New OleDb.OleDbCommand(modelCuahang.LoadInforCuaHang(1), conn)
         dr3 = cmd3.ExecuteReader(CommandBehavior.CloseConnection)
         If dr3.Read Then

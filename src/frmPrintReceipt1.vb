@@ -80,7 +80,7 @@ Public Class frmPrintReceipt1
 
     Private Sub LoadInfoCuahang()
         ' The logo file name read from the database is appended to this folder.
-        Dim URL As String = "C:\\Welmemex.WELLALIN\avata\"
+        Dim URL As String = "C:\\Welmemex.WELLALIN\avata/"
         Dim sqL As String = modelCuahang.LoadInforCuaHang(1)
         cmd3 = New OleDbCommand(sqL, conn)
         dr3 = cmd3.ExecuteReader(CommandBehavior.CloseConnection)

@@ -75,7 +75,7 @@ Public Class frmPrintReceipt2
         End If
     End Sub
     Private Sub LoadInfoCuahang()
-        Dim PathIMG As String = "C:\\Welmemex.WELLALIN\avata\"
+        Dim PathIMG As String = "C:\\Welmemex.WELLALIN\avata/"
         Dim readerAddress As Integer = 1
         cmd3 = New OleDbCommand(modelCuahang.LoadInforCuaHang(readerAddress), conn)
         dr3 = cmd3.ExecuteReader(CommandBehavior.CloseConnection)

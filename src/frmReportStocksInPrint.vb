@@ -53,6 +53,8 @@ Public Class frmReportStocksInPrint
                              ((dr("CurrentPrice") * TempNumSl) - (PriceTax * TempNumSl)), PriceTax * TempNumSl,
                              dr("CurrentPrice") * TempNumSl)
             End While
+            ' Sizing the rows raises CellFormatting, which numbers the row headers the printout uses.
+            dgw.AutoResizeRows()
             TotalLabel()
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -117,6 +119,7 @@ Public Class frmReportStocksInPrint
 
 
     Private Sub frmReportStocksInPrint_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        FillPrintableArea(PrintDocument1)
         StateNhapkho()
         LoadStocksIn()
         Dim PrintDialog As New PrintDialog

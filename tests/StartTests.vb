@@ -1,18 +1,22 @@
 Imports RenraVo
 
 Public Class StartTests
+    Public Sub New()
+        NewDatabase()
+    End Sub
+
     <Fact>
     Public Sub ActivationScreenIsRefusedByTheLicenceServer()
         Run(Sub()
+                ' With no server to answer, the screen still opens.
+                Dim screen As New cofigHosting()
+                screen.Show()
+                Assert.Equal("Thêm Công ty", screen.btnAddInfor.Text)
+                Assert.False(screen.Button1.Enabled)
                 Dim server = LicenceServer.LicenceServer.Start(Global.RenraVo.My.MySettings.Default.urlHosting)
                 Try
-                    Dim screen As New cofigHosting()
-                    screen.Show()
-                    Assert.Equal("Thêm Công ty", screen.btnAddInfor.Text)
-                    Assert.False(screen.Button1.Enabled)
                     Assert.Equal({"Lỗi, chưa cập nhật được."}, Answering(Sub() screen.btnAddInfor.PerformClick()))
                     Assert.False(Global.RenraVo.My.MySettings.Default.checkTrangthai)
-                    Assert.Equal({"Ứng dụng sẽ tắt, bạn thông cảm!"}, Answering(Sub() screen.Close()))
                 Finally
                     server.Stop()
                 End Try

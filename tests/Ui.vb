@@ -17,43 +17,71 @@ Public Module Ui
         File.WriteAllBytes(DatabasePath, Global.RenraVo.My.Resources.welmemexData)
     End Sub
 
+    ' One thread runs the screens of every test: Mono's X11 driver is bound to the first thread
+    ' that shows a form, and dialogs stop appearing once that thread has ended.
+    Private ReadOnly screens As New Concurrent.BlockingCollection(Of Action)
+    Private screenThread As Threading.Thread
+
     ''' <summary>
-    ''' Runs a test on a thread of its own, so that it has its own message queue and its own
-    ''' default instances of the forms (My.Forms), over a fresh template database.
+    ''' Runs a test on the screens' thread and closes the forms it left open, so that the next test
+    ''' gets new default instances (My.Forms).
     ''' </summary>
     Public Sub Run(test As Action)
-        NewDatabase()
+        If screenThread Is Nothing Then
+            screenThread = New Threading.Thread(Sub()
+                                                    For Each work As Action In screens.GetConsumingEnumerable()
+                                                        work()
+                                                    Next
+                                                End Sub)
+            screenThread.SetApartmentState(Threading.ApartmentState.STA)
+            screenThread.IsBackground = True
+            screenThread.Start()
+        End If
         Dim failure As Exception = Nothing
-        Dim thread As New Threading.Thread(
-            Sub()
-                Try
-                    test()
-                Catch ex As Exception
-                    failure = ex
-                End Try
-            End Sub)
-        thread.SetApartmentState(Threading.ApartmentState.STA)
-        thread.Start()
-        thread.Join()
+        Dim finished As New Threading.ManualResetEventSlim()
+        screens.Add(Sub()
+                        Try
+                            test()
+                        Catch ex As Exception
+                            failure = ex
+                        Finally
+                            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                f.Dispose()
+                            Next
+                            finished.Set()
+                        End Try
+                    End Sub)
+        If Not finished.Wait(TimeSpan.FromSeconds(90)) Then Throw New TimeoutException("the screen did not finish; a dialog may be left open")
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
     End Sub
 
     ''' <summary>
-    ''' Runs action; each message box or dialog it opens is answered with answer (and input
-    ''' boxes with input). Returns the texts the message boxes showed.
+    ''' Runs action; each dialog it opens is answered: a message box with answer (its text is
+    ''' returned), an input box with input, a file dialog with file, any other dialog with its OK button.
     ''' </summary>
-    Public Function Answering(action As Action, Optional answer As DialogResult = DialogResult.OK, Optional input As String = Nothing) As List(Of String)
+    Public Function Answering(action As Action, Optional answer As DialogResult = DialogResult.OK, Optional input As String = Nothing, Optional file As String = Nothing) As List(Of String)
         Dim texts As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If f.Modal AndAlso f.GetType().Name = "MessageBoxForm" Then
+                    If Not f.Modal OrElse f.Tag IsNot Nothing Then Continue For
+                    Dim controls = AllControls(f)
+                    If f.GetType().Name = "MessageBoxForm" Then
                         texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                         f.DialogResult = answer
-                    ElseIf f.Modal AndAlso input IsNot Nothing AndAlso f.GetType().Name = "InputForm" Then
-                        f.Controls.OfType(Of TextBox)().First().Text = input
+                    ElseIf f.GetType().Name = "InputForm" Then
+                        controls.OfType(Of TextBox)().First().Text = input
                         f.DialogResult = DialogResult.OK
+                    ElseIf file IsNot Nothing AndAlso controls.OfType(Of ComboBox)().Any() Then
+                        ' A file dialog: the name typed into its box, then its Open/Save button.
+                        f.Tag = "answered"
+                        controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                        controls.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+                    ElseIf controls.OfType(Of Button)().Any(Function(b) b.Text = "OK") Then
+                        ' Another dialog (printing): its OK button. The printing status dialog has none.
+                        f.Tag = "answered"
+                        controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
                     End If
                 Next
             End Sub
@@ -65,6 +93,20 @@ Public Module Ui
         End Try
         Return texts
     End Function
+
+    Private Function AllControls(parent As Control) As List(Of Control)
+        Dim found As New List(Of Control)
+        For Each c As Control In parent.Controls
+            found.Add(c)
+            found.AddRange(AllControls(c))
+        Next
+        Return found
+    End Function
+
+    ''' <summary>A click on a grid cell, as the mouse gives it.</summary>
+    Public Sub ClickCell(grid As DataGridView, column As String, row As Integer)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns(column).Index, row)})
+    End Sub
 
     ''' <summary>Rows of a query, run the way the program runs it (ConnDB and its OleDbCommand).</summary>
     Public Function Query(sql As String) As List(Of Object())

@@ -30,7 +30,7 @@ Namespace Global.System.Data.OleDb
                 If pair.Length = 2 AndAlso pair(0).Trim().Equals("Data Source", StringComparison.OrdinalIgnoreCase) Then source = pair(1).Trim()
             Next
             If Not IO.File.Exists(source) Then Throw New OleDbException("Could not find file '" & source & "'.")
-            Sqlite = New SqliteConnection("Data Source=" & source & ";DefaultTimeout=30")
+            Sqlite = New SqliteConnection("Data Source=" & source & ";DefaultTimeout=30;Journal Mode=WAL")
             Sqlite.Open()
         End Sub
 
