@@ -2,12 +2,44 @@ Imports System.Drawing.Printing
 Imports System.Reflection
 
 ''' <summary>
-''' What printing lacks under Mono. PageSettings.PrintableArea, by which the print screens lay
+''' What Mono's Windows Forms lack. Its DataGridView does not size rows to their cells
+''' (AutoSizeRowsMode), and text taller than its row is not drawn at all: FitGridRows, run while
+''' the program is idle, makes the rows of each grid of the open forms tall enough for their fonts.
+''' Printing: PageSettings.PrintableArea, by which the print screens lay
 ''' out their pages, is never filled: here it is the whole sheet (portrait), as on a PDF printer.
 ''' And on the printer's own graphics libgdiplus drops most text drawn into a rectangle, so the
 ''' pages are drawn on images first and the images are printed.
 ''' </summary>
-Module MonoPrinting
+Module MonoWinForms
+    Private ReadOnly fittedGrids As New HashSet(Of DataGridView)
+
+    Public Sub FitGridRows(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms
+            For Each grid In FindGrids(f)
+                If grid.AutoSizeRowsMode <> DataGridViewAutoSizeRowsMode.None AndAlso fittedGrids.Add(grid) Then
+                    AddHandler grid.RowsAdded, Sub(g, added)
+                                                   For i As Integer = added.RowIndex To added.RowIndex + added.RowCount - 1
+                                                       FitRow(grid.Rows(i))
+                                                   Next
+                                               End Sub
+                    AddHandler grid.Disposed, Sub() fittedGrids.Remove(grid)
+                    For Each row As DataGridViewRow In grid.Rows
+                        FitRow(row)
+                    Next
+                End If
+            Next
+        Next
+    End Sub
+
+    Private Sub FitRow(row As DataGridViewRow)
+        Dim tallest As Integer = row.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.InheritedStyle.Font.Height).DefaultIfEmpty(0).Max()
+        If row.Height < tallest + 8 Then row.Height = tallest + 8
+    End Sub
+
+    Private Function FindGrids(parent As Control) As IEnumerable(Of DataGridView)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is DataGridView, {CType(c, DataGridView)}, FindGrids(c)))
+    End Function
+
     Public Sub FillPrintableArea(ByVal document As PrintDocument)
         Dim page As PageSettings = document.DefaultPageSettings
         If page.PrintableArea.IsEmpty Then
