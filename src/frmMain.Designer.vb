@@ -21,6 +21,7 @@ Partial Class frmMain
     Private Sub InitializeComponent()
         Me.pnlMenu = New System.Windows.Forms.FlowLayoutPanel()
         Me.btnSetbg = New System.Windows.Forms.Button()
+        Me.btnDefaultPrinter = New System.Windows.Forms.Button()
         Me.btnReportStocksIn = New System.Windows.Forms.Button()
         Me.btnSoldItems = New System.Windows.Forms.Button()
         Me.btnAvailableStocks = New System.Windows.Forms.Button()
@@ -42,6 +43,7 @@ Partial Class frmMain
         Me.pnlMenu.Controls.Add(Me.btnAvailableStocks)
         Me.pnlMenu.Controls.Add(Me.btnSoldItems)
         Me.pnlMenu.Controls.Add(Me.btnReportStocksIn)
+        Me.pnlMenu.Controls.Add(Me.btnDefaultPrinter)
         Me.pnlMenu.Controls.Add(Me.btnSetbg)
         Me.pnlMenu.Dock = System.Windows.Forms.DockStyle.Top
         Me.pnlMenu.Name = "pnlMenu"
@@ -76,6 +78,12 @@ Partial Class frmMain
         Me.btnReportStocksIn.Name = "btnReportStocksIn"
         Me.btnReportStocksIn.Size = New System.Drawing.Size(110, 40)
         Me.btnReportStocksIn.Text = "Nhập kho"
+        '
+        'btnDefaultPrinter
+        '
+        Me.btnDefaultPrinter.Name = "btnDefaultPrinter"
+        Me.btnDefaultPrinter.Size = New System.Drawing.Size(110, 40)
+        Me.btnDefaultPrinter.Text = "Máy in"
         '
         'pnlUser
         '
@@ -136,6 +144,7 @@ Partial Class frmMain
     Friend WithEvents btnAvailableStocks As Button
     Friend WithEvents btnSoldItems As Button
     Friend WithEvents btnReportStocksIn As Button
+    Friend WithEvents btnDefaultPrinter As Button
     Friend WithEvents pnlUser As Panel
     Friend WithEvents Label1 As Label
     Friend WithEvents lblEmployeeNo As Label

@@ -33,4 +33,7 @@ Public Class frmMain
     Private Sub btnReportStocksIn_Click(sender As Object, e As EventArgs) Handles btnReportStocksIn.Click
         frmReportStocksIn.Show()
     End Sub
+    Private Sub btnDefaultPrinter_Click(sender As Object, e As EventArgs) Handles btnDefaultPrinter.Click
+        frmDefaultPrinter.Show()
+    End Sub
 End Class
