@@ -31,6 +31,7 @@ Public Class frmLoadBarcode
                     GeneratorBarcode(dr("ItemCode").ToString)
                     picBarcode.Image.Save(loadImgBarcode + dr("ItemCode").ToString + ".png", Imaging.ImageFormat.Png)
                     picBarcode.Image.Dispose()
+                    picBarcode.Image = Nothing
                 End If
 
                 dgw.Rows.Add(False, dr("ItemCode"), dr("iDescription"), p, dr("ItemNo"), dr("ItemNo"))

@@ -288,6 +288,7 @@ Public Class frmLoadBarcodePrint
 
 
     Private Sub frmLoadBarcodePrint_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        FillPrintableArea(PrintDocument1)
         LoadItemBarcode()
         ' Print raises every PrintPage before it returns, so Close runs after the last page.
         PrintDocument1.Print()

@@ -21,6 +21,7 @@ Partial Class frmMain
     Private Sub InitializeComponent()
         Me.pnlMenu = New System.Windows.Forms.FlowLayoutPanel()
         Me.btnSetbg = New System.Windows.Forms.Button()
+        Me.btnLoadBarcode = New System.Windows.Forms.Button()
         Me.btnDefaultPrinter = New System.Windows.Forms.Button()
         Me.btnReportStocksIn = New System.Windows.Forms.Button()
         Me.btnSoldItems = New System.Windows.Forms.Button()
@@ -43,6 +44,7 @@ Partial Class frmMain
         Me.pnlMenu.Controls.Add(Me.btnAvailableStocks)
         Me.pnlMenu.Controls.Add(Me.btnSoldItems)
         Me.pnlMenu.Controls.Add(Me.btnReportStocksIn)
+        Me.pnlMenu.Controls.Add(Me.btnLoadBarcode)
         Me.pnlMenu.Controls.Add(Me.btnDefaultPrinter)
         Me.pnlMenu.Controls.Add(Me.btnSetbg)
         Me.pnlMenu.Dock = System.Windows.Forms.DockStyle.Top
@@ -84,6 +86,12 @@ Partial Class frmMain
         Me.btnDefaultPrinter.Name = "btnDefaultPrinter"
         Me.btnDefaultPrinter.Size = New System.Drawing.Size(110, 40)
         Me.btnDefaultPrinter.Text = "Máy in"
+        '
+        'btnLoadBarcode
+        '
+        Me.btnLoadBarcode.Name = "btnLoadBarcode"
+        Me.btnLoadBarcode.Size = New System.Drawing.Size(110, 40)
+        Me.btnLoadBarcode.Text = "Mã vạch"
         '
         'pnlUser
         '
@@ -145,6 +153,7 @@ Partial Class frmMain
     Friend WithEvents btnSoldItems As Button
     Friend WithEvents btnReportStocksIn As Button
     Friend WithEvents btnDefaultPrinter As Button
+    Friend WithEvents btnLoadBarcode As Button
     Friend WithEvents pnlUser As Panel
     Friend WithEvents Label1 As Label
     Friend WithEvents lblEmployeeNo As Label

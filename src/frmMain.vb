@@ -36,4 +36,7 @@ Public Class frmMain
     Private Sub btnDefaultPrinter_Click(sender As Object, e As EventArgs) Handles btnDefaultPrinter.Click
         frmDefaultPrinter.Show()
     End Sub
+    Private Sub btnLoadBarcode_Click(sender As Object, e As EventArgs) Handles btnLoadBarcode.Click
+        frmLoadBarcode.Show()
+    End Sub
 End Class
