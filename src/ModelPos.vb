@@ -87,7 +87,7 @@ IIf (POSDetail.gopgia='',(POSDetail.itemPrice * (POSDetail.Quantity+(POSDetail.Q
         Select Item.IDescription, Item.VATck, POSDetail.ItemPrice, POSDetail.Quantity, POSDetail.Discount,POS.InvoiceNo,POS.POSDate,POS.POSTime,POSDetail.gopgia,POSDetail.dvt,
 IIf (POSDetail.gopgia='',(POSDetail.itemPrice * (POSDetail.Quantity+(POSDetail.Quantity*Item.VATck/100)))*(100 - POSDetail.Discount)/100,
 (POSDetail.itemPrice + POSDetail.itemPrice * Item.VATck/100)*(100 - POSDetail.Discount)/100) as TotalPrice
-                FROM Item INNER JOIN (POS INNER JOIN POSDetail ON POS.InvoiceNo = POSDetail.InvoiceNo) ON Item.ItemNo = POSDetail.ItemNo
+                FROM Customer INNER JOIN (Item INNER JOIN (POS INNER JOIN POSDetail ON POS.InvoiceNo = POSDetail.InvoiceNo) ON Item.ItemNo = POSDetail.ItemNo) ON Customer.CustomerNo = POS.CustomerNo
                 where not(POS.InvoiceNo = '') "
         Dim sqL2 As String = ""
         If Not InvoiceNo = "" Then sqL2 = sqL2 & "AND POS.InvoiceNo like '%" & InvoiceNo & "%' or Customer.CustName like '%" & InvoiceNo & "%'"

@@ -21,6 +21,7 @@ Partial Class frmMain
     Private Sub InitializeComponent()
         Me.pnlMenu = New System.Windows.Forms.FlowLayoutPanel()
         Me.btnSetbg = New System.Windows.Forms.Button()
+        Me.btnReportSoldItems = New System.Windows.Forms.Button()
         Me.btnLoadBarcode = New System.Windows.Forms.Button()
         Me.btnDefaultPrinter = New System.Windows.Forms.Button()
         Me.btnReportStocksIn = New System.Windows.Forms.Button()
@@ -44,6 +45,7 @@ Partial Class frmMain
         Me.pnlMenu.Controls.Add(Me.btnAvailableStocks)
         Me.pnlMenu.Controls.Add(Me.btnSoldItems)
         Me.pnlMenu.Controls.Add(Me.btnReportStocksIn)
+        Me.pnlMenu.Controls.Add(Me.btnReportSoldItems)
         Me.pnlMenu.Controls.Add(Me.btnLoadBarcode)
         Me.pnlMenu.Controls.Add(Me.btnDefaultPrinter)
         Me.pnlMenu.Controls.Add(Me.btnSetbg)
@@ -92,6 +94,12 @@ Partial Class frmMain
         Me.btnLoadBarcode.Name = "btnLoadBarcode"
         Me.btnLoadBarcode.Size = New System.Drawing.Size(110, 40)
         Me.btnLoadBarcode.Text = "Mã vạch"
+        '
+        'btnReportSoldItems
+        '
+        Me.btnReportSoldItems.Name = "btnReportSoldItems"
+        Me.btnReportSoldItems.Size = New System.Drawing.Size(110, 40)
+        Me.btnReportSoldItems.Text = "Báo cáo bán"
         '
         'pnlUser
         '
@@ -154,6 +162,7 @@ Partial Class frmMain
     Friend WithEvents btnReportStocksIn As Button
     Friend WithEvents btnDefaultPrinter As Button
     Friend WithEvents btnLoadBarcode As Button
+    Friend WithEvents btnReportSoldItems As Button
     Friend WithEvents pnlUser As Panel
     Friend WithEvents Label1 As Label
     Friend WithEvents lblEmployeeNo As Label

@@ -39,4 +39,7 @@ Public Class frmMain
     Private Sub btnLoadBarcode_Click(sender As Object, e As EventArgs) Handles btnLoadBarcode.Click
         frmLoadBarcode.Show()
     End Sub
+    Private Sub btnReportSoldItems_Click(sender As Object, e As EventArgs) Handles btnReportSoldItems.Click
+        frmReportSoldItems.Show()
+    End Sub
 End Class

@@ -48,6 +48,8 @@ Public Class frmReportSoldItemsPrint
                 VAT += giaNhapTT
                 sumchuaVAT += (dr.Item("TotalPrice") - giaNhapTT)
             End While
+            ' Sizing the rows raises CellFormatting, which numbers the row headers the printout uses.
+            dgw.AutoResizeRows()
 
             lblQuantity.Text = SumSL
             If totalAmount = 0 Then
@@ -89,6 +91,7 @@ Public Class frmReportSoldItemsPrint
         End If
     End Sub
     Private Sub frmReportSoldItemsPrint_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        FillPrintableArea(PrintDocument1)
         StateXuatkho()
 
         LoadReportSoldItems()

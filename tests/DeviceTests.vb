@@ -39,8 +39,6 @@ Public Class DeviceTests
         Execute(prices.AddGiaBan("1", "1", "25000", ""))
         Execute(prices.AddGiaBan("1", "1", "27000", ""))
         Run(Sub()
-                Dim pdfs As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-                Dim before As Integer = If(IO.Directory.Exists(pdfs), IO.Directory.GetFiles(pdfs).Length, 0)
                 Dim screen = Global.RenraVo.My.MyProject.Forms.frmLoadBarcode
                 screen.Show()
                 Assert.Equal(2, screen.dgw.Rows.Count)
@@ -54,13 +52,41 @@ Public Class DeviceTests
                 screen.TextBox1.Text = ""
                 Assert.Equal({"Bạn chưa chọn mặc hàng để in!!!"}, Answering(Sub() screen.printImgBarcode.PerformClick()))
                 screen.checkAll.CheckState = CheckState.Checked
-                Answering(Sub() screen.printImgBarcode.PerformClick())
+                Assert.True(PrintsOnePdf(Sub() screen.printImgBarcode.PerformClick()), "no PDF was printed")
                 Assert.Equal({"1", "2"}, screen.barcodes)
-                Dim deadline As Date = Date.Now.AddSeconds(30)
-                Do While Date.Now < deadline AndAlso (Not IO.Directory.Exists(pdfs) OrElse IO.Directory.GetFiles(pdfs).Length = before)
-                    Threading.Thread.Sleep(500)
-                Loop
-                Assert.True(IO.Directory.GetFiles(pdfs).Length > before, "no PDF was printed")
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SoldItemsReportFiltersSearchesPrintsAndExports()
+        Dim items As New ModelItem(), pos As New ModelPos()
+        Execute(items.AddItem("1", "SP1", "Cà phê", "10", "100", "10", ""))
+        Execute("INSERT INTO Customer VALUES (5, 'Chị Lan')")
+        Execute(pos.AddPOS("100000000", "0", "0", "0"))
+        Execute(pos.sqLAddAllPosDetail("100000000", "1", "50000", "2", "0", "", "cái"))
+        Execute(pos.AddPOS("100000001", "5", "0", "0"))
+        Execute(pos.sqLAddAllPosDetail("100000001", "1", "30000", "1", "0", "", "cái"))
+        Run(Sub()
+                Dim screen = Global.RenraVo.My.MyProject.Forms.frmReportSoldItems
+                screen.Show()
+                Assert.Equal(2, screen.dgw.Rows.Count)
+                Assert.Equal("143,000", screen.lblTotal.Text)
+                screen.chkDaily.Checked = True
+                screen.DateTimePicker1.Value = Date.Today.AddDays(-1)
+                screen.Button3.PerformClick()
+                Assert.Equal(0, screen.dgw.Rows.Count)
+                screen.TextBox1.Text = "Lan"
+                screen.Button3.PerformClick()
+                Assert.Equal("100000001", screen.dgw.Rows.Cast(Of DataGridViewRow)().Single().Cells(0).Value)
+                screen.TextBox1.Text = "100000000"
+                screen.Button3.PerformClick()
+                Assert.Equal("100000000", screen.dgw.Rows.Cast(Of DataGridViewRow)().Single().Cells(0).Value)
+                Assert.True(PrintsOnePdf(Sub() screen.Button1.PerformClick()), "no PDF was printed")
+                Dim file As String = IO.Path.Combine(Environment.CurrentDirectory, "ban.xlsx")
+                Assert.Equal({"Save file success"}, Answering(Sub() screen.btnXuatExcel.PerformClick(), file:=file))
+                Dim sheet = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open(file).ActiveSheet
+                Assert.Equal(screen.dgw.Columns(0).Name, sheet.Cells(1, 1).Value)
+                Assert.Equal("100000000", sheet.Cells(2, 1).Value)
             End Sub)
     End Sub
 End Class

@@ -124,8 +124,6 @@ Public Class ShopTests
     Public Sub StockInReportFiltersDeletesAndPrints()
         ReceiveItemTwice()
         Run(Sub()
-                Dim pdfs As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-                Dim before As Integer = If(Directory.Exists(pdfs), Directory.GetFiles(pdfs).Length, 0)
                 Dim screen = Global.RenraVo.My.MyProject.Forms.frmReportStocksIn
                 screen.Show()
                 Assert.Equal(3, screen.dgw.Rows.Count)
@@ -138,12 +136,7 @@ Public Class ShopTests
                 Assert.Equal("Đã xóa lịch sử sản phẩm sản phẩm: Cà phê", texts.Last())
                 Assert.Equal({10L, 100.0, 10.0}, Query("SELECT StocksOnHand, UnitPrice, VATck FROM Item WHERE ItemNo = 1").Single())
                 Assert.Equal(2, screen.dgw.Rows.Count)
-                Answering(Sub() screen.Button1.PerformClick())
-                Dim deadline As Date = Date.Now.AddSeconds(30)
-                Do While Date.Now < deadline AndAlso (Not Directory.Exists(pdfs) OrElse Directory.GetFiles(pdfs).Length = before)
-                    Threading.Thread.Sleep(500)
-                Loop
-                Assert.True(Directory.GetFiles(pdfs).Length > before, "no PDF was printed")
+                Assert.True(PrintsOnePdf(Sub() screen.Button1.PerformClick()), "no PDF was printed")
             End Sub)
     End Sub
 End Class

@@ -103,6 +103,19 @@ Public Module Ui
         Return found
     End Function
 
+    ''' <summary>Whether action sends a job to the printer that lands as a PDF in ~/PDF.</summary>
+    Public Function PrintsOnePdf(action As Action) As Boolean
+        Dim pdfs As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before As Integer = If(IO.Directory.Exists(pdfs), IO.Directory.GetFiles(pdfs).Length, 0)
+        Answering(action)
+        Dim deadline As Date = Date.Now.AddSeconds(30)
+        Do While Date.Now < deadline
+            If IO.Directory.Exists(pdfs) AndAlso IO.Directory.GetFiles(pdfs).Length > before Then Return True
+            Threading.Thread.Sleep(300)
+        Loop
+        Return False
+    End Function
+
     ''' <summary>A click on a grid cell, as the mouse gives it.</summary>
     Public Sub ClickCell(grid As DataGridView, column As String, row As Integer)
         GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(grid.Columns(column).Index, row)})
