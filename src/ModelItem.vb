@@ -201,7 +201,7 @@ Public Class ModelItem
         ' single year.
         Dim sqlBasic As String = "
             SELECT StocksIn.StocksInNo,StocksIn.TrangThaiDel,StocksIn.ItemNo,StocksIn.SIDate,Item.MoTaThem, Item.IDescription,Item.IDescription,StocksIn.CurrentPrice,StocksIn.SLNhapHang,StocksIn.CurrentVATck, StocksIn.ItemQuantity FROM Item INNER JOIN StocksIn ON Item.ItemNo = StocksIn.ItemNo 
-        WHERE Year(StocksIn.SIDate)>=" & CStr(Val(batdau)) & "and Year(StocksIn.SIDate)<=" & CStr(Val(ketthuc))
+        WHERE Year(StocksIn.SIDate)>=" & CStr(Val(batdau)) & " and Year(StocksIn.SIDate)<=" & CStr(Val(ketthuc))
         Return sqlBasic
     End Function
     Public Function LoadSoldItems(ByVal chkDaily, ByVal chkMonthly, ByVal Dttime) As String

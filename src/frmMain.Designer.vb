@@ -21,6 +21,7 @@ Partial Class frmMain
     Private Sub InitializeComponent()
         Me.pnlMenu = New System.Windows.Forms.FlowLayoutPanel()
         Me.btnSetbg = New System.Windows.Forms.Button()
+        Me.btnStaff = New System.Windows.Forms.Button()
         Me.btnReportSoldItems = New System.Windows.Forms.Button()
         Me.btnLoadBarcode = New System.Windows.Forms.Button()
         Me.btnDefaultPrinter = New System.Windows.Forms.Button()
@@ -47,6 +48,7 @@ Partial Class frmMain
         Me.pnlMenu.Controls.Add(Me.btnReportStocksIn)
         Me.pnlMenu.Controls.Add(Me.btnReportSoldItems)
         Me.pnlMenu.Controls.Add(Me.btnLoadBarcode)
+        Me.pnlMenu.Controls.Add(Me.btnStaff)
         Me.pnlMenu.Controls.Add(Me.btnDefaultPrinter)
         Me.pnlMenu.Controls.Add(Me.btnSetbg)
         Me.pnlMenu.Dock = System.Windows.Forms.DockStyle.Top
@@ -100,6 +102,12 @@ Partial Class frmMain
         Me.btnReportSoldItems.Name = "btnReportSoldItems"
         Me.btnReportSoldItems.Size = New System.Drawing.Size(110, 40)
         Me.btnReportSoldItems.Text = "Báo cáo bán"
+        '
+        'btnStaff
+        '
+        Me.btnStaff.Name = "btnStaff"
+        Me.btnStaff.Size = New System.Drawing.Size(110, 40)
+        Me.btnStaff.Text = "Nhân viên"
         '
         'pnlUser
         '
@@ -163,6 +171,7 @@ Partial Class frmMain
     Friend WithEvents btnDefaultPrinter As Button
     Friend WithEvents btnLoadBarcode As Button
     Friend WithEvents btnReportSoldItems As Button
+    Friend WithEvents btnStaff As Button
     Friend WithEvents pnlUser As Panel
     Friend WithEvents Label1 As Label
     Friend WithEvents lblEmployeeNo As Label

@@ -42,4 +42,7 @@ Public Class frmMain
     Private Sub btnReportSoldItems_Click(sender As Object, e As EventArgs) Handles btnReportSoldItems.Click
         frmReportSoldItems.Show()
     End Sub
+    Private Sub btnStaff_Click(sender As Object, e As EventArgs) Handles btnStaff.Click
+        frmStaff.Show()
+    End Sub
 End Class

@@ -33,6 +33,22 @@ Public Class ModelTests
     End Sub
 
     <Fact>
+    Public Sub ReportQueriesNoScreenCallsRunAgainstTheSchema()
+        Dim items As New ModelItem(), pos As New ModelPos()
+        Execute(items.AddItem("1", "SP1", "Cà phê", "10", "100", "10", ""))
+        Execute(items.AddItem("2", "SP2", "Trà", "0", "50", "0", ""))
+        Execute(items.AddStocksInAdding("1", "10", "100", "10", "0", "0"))
+        Execute(pos.AddPOS("100000000", "0", "0", "0"))
+        Execute(pos.sqLAddAllPosDetail("100000000", "1", "50000", "2", "0", "", "cái"))
+        ' Items with no stock are left out.
+        Assert.Equal("Cà phê", Query(items.LoadItemsPrintAvailableStocks()).Single()(0))
+        Dim year As String = CStr(Date.Today.Year)
+        Assert.Single(Query(items.LoadStocksInBaocao(year, year)))
+        Assert.Empty(Query(items.LoadStocksInBaocao(CStr(Date.Today.Year + 1), CStr(Date.Today.Year + 1))))
+        Assert.Equal(110000.0, Query(pos.LoadSoldItemsReportBaocao(year, year)).Single().Last())
+    End Sub
+
+    <Fact>
     Public Sub SlugDropsMarksDigitsAndPunctuation()
         Assert.Equal("Ca-phe----", Template.CreateSlug("Cà phê 2.5"))
         Assert.Equal("do-uong", Template.CreateSlug("Đồ uống"))

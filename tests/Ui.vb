@@ -57,15 +57,17 @@ Public Module Ui
 
     ''' <summary>
     ''' Runs action; each dialog it opens is answered: a message box with answer (its text is
-    ''' returned), an input box with input, a file dialog with file, any other dialog with its OK button.
+    ''' returned), an input box with input, a file dialog with file, another dialog with its OK
+    ''' button, and a screen of the program shown as a dialog by screen.
     ''' </summary>
-    Public Function Answering(action As Action, Optional answer As DialogResult = DialogResult.OK, Optional input As String = Nothing, Optional file As String = Nothing) As List(Of String)
+    Public Function Answering(action As Action, Optional answer As DialogResult = DialogResult.OK, Optional input As String = Nothing, Optional file As String = Nothing, Optional screen As Action(Of Form) = Nothing) As List(Of String)
         Dim texts As New List(Of String)
+        Dim answered As New HashSet(Of Form)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If Not f.Modal OrElse f.Tag IsNot Nothing Then Continue For
+                    If Not f.Modal OrElse answered.Contains(f) Then Continue For
                     Dim controls = AllControls(f)
                     If f.GetType().Name = "MessageBoxForm" Then
                         texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
@@ -75,12 +77,15 @@ Public Module Ui
                         f.DialogResult = DialogResult.OK
                     ElseIf file IsNot Nothing AndAlso controls.OfType(Of ComboBox)().Any() Then
                         ' A file dialog: the name typed into its box, then its Open/Save button.
-                        f.Tag = "answered"
+                        answered.Add(f)
                         controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
                         controls.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+                    ElseIf screen IsNot Nothing AndAlso f.GetType().Assembly Is GetType(ModConVar).Assembly Then
+                        answered.Add(f)
+                        screen(f)
                     ElseIf controls.OfType(Of Button)().Any(Function(b) b.Text = "OK") Then
                         ' Another dialog (printing): its OK button. The printing status dialog has none.
-                        f.Tag = "answered"
+                        answered.Add(f)
                         controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
                     End If
                 Next

@@ -1,7 +1,7 @@
 ' Stand-in for Microsoft Excel driven through Microsoft.Office.Interop.Excel: the members the
-' program calls, over NPOI, which reads .xls and .xlsx and writes them for real. A workbook that a
-' visible Excel opens stays open and locked, as Excel keeps it, and what is written into its cells
-' is shown by writing it to its file.
+' program calls, over NPOI, which reads .xls and .xlsx and writes them for real. A visible Excel
+' has no window here: what it would show of a workbook it opened is written to that file, and
+' opening a workbook it already shows brings that one up again, as Excel does.
 Imports System.IO
 Imports NPOI.SS.UserModel
 Imports NPOI.SS.Util
@@ -27,6 +27,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
 
     Public Class Application
         Public ReadOnly Property Workbooks As New Workbooks(Me)
+        Friend ReadOnly Shown As New Dictionary(Of String, Workbook)
         Public Property DisplayAlerts As Boolean = True
         Public Property Visible As Boolean
 
@@ -48,22 +49,26 @@ Namespace Global.Microsoft.Office.Interop.Excel
         End Function
 
         Public Function Open(fileName As String) As Workbook
-            Dim stream As New FileStream(fileName, FileMode.Open, FileAccess.ReadWrite, FileShare.Read)
-            Dim book As IWorkbook = WorkbookFactory.Create(stream)
-            If app.Visible Then Return New Workbook(book, stream)
-            stream.Dispose()
-            Return New Workbook(book, Nothing)
+            Dim path As String = System.IO.Path.GetFullPath(fileName)
+            Dim book As Workbook = Nothing
+            If app.Visible AndAlso app.Shown.TryGetValue(path, book) Then
+                book.Changed()
+                Return book
+            End If
+            book = New Workbook(WorkbookFactory.Create(New MemoryStream(File.ReadAllBytes(path))), If(app.Visible, path, Nothing))
+            If app.Visible Then app.Shown(path) = book
+            Return book
         End Function
     End Class
 
     Public Class Workbook
         Friend ReadOnly Book As IWorkbook
-        Private ReadOnly shown As FileStream
+        Private ReadOnly shownIn As String
         Private ReadOnly styles As New Dictionary(Of String, ICellStyle)
 
-        Friend Sub New(book As IWorkbook, shown As FileStream)
+        Friend Sub New(book As IWorkbook, shownIn As String)
             Me.Book = book
-            Me.shown = shown
+            Me.shownIn = shownIn
         End Sub
 
         Public ReadOnly Property Sheets(name As String) As Worksheet
@@ -79,7 +84,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
         End Property
 
         Public Sub Close()
-            If shown IsNot Nothing Then shown.Dispose()
         End Sub
 
         ' A copy of the cell's style changed by change, made once for each style and change.
@@ -95,29 +99,13 @@ Namespace Global.Microsoft.Office.Interop.Excel
         End Sub
 
         Friend Sub Changed()
-            If shown Is Nothing Then Return
-            shown.SetLength(0)
-            Book.Write(New NonClosingStream(shown))
-            shown.Flush()
+            If shownIn IsNot Nothing Then SaveAs(shownIn)
         End Sub
 
         Friend Sub SaveAs(fileName As String)
             Using file As New FileStream(fileName, FileMode.Create, FileAccess.Write)
                 Book.Write(file)
             End Using
-        End Sub
-    End Class
-
-    ' NPOI closes the stream it writes; the stream of a shown workbook stays open.
-    Friend Class NonClosingStream
-        Inherits MemoryStream
-        Private ReadOnly target As Stream
-        Public Sub New(target As Stream)
-            Me.target = target
-        End Sub
-        Public Overrides Sub Close()
-            WriteTo(target)
-            MyBase.Close()
         End Sub
     End Class
 
