@@ -21,6 +21,7 @@ Partial Class frmMain
     Private Sub InitializeComponent()
         Me.pnlMenu = New System.Windows.Forms.FlowLayoutPanel()
         Me.btnSetbg = New System.Windows.Forms.Button()
+        Me.btnItem = New System.Windows.Forms.Button()
         Me.btnStaff = New System.Windows.Forms.Button()
         Me.btnReportSoldItems = New System.Windows.Forms.Button()
         Me.btnLoadBarcode = New System.Windows.Forms.Button()
@@ -42,6 +43,7 @@ Partial Class frmMain
         'pnlMenu
         '
         Me.pnlMenu.AutoSize = True
+        Me.pnlMenu.Controls.Add(Me.btnItem)
         Me.pnlMenu.Controls.Add(Me.btnCuaHang)
         Me.pnlMenu.Controls.Add(Me.btnAvailableStocks)
         Me.pnlMenu.Controls.Add(Me.btnSoldItems)
@@ -109,6 +111,12 @@ Partial Class frmMain
         Me.btnStaff.Size = New System.Drawing.Size(110, 40)
         Me.btnStaff.Text = "Nhân viên"
         '
+        'btnItem
+        '
+        Me.btnItem.Name = "btnItem"
+        Me.btnItem.Size = New System.Drawing.Size(110, 40)
+        Me.btnItem.Text = "Hàng hóa"
+        '
         'pnlUser
         '
         Me.pnlUser.Controls.Add(Me.lblEmployeeName)
@@ -172,6 +180,7 @@ Partial Class frmMain
     Friend WithEvents btnLoadBarcode As Button
     Friend WithEvents btnReportSoldItems As Button
     Friend WithEvents btnStaff As Button
+    Friend WithEvents btnItem As Button
     Friend WithEvents pnlUser As Panel
     Friend WithEvents Label1 As Label
     Friend WithEvents lblEmployeeNo As Label

@@ -45,4 +45,7 @@ Public Class frmMain
     Private Sub btnStaff_Click(sender As Object, e As EventArgs) Handles btnStaff.Click
         frmStaff.Show()
     End Sub
+    Private Sub btnItem_Click(sender As Object, e As EventArgs) Handles btnItem.Click
+        frmItem.Show()
+    End Sub
 End Class
