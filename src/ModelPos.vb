@@ -28,6 +28,22 @@ Public Class ModelPos
         sqL = "SELECT * FROm POS_dvt Order By sttdvt desc"
         Return sqL
     End Function
+    ' Customers and units of measure; the values go in as parameters, in the order of the ?.
+    Function LoadCustomer() As String
+        Return "SELECT CustomerNo, CustName FROM Customer WHERE CustName LIKE ? ORDER BY CustName"
+    End Function
+    Function GetCustomerNo() As String
+        Return "SELECT CustomerNo FROM Customer ORDER BY CustomerNo DESC"
+    End Function
+    Function AddCustomer() As String
+        Return "INSERT INTO Customer(CustomerNo, CustName) VALUES(?, ?)"
+    End Function
+    Function AddDovitinh() As String
+        Return "INSERT INTO POS_dvt(tendvt) VALUES(?)"
+    End Function
+    Function DeleteDovitinh() As String
+        Return "DELETE FROM POS_dvt WHERE sttdvt = ?"
+    End Function
     Function GetItemInfo(ItemNo As String) As String
         sqL = "SELECT ItemCode, IDescription, itemNo,VATck FROM ITEM Where ItemNo = " & ItemNo & ""
         Return sqL

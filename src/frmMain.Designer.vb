@@ -21,6 +21,8 @@ Partial Class frmMain
     Private Sub InitializeComponent()
         Me.pnlMenu = New System.Windows.Forms.FlowLayoutPanel()
         Me.btnSetbg = New System.Windows.Forms.Button()
+        Me.btnItemGiaBan = New System.Windows.Forms.Button()
+        Me.btnPOS = New System.Windows.Forms.Button()
         Me.btnItem = New System.Windows.Forms.Button()
         Me.btnStaff = New System.Windows.Forms.Button()
         Me.btnReportSoldItems = New System.Windows.Forms.Button()
@@ -43,6 +45,8 @@ Partial Class frmMain
         'pnlMenu
         '
         Me.pnlMenu.AutoSize = True
+        Me.pnlMenu.Controls.Add(Me.btnPOS)
+        Me.pnlMenu.Controls.Add(Me.btnItemGiaBan)
         Me.pnlMenu.Controls.Add(Me.btnItem)
         Me.pnlMenu.Controls.Add(Me.btnCuaHang)
         Me.pnlMenu.Controls.Add(Me.btnAvailableStocks)
@@ -117,6 +121,18 @@ Partial Class frmMain
         Me.btnItem.Size = New System.Drawing.Size(110, 40)
         Me.btnItem.Text = "Hàng hóa"
         '
+        'btnPOS
+        '
+        Me.btnPOS.Name = "btnPOS"
+        Me.btnPOS.Size = New System.Drawing.Size(110, 40)
+        Me.btnPOS.Text = "Bán hàng"
+        '
+        'btnItemGiaBan
+        '
+        Me.btnItemGiaBan.Name = "btnItemGiaBan"
+        Me.btnItemGiaBan.Size = New System.Drawing.Size(110, 40)
+        Me.btnItemGiaBan.Text = "Giá bán"
+        '
         'pnlUser
         '
         Me.pnlUser.Controls.Add(Me.lblEmployeeName)
@@ -181,6 +197,8 @@ Partial Class frmMain
     Friend WithEvents btnReportSoldItems As Button
     Friend WithEvents btnStaff As Button
     Friend WithEvents btnItem As Button
+    Friend WithEvents btnPOS As Button
+    Friend WithEvents btnItemGiaBan As Button
     Friend WithEvents pnlUser As Panel
     Friend WithEvents Label1 As Label
     Friend WithEvents lblEmployeeNo As Label

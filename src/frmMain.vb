@@ -48,4 +48,11 @@ Public Class frmMain
     Private Sub btnItem_Click(sender As Object, e As EventArgs) Handles btnItem.Click
         frmItem.Show()
     End Sub
+    Private Sub btnPOS_Click(sender As Object, e As EventArgs) Handles btnPOS.Click
+        frmPOS.Show()
+    End Sub
+
+    Private Sub btnItemGiaBan_Click(sender As Object, e As EventArgs) Handles btnItemGiaBan.Click
+        frmItemGiaBan.Show()
+    End Sub
 End Class

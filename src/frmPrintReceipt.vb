@@ -168,6 +168,7 @@ Public Class frmPrintReceipt
 
     End Sub
     Private Sub frmPrintReceipt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        FillPrintableArea(PrintDocument1)
         lblTimeDate.Text = Format(Date.Now, "Short Date") & "-" & Format(Date.Now, "Long Time")
         If checkPrintForm = 1 Then
             lblInvoice.Text = frmPOS.lblInvoiceNo.Text
@@ -211,7 +212,6 @@ Public Class frmPrintReceipt
         ' Print runs BeginPrint and every PrintPage call before it returns, so the receipt is
         ' rendered before the form is disposed.
         PrintDocument1.Print()
-        Me.Dispose()
         Me.Close()
     End Sub
     Private Sub frmPrintReceipt_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
@@ -224,7 +224,7 @@ Public Class frmPrintReceipt
         frmPOS.dgw.Rows.Clear()
         frmPOS.lblTotalCost.Text = "0.00"
         frmPOS.lblDiscount.Text = CInt(0)
-        frmPOS.lblCustomerNo.Text = CInt(1)
+        frmPOS.lblCustomerNo.Text = CInt(0)
         frmPOS.totalCost = 0
         EnableInput()
         GetInvoiceNo()

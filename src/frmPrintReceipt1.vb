@@ -176,6 +176,7 @@ Public Class frmPrintReceipt1
     End Sub
 
     Private Sub frmPrintReceipt1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        FillPrintableArea(PrintDocument1)
         ' This is only a fallback. LoadInforDonHang overwrites it with the invoice's own date and
         ' time when the invoice is found.
         lblTimeDate.Text = Format(Date.Now, "Short Date") & "-" & Format(Date.Now, "Long Time")
@@ -223,7 +224,6 @@ Public Class frmPrintReceipt1
         frmPOS.TextBox1.Focus()
         'Print
         PrintDocument1.Print()
-        Me.Dispose()
         Me.Close()
     End Sub
 
@@ -241,7 +241,7 @@ Public Class frmPrintReceipt1
             .dgw.Rows.Clear()
             .lblTotalCost.Text = "0.00"
             .lblDiscount.Text = 0
-            .lblCustomerNo.Text = 1
+            .lblCustomerNo.Text = 0
             .totalCost = 0
         End With
         EnableInput()

@@ -184,6 +184,7 @@ Public Class frmPrintReceipt2
         End If
     End Sub
     Private Sub frmPrintReceipt2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        FillPrintableArea(PrintDocument1)
         Me.lblTimeDate.Text = Format(Date.Now, "Short Date") & "-" & Format(System.DateTime.Now, "Long Time")
         If checkPrintForm = 1 Then
             Me.lblInvoice.Text = frmPOS.lblInvoiceNo.Text
@@ -227,7 +228,6 @@ Public Class frmPrintReceipt2
         ' Printing runs synchronously inside Load. The form is closed right after, which raises
         ' Closing and resets the POS screen.
         PrintDocument1.Print()
-        Dispose()
         Me.Close()
     End Sub
     ''' <summary>
@@ -246,7 +246,7 @@ Public Class frmPrintReceipt2
         frmPOS.dgw.Rows.Clear()
         frmPOS.lblTotalCost.Text = "0.00"
         frmPOS.lblDiscount.Text = 0
-        frmPOS.lblCustomerNo.Text = 1
+        frmPOS.lblCustomerNo.Text = 0
         frmPOS.totalCost = 0
         EnableInput()
         GetInvoiceNo()

@@ -52,7 +52,7 @@ Public Class DeviceTests
                 screen.TextBox1.Text = ""
                 Assert.Equal({"Bạn chưa chọn mặc hàng để in!!!"}, Answering(Sub() screen.printImgBarcode.PerformClick()))
                 screen.checkAll.CheckState = CheckState.Checked
-                Assert.True(PrintsOnePdf(Sub() screen.printImgBarcode.PerformClick()), "no PDF was printed")
+                Assert.True(PrintsOnePdf(Sub() Answering(Sub() screen.printImgBarcode.PerformClick())), "no PDF was printed")
                 Assert.Equal({"1", "2"}, screen.barcodes)
             End Sub)
     End Sub
@@ -81,7 +81,7 @@ Public Class DeviceTests
                 screen.TextBox1.Text = "100000000"
                 screen.Button3.PerformClick()
                 Assert.Equal("100000000", screen.dgw.Rows.Cast(Of DataGridViewRow)().Single().Cells(0).Value)
-                Assert.True(PrintsOnePdf(Sub() screen.Button1.PerformClick()), "no PDF was printed")
+                Assert.True(PrintsOnePdf(Sub() Answering(Sub() screen.Button1.PerformClick())), "no PDF was printed")
                 Dim file As String = IO.Path.Combine(Environment.CurrentDirectory, "ban.xlsx")
                 Assert.Equal({"Save file success"}, Answering(Sub() screen.btnXuatExcel.PerformClick(), file:=file))
                 Dim sheet = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open(file).ActiveSheet

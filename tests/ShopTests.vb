@@ -136,7 +136,7 @@ Public Class ShopTests
                 Assert.Equal("Đã xóa lịch sử sản phẩm sản phẩm: Cà phê", texts.Last())
                 Assert.Equal({10L, 100.0, 10.0}, Query("SELECT StocksOnHand, UnitPrice, VATck FROM Item WHERE ItemNo = 1").Single())
                 Assert.Equal(2, screen.dgw.Rows.Count)
-                Assert.True(PrintsOnePdf(Sub() screen.Button1.PerformClick()), "no PDF was printed")
+                Assert.True(PrintsOnePdf(Sub() Answering(Sub() screen.Button1.PerformClick())), "no PDF was printed")
             End Sub)
     End Sub
 End Class

@@ -108,11 +108,11 @@ Public Module Ui
         Return found
     End Function
 
-    ''' <summary>Whether action sends a job to the printer that lands as a PDF in ~/PDF.</summary>
+    ''' <summary>Whether action (which answers its own dialogs) sends a job to the printer that lands as a PDF in ~/PDF.</summary>
     Public Function PrintsOnePdf(action As Action) As Boolean
         Dim pdfs As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim before As Integer = If(IO.Directory.Exists(pdfs), IO.Directory.GetFiles(pdfs).Length, 0)
-        Answering(action)
+        action()
         Dim deadline As Date = Date.Now.AddSeconds(30)
         Do While Date.Now < deadline
             If IO.Directory.Exists(pdfs) AndAlso IO.Directory.GetFiles(pdfs).Length > before Then Return True
