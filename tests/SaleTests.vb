@@ -45,4 +45,114 @@ Public Class SaleTests
                 Assert.Equal(0, pos.dgw.Rows.Count)
             End Sub)
     End Sub
+
+    Private Shared Sub DoubleClick(grid As DataGridView, row As Integer)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
+    <Fact>
+    Public Sub CustomersUnitsAndSellPrices()
+        Run(Sub()
+                Dim pos = Global.RenraVo.My.MyProject.Forms.frmPOS
+                pos.Show()
+                ' A customer added from the sale becomes its customer; one picked from the list too.
+                pos.btnAddKhachHang.PerformClick()
+                Dim customer = Global.RenraVo.My.MyProject.Forms.frmCustomer
+                Assert.Equal({"Tên khách hàng là bắt buộc!!"}, Answering(Sub() customer.btnSave.PerformClick()))
+                customer.txtCustName.Text = "Chị Lan"
+                Assert.Equal({"Đã thêm khách hàng: Chị Lan"}, Answering(Sub() customer.btnSave.PerformClick()))
+                Assert.Equal({"1", "Chị Lan"}, {pos.lblCustomerNo.Text, pos.lblCustomerName.Text})
+                pos.btnSearchKhachHang.PerformClick()
+                Dim list = Global.RenraVo.My.MyProject.Forms.frmLoadCustomer
+                list.txtSearch.Text = "Khách"
+                DoubleClick(list.dgw, 0)
+                Assert.Equal({"0", "Khách lẻ"}, {pos.lblCustomerNo.Text, pos.lblCustomerName.Text})
+
+                ' Units of measure (for the item typed in): added, in the sale's list, deleted.
+                pos.TextBox1.Text = "SP1"
+                Answering(Sub() pos.Button2.PerformClick(),
+                          screen:=Sub(f)
+                                      Dim units = CType(f, frmPosDvt)
+                                      units.txtTendvt.Text = "hộp"
+                                      units.btnAdd.PerformClick()
+                                      f.Close()
+                                  End Sub)
+                Assert.Contains("hộp", pos.cmbDvt.Items.Cast(Of Object)().Select(Function(i) CStr(i.Text)))
+                Answering(Sub() pos.Button2.PerformClick(),
+                          screen:=Sub(f)
+                                      Dim units = CType(f, frmPosDvt)
+                                      units.dgw.CurrentCell = units.dgw.Rows(0).Cells(1)
+                                      Answering(Sub() units.btnDel.PerformClick(), DialogResult.Yes)
+                                      f.Close()
+                                  End Sub)
+                Assert.DoesNotContain("hộp", pos.cmbDvt.Items.Cast(Of Object)().Select(Function(i) CStr(i.Text)))
+
+                ' A selling price added, seen in the history, deleted; another picked into the sale.
+                Dim price = Global.RenraVo.My.MyProject.Forms.frmItemGiaBanUpdate
+                price.lblIdHang.Text = "1"
+                price.Show()
+                price.txtGiaBan.Text = "25000"
+                price.txtSoluong.Text = "1"
+                Assert.Equal({"Đã thêm giá bán: 25,000 Với số lượng: 1"}, Answering(Sub() price.btnSave.PerformClick()))
+                Dim seen As Integer
+                Answering(Sub() price.btnHistory.PerformClick(),
+                          screen:=Sub(f)
+                                      Dim history = CType(f, frmItemGiaBanShow)
+                                      seen = history.dgw.Rows.Count
+                                      Answering(Sub() ClickCell(history.dgw, "Del", history.dgw.Rows.Count - 1), DialogResult.Yes)
+                                      f.Close()
+                                  End Sub)
+                Assert.Equal(2, seen)
+                Assert.Equal(1L, Query("SELECT COUNT(*) FROM ItemGiaBan").Single()(0))
+                Answering(Sub() pos.btnSearchGiaBan.PerformClick(), screen:=Sub(f) DoubleClick(CType(f, frmItemGiaBanShow).dgw, 0))
+                Assert.Equal("50,000", pos.txtItemGiaBan.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InvoicesSearchedPaidReprintedAndDeleted()
+        Dim pos As New ModelPos()
+        Execute("INSERT INTO Customer VALUES (5, 'Chị Lan')")
+        Execute(pos.AddPOS("100000000", "0", "0", "0"))
+        Execute(pos.sqLAddAllPosDetail("100000000", "1", "50000", "2", "0", "", "cái"))
+        Execute(pos.AddPAYMENT("100000000", "110000"))
+        Execute(pos.AddPOS("100000001", "5", "0", "10"))
+        Execute(pos.sqLAddAllPosDetail("100000001", "2", "20000", "1", "0", "", "cái"))
+        Execute(pos.sqLAddAllPosDetail("100000001", "1", "30000", "1", "0", "bộ", ""))
+        Execute(pos.AddPAYMENT("100000001", "0"))
+        Run(Sub()
+                Global.RenraVo.My.MySettings.Default.MauBill = 2
+                Dim invoices = Global.RenraVo.My.MyProject.Forms.frmLoadInvoid
+                invoices.Show()
+                Assert.Equal(2, invoices.dgw.Rows.Count)
+                invoices.chkMonthly.Checked = False
+                invoices.txtSearch.Text = "Lan"
+                invoices.btnSearch.PerformClick()
+                Assert.Equal("100000001", invoices.dgw.Rows.Cast(Of DataGridViewRow)().Single().Cells("InvoiceNo").Value)
+                invoices.txtSearch.Text = "100000000"
+                invoices.btnSearch.PerformClick()
+                Assert.Equal("100000000", invoices.dgw.Rows.Cast(Of DataGridViewRow)().Single().Cells("InvoiceNo").Value)
+                invoices.txtSearch.Text = ""
+                invoices.btnSearch.PerformClick()
+                ClickCell(invoices.dgw, "InvoiceNo", 0)
+                Assert.Equal("100000001", invoices.IdDonHang)
+                Assert.Equal(2, invoices.dgwDetail.Rows.Count)
+                ' (20,000 + 33,000) less the 10% order discount.
+                Assert.Equal(47700.0, CDbl(invoices.TongtienDh))
+                Answering(Sub() invoices.btnPayment.PerformClick(),
+                          screen:=Sub(f)
+                                      Dim payment = CType(f, frmPayment)
+                                      Assert.Equal("47,700", payment.txtTA.Text)
+                                      payment.txtCash.Text = "50000"
+                                      Assert.Equal({"Đã cập nhật lại đơn hàng: 100000001"}, Answering(Sub() payment.btnOkThanhtoan.PerformClick()))
+                                  End Sub)
+                Assert.Equal(50000.0, Query("SELECT Thanhtoan FROM Payment WHERE InvoiceNo = '100000001'").Single()(0))
+                Assert.True(PrintsOnePdf(Sub() Answering(Sub() invoices.btnPrint.PerformClick())), "no receipt was reprinted")
+                Assert.Equal({"Bạn có muốn xóa đơn hàng: 100000001 không ?", "Đã xóa đơn hàng: 100000001"}, Answering(Sub() invoices.btnDelete.PerformClick(), DialogResult.Yes))
+                For Each table In {"POS", "Payment", "POSDetail"}
+                    Assert.Empty(Query("SELECT * FROM " & table & " WHERE InvoiceNo = '100000001'"))
+                Next
+                Assert.Equal(1, invoices.dgw.Rows.Count)
+            End Sub)
+    End Sub
 End Class
