@@ -32,6 +32,7 @@ Module MonoWinForms
     End Sub
 
     Private Sub FitRow(row As DataGridViewRow)
+        row.DataGridView.AutoResizeRow(row.Index)
         Dim tallest As Integer = row.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.InheritedStyle.Font.Height).DefaultIfEmpty(0).Max()
         If row.Height < tallest + 8 Then row.Height = tallest + 8
     End Sub

@@ -770,14 +770,14 @@ stop1:
         If dgw.RowCount > 0 Then
             Dim i As Integer
             For i = 0 To dgw.RowCount - 1
-                If dgw.Rows(i).Cells(8).Value = lblSearchHangHoa.Text Then
+                If dgw.Rows(i).Cells(8).Value = itemNo Then
                     countitem = countitem + Integer.Parse(dgw.Rows(i).Cells(2).Value)
                 End If
             Next
         End If
         Try
             Call ConnDB()
-            cmd = New OleDb.OleDbCommand(model.GetQuantity(Val(lblSearchHangHoa.Text)), conn)
+            cmd = New OleDb.OleDbCommand(model.GetQuantity(Val(itemNo)), conn)
             dr = cmd.ExecuteReader(CommandBehavior.CloseConnection)
             If dr.Read() Then
 

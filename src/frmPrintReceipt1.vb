@@ -223,6 +223,8 @@ Public Class frmPrintReceipt1
         End Try
         frmPOS.TextBox1.Focus()
         'Print
+        ' Sizing the rows to their cells, which Mono does not do as they are added.
+        dgw.AutoResizeRows()
         PrintDocument1.Print()
         Me.Close()
     End Sub

@@ -43,6 +43,20 @@ Public Class SaleTests
                 Assert.Equal(200000.0, Query("SELECT Thanhtoan FROM Payment").Single()(0))
                 Assert.Equal(8L, Query("SELECT StocksOnHand FROM Item WHERE ItemNo = 1").Single()(0))
                 Assert.Equal(0, pos.dgw.Rows.Count)
+
+                ' The next sale, right after a printed one, in bill template 3: above stock is refused.
+                Global.RenraVo.My.MySettings.Default.MauBill = 3
+                pos.TextBox1.Text = "SP2"
+                Assert.Equal({"(Trà) Tồn kho chỉ còn số lượng: 5"}, Answering(Sub() pos.txtQuantity.Text = "9"))
+                Assert.Equal("0", pos.txtQuantity.Text)
+                pos.txtQuantity.Text = "1"
+                pos.txtItemGiaBan.Text = "20000"
+                pos.btnAddDonHang.PerformClick()
+                Dim second As String = pos.lblInvoiceNo.Text
+                Assert.NotEqual(invoice, second)
+                Assert.True(PrintsOnePdf(Sub() Checkout(pos, "20000", DialogResult.Yes)), "the second receipt was not printed")
+                Assert.Equal({second, 0L}, Query("SELECT InvoiceNo, CustomerNo FROM POS WHERE InvoiceNo = '" & second & "'").Single())
+                Assert.Equal(4L, Query("SELECT StocksOnHand FROM Item WHERE ItemNo = 2").Single()(0))
             End Sub)
     End Sub
 
