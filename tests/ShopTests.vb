@@ -55,7 +55,7 @@ Public Class ShopTests
     <Fact>
     Public Sub StoreInfoAndLogoAreKept()
         Run(Sub()
-                Dim logo As String = Path.Combine(Environment.CurrentDirectory, "logo.png")
+                Dim logo As String = Path.Combine(Directory.CreateDirectory("anh").FullName, "logo.png")
                 Template.iconImgbgHome2.Save(logo)
                 Dim screen As New frmCuaHang()
                 screen.Show()

@@ -14,6 +14,8 @@ Public Module Ui
         Dim folder As String = Path.Combine(Path.GetTempPath(), "renravo-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Environment.CurrentDirectory = folder
+        ' Mono's file dialogs start from what the last one remembered; each test starts afresh.
+        File.Delete(Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), ".mono", "mwf_config"))
         File.WriteAllBytes(DatabasePath, Global.RenraVo.My.Resources.welmemexData)
     End Sub
 
