@@ -7,6 +7,7 @@ Public Class SaleTests
         Execute(items.AddItem("1", "SP1", "Cà phê", "10", "40000", "10", ""))
         Execute(items.AddItem("2", "SP2", "Trà", "5", "20000", "0", ""))
         Execute(prices.AddGiaBan("1", "1", "50000", ""))
+        Execute(items.AddItem("3", "SP3", "Bánh", "6", "10000", "0", ""))
     End Sub
 
     ' Sells what is in the sale screen: payment, then Ghi nhận, then the receipt (print).
@@ -167,6 +168,49 @@ Public Class SaleTests
                     Assert.Empty(Query("SELECT * FROM " & table & " WHERE InvoiceNo = '100000001'"))
                 Next
                 Assert.Equal(1, invoices.dgw.Rows.Count)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ThreeLinesWithBundleAndDiscounts()
+        Run(Sub()
+                Global.RenraVo.My.MySettings.Default.MauBill = 2
+                Dim pos = Global.RenraVo.My.MyProject.Forms.frmPOS
+                pos.Show()
+                ' By code, 2 at 50,000 with 10% VAT.
+                pos.TextBox1.Text = "SP1"
+                pos.txtQuantity.Text = "2"
+                pos.btnAddDonHang.PerformClick()
+                ' From the item list, 1 at 20,000 with a 10% line discount.
+                Answering(Sub() pos.btnSearch.PerformClick(),
+                          screen:=Sub(f)
+                                      Dim list = CType(f, frmItemGiaBan)
+                                      list.dgw.CurrentCell = list.dgw.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(1).Value) = "SP2").Cells(0)
+                                      DoubleClick(list.dgw, list.dgw.CurrentRow.Index)
+                                  End Sub)
+                Assert.Equal("Trà", pos.txtSearch.Text)
+                pos.txtQuantity.Text = "1"
+                pos.txtItemGiaBan.Text = "20000"
+                pos.checkerDiscount.CheckState = CheckState.Checked
+                pos.txtGiamGiaSp.Text = "10%"
+                pos.btnAddDonHang.PerformClick()
+                ' As a bundle ("bộ"), priced as a whole.
+                pos.TextBox1.Text = "SP3"
+                pos.ckGopTinh.CheckState = CheckState.Checked
+                pos.txtQuantity.Text = "3"
+                pos.txtItemGiaBan.Text = "25000"
+                pos.btnAddDonHang.PerformClick()
+                Assert.Equal(3, pos.dgw.Rows.Count)
+                ' 110,000 + 18,000 + 25,000
+                Assert.Equal("153,000", pos.lblTotalCost.Text)
+                ' And 10% off the whole order.
+                Answering(Sub() pos.btnDiscount.PerformClick(), DialogResult.Yes, input:="10")
+                Assert.Equal("137,700", pos.lblTotalCost.Text)
+                Assert.True(PrintsOnePdf(Sub() Checkout(pos, "150000", DialogResult.Yes)), "no receipt was printed")
+                Assert.Equal(10.0, Query("SELECT Posgiamgia FROM POS").Single()(0))
+                Assert.Equal({"", "", "bộ"}, Query("SELECT gopgia FROM POSDetail ORDER BY POSDetailNo").Select(Function(r) r(0)))
+                Assert.Equal(10.0, Query("SELECT Discount FROM POSDetail WHERE ItemNo = 2").Single()(0))
+                Assert.Equal(3L, Query("SELECT StocksOnHand FROM Item WHERE ItemNo = 3").Single()(0))
             End Sub)
     End Sub
 End Class

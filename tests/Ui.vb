@@ -74,9 +74,12 @@ Public Module Ui
                     If f.GetType().Name = "MessageBoxForm" Then
                         texts.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                         f.DialogResult = answer
-                    ElseIf f.GetType().Name = "InputForm" Then
+                    ElseIf input IsNot Nothing AndAlso f.GetType() Is GetType(Form) AndAlso controls.OfType(Of TextBox)().Any() Then
+                        ' An input box, which Visual Basic's runtime builds from a plain Form.
+                        answered.Add(f)
                         controls.OfType(Of TextBox)().First().Text = input
-                        f.DialogResult = DialogResult.OK
+                        Dim ok As Button = controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "OK")
+                        If ok Is Nothing Then f.DialogResult = DialogResult.OK Else ok.PerformClick()
                     ElseIf file IsNot Nothing AndAlso controls.OfType(Of ComboBox)().Any() Then
                         ' A file dialog: the name typed into its box, then its Open/Save button.
                         answered.Add(f)
