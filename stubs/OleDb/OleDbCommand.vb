@@ -46,13 +46,6 @@ Namespace Global.System.Data.OleDb
             Return New OleDbDataReader(Prepare().ExecuteReader(behavior))
         End Function
 
-        Public Function ExecuteScalar() As Object
-            Using reader As OleDbDataReader = ExecuteReader()
-                If reader.Read() Then Return reader(0)
-                Return Nothing
-            End Using
-        End Function
-
         Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
 
@@ -100,14 +93,13 @@ Namespace Global.System.Data.OleDb
     End Class
 
     Public Class OleDbParameter
-        Public Property ParameterName As String
         Public Property Value As Object
     End Class
 
     Public Class OleDbParameterCollection
         Inherits List(Of OleDbParameter)
         Public Function AddWithValue(parameterName As String, value As Object) As OleDbParameter
-            Dim p As New OleDbParameter With {.ParameterName = parameterName, .Value = value}
+            Dim p As New OleDbParameter With {.Value = value}
             Add(p)
             Return p
         End Function
@@ -126,21 +118,11 @@ Namespace Global.System.Data.OleDb
             Return reader.Read()
         End Function
 
-        Public ReadOnly Property HasRows As Boolean
-            Get
-                Return reader.HasRows
-            End Get
-        End Property
-
         Public ReadOnly Property FieldCount As Integer
             Get
                 Return reader.FieldCount
             End Get
         End Property
-
-        Public Function GetName(i As Integer) As String
-            Return reader.GetName(i)
-        End Function
 
         Public Function GetValue(i As Integer) As Object
             If reader.IsDBNull(i) Then Return DBNull.Value

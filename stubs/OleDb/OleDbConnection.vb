@@ -34,13 +34,6 @@ Namespace Global.System.Data.OleDb
             Sqlite.Open()
         End Sub
 
-        Public ReadOnly Property State As ConnectionState
-            Get
-                If Sqlite Is Nothing Then Return ConnectionState.Closed
-                Return Sqlite.State
-            End Get
-        End Property
-
         Public Sub Close()
             If Sqlite IsNot Nothing Then Sqlite.Close()
         End Sub
