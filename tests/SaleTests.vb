@@ -79,7 +79,7 @@ Public Class SaleTests
                 Assert.Equal({"1", "Chị Lan"}, {pos.lblCustomerNo.Text, pos.lblCustomerName.Text})
                 pos.btnSearchKhachHang.PerformClick()
                 Dim list = Global.RenraVo.My.MyProject.Forms.frmLoadCustomer
-                list.txtSearch.Text = "Khách"
+                list.txtSearch.Text = "KHÁCH"
                 DoubleClick(list.dgw, 0)
                 Assert.Equal({"0", "Khách lẻ"}, {pos.lblCustomerNo.Text, pos.lblCustomerName.Text})
 
@@ -121,6 +121,32 @@ Public Class SaleTests
                 Assert.Equal(1L, Query("SELECT COUNT(*) FROM ItemGiaBan").Single()(0))
                 Answering(Sub() pos.btnSearchGiaBan.PerformClick(), screen:=Sub(f) DoubleClick(CType(f, frmItemGiaBanShow).dgw, 0))
                 Assert.Equal("50,000", pos.txtItemGiaBan.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PriceTypedWithSeparatorsIsKeptAsANumber()
+        Run(Sub()
+                Dim price = Global.RenraVo.My.MyProject.Forms.frmItemGiaBanUpdate
+                price.lblIdHang.Text = "2"
+                price.Show()
+                price.txtGiaBan.Text = "25000"
+                price.txtSoluong.Text = "1"
+                Assert.Equal("25,000", price.txtGiaBan.Text)
+                Answering(Sub() price.btnSave.PerformClick())
+                Answering(Sub() price.btnHistory.PerformClick(), screen:=Sub(f)
+                                                                           Assert.Equal(25000.0, CType(f, frmItemGiaBanShow).dgw.Rows(0).Cells(2).Value)
+                                                                           f.Close()
+                                                                       End Sub)
+                ' Offered in a sale at that price, and found there: no second price row.
+                Dim pos = Global.RenraVo.My.MyProject.Forms.frmPOS
+                pos.Show()
+                pos.TextBox1.Text = "SP2"
+                Assert.Equal("25,000", pos.txtItemGiaBan.Text)
+                pos.txtQuantity.Text = "2"
+                pos.btnAddDonHang.PerformClick()
+                Assert.Equal("50,000", pos.lblTotalCost.Text)
+                Assert.Equal(1L, Query("SELECT COUNT(*) FROM ItemGiaBan WHERE ItemNo = 2").Single()(0))
             End Sub)
     End Sub
 

@@ -122,11 +122,17 @@ Public Class ShopTests
 
     <Fact>
     Public Sub StockInReportFiltersDeletesAndPrints()
+        Dim lastYear As Date = New Date(Date.Today.Year - 1, 12, 31)
+        Execute("INSERT INTO StocksIn(ItemNo, ItemQuantity, SIDate, CurrentPrice, CurrentVATck, SLNhapHang, TrangThaiDel) VALUES('1', '0', '" & Format(lastYear, "General Date") & "', '90', '0', '3', '0')")
         ReceiveItemTwice()
         Run(Sub()
                 Dim screen = Global.RenraVo.My.MyProject.Forms.frmReportStocksIn
                 screen.Show()
                 Assert.Equal(3, screen.dgw.Rows.Count)
+                ' Newest first across years: last year's stock-in lists below this year's.
+                screen.TextBox1.Text = "Cà phê"
+                screen.Button3.PerformClick()
+                Assert.Equal(lastYear, screen.dgw.Rows(2).Cells(0).Value)
                 screen.TextBox1.Text = "Trà"
                 screen.Button3.PerformClick()
                 Assert.Equal(1, screen.dgw.Rows.Count)

@@ -1,6 +1,7 @@
 ' Stand-in for System.Data.OleDb's command and reader over SQLite (see OleDbConnection.vb).
 ' What Access takes and SQLite does not is translated here: a select-list alias used by a later
-' item of the same list, YESNO columns read as Boolean and DATETIME columns read as Date.
+' item of the same list, text written into number and date columns, YESNO columns read as Boolean
+' and DATETIME columns read as Date.
 Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
 
@@ -34,9 +35,39 @@ Namespace Global.System.Data.OleDb
 
         Public Function ExecuteNonQuery() As Integer
             Using command As SqliteCommand = Prepare()
-                Return command.ExecuteNonQuery()
+                Dim count As Integer = command.ExecuteNonQuery()
+                StoreTyped()
+                Return count
             End Using
         End Function
+
+        ''' <summary>
+        ''' Access stores text written into a number or date column in the column's type, read in
+        ''' the current culture ("25,000" in a DOUBLE column is 25000); SQLite keeps the text. After
+        ''' an INSERT or UPDATE, text left in the table's LONG, DOUBLE and DATETIME columns is
+        ''' converted by ACCESSVALUE (OleDbConnection.vb).
+        ''' </summary>
+        Private Sub StoreTyped()
+            Dim written As Match = Regex.Match(CommandText, "^\s*(insert\s+into|update)\s+(?<table>\w+)", RegexOptions.IgnoreCase)
+            If Not written.Success Then Return
+            Dim table As String = written.Groups("table").Value
+            Dim columns As New List(Of String())
+            Using info As New SqliteCommand("PRAGMA table_info(" & table & ")", Connection.Sqlite)
+                Using reader As SqliteDataReader = info.ExecuteReader()
+                    While reader.Read()
+                        Dim type As String = reader.GetString(2).ToUpperInvariant()
+                        If type = "LONG" OrElse type = "DOUBLE" OrElse type = "DATETIME" Then columns.Add({reader.GetString(1), type})
+                    End While
+                End Using
+            End Using
+            For Each column As String() In columns
+                Dim sql As String = "UPDATE " & table & " SET " & column(0) & " = ACCESSVALUE(" & column(0) & ", ?) WHERE typeof(" & column(0) & ") = 'text'"
+                Using convert As New SqliteCommand(sql, Connection.Sqlite)
+                    convert.Parameters.Add(New SqliteParameter With {.Value = column(1)})
+                    convert.ExecuteNonQuery()
+                End Using
+            Next
+        End Sub
 
         Public Function ExecuteReader() As OleDbDataReader
             Return New OleDbDataReader(Prepare().ExecuteReader())

@@ -2,6 +2,7 @@
 ' implement. Compiled into RenraVo, these classes take the place of System.Data's. The file named
 ' by "Data Source=" is an SQLite database (made from src/welmemexData.sql) and the work is handed
 ' to SQLite through Mono.Data.Sqlite. Only the members the program calls are here.
+Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
@@ -17,6 +18,8 @@ Namespace Global.System.Data.OleDb
             SqliteFunction.RegisterFunction(GetType(AccessDay))
             SqliteFunction.RegisterFunction(GetType(AccessMonth))
             SqliteFunction.RegisterFunction(GetType(AccessYear))
+            SqliteFunction.RegisterFunction(GetType(AccessValue))
+            SqliteFunction.RegisterFunction(GetType(AccessLike))
         End Sub
 
         Public Sub New(connectionString As String)
@@ -81,6 +84,32 @@ Namespace Global.System.Data.OleDb
         Inherits AccessDatePart
         Protected Overrides Function Part(value As Date) As Integer
             Return value.Year
+        End Function
+    End Class
+
+    ' Text as Access stores it in a number or date column, read in the current culture: a number,
+    ' or a date written as yyyy-MM-dd HH:mm:ss, which sorts as dates do. Other text stays.
+    <SqliteFunction(Name:="ACCESSVALUE", Arguments:=2, FuncType:=FunctionType.Scalar)>
+    Friend Class AccessValue
+        Inherits SqliteFunction
+        Public Overrides Function Invoke(args() As Object) As Object
+            Dim text As String = CStr(args(0))
+            If CStr(args(1)) = "DATETIME" Then Return If(IsDate(text), CDate(text).ToString("yyyy-MM-dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture), text)
+            Dim number As Double
+            If Double.TryParse(text, Globalization.NumberStyles.Any, Globalization.CultureInfo.CurrentCulture, number) Then Return number
+            Return text
+        End Function
+    End Class
+
+    ' LIKE as Access has it: % and _ are the wildcards and case is ignored for every letter
+    ' (SQLite's own LIKE ignores it for ASCII letters only).
+    <SqliteFunction(Name:="LIKE", Arguments:=2, FuncType:=FunctionType.Scalar)>
+    Friend Class AccessLike
+        Inherits SqliteFunction
+        Public Overrides Function Invoke(args() As Object) As Object
+            If IsDBNull(args(0)) OrElse IsDBNull(args(1)) Then Return DBNull.Value
+            Dim pattern As String = "^" & Regex.Escape(CStr(args(0))).Replace("%", ".*").Replace("_", ".") & "$"
+            Return If(Regex.IsMatch(CStr(args(1)), pattern, RegexOptions.IgnoreCase Or RegexOptions.Singleline Or RegexOptions.CultureInvariant), 1, 0)
         End Function
     End Class
 
