@@ -111,7 +111,7 @@ Public Class ModelItem
     End Function
     'Nhap hang vao
     Public Function GetItemRecord(ByVal ItemNo As String) As String
-        sqL = "SELECT ItemCode, iDescription, StocksOnHand, UnitPrice,VATck FROM Item Where ItemNo = " & CStr(Val(ItemNo)) & ""
+        sqL = "SELECT ItemCode, iDescription, StocksOnHand, UnitPrice,VATck,MoTaThem FROM Item Where ItemNo = " & CStr(Val(ItemNo)) & ""
         Return sqL
     End Function
     'Kiem tra du lieu

@@ -9,13 +9,49 @@ Imports System.Reflection
 ''' out their pages, is never filled: here it is the whole sheet (portrait), as on a PDF printer.
 ''' And on the printer's own graphics libgdiplus drops most text drawn into a rectangle, so the
 ''' pages are drawn on images first and the images are printed.
+''' Events: a CheckBox whose Checked is set in code raises CheckedChanged but not
+''' CheckStateChanged, and a dialog disposed while it is shown leaves the forms that ShowDialog
+''' disabled disabled: JoinForms, also run while idle, makes up for both.
 ''' </summary>
 Module MonoWinForms
     Private ReadOnly fittedGrids As New HashSet(Of DataGridView)
+    Private ReadOnly joined As New HashSet(Of Control)
+
+    ''' <summary>What the program runs while idle, from the start (My/ApplicationEvents.vb).</summary>
+    Public Sub Install()
+        AddHandler Application.Idle, AddressOf FitGridRows
+        AddHandler Application.Idle, AddressOf JoinForms
+    End Sub
+
+    Public Sub JoinForms(sender As Object, e As EventArgs)
+        For Each f As Form In Application.OpenForms
+            If f.Modal AndAlso joined.Add(f) Then AddHandler f.Disposed, AddressOf EnableDisabledByDialog
+            For Each box In FindControls(Of CheckBox)(f).Where(Function(c) joined.Add(c))
+                AddHandler box.CheckedChanged, AddressOf RaiseCheckStateChanged
+                AddHandler box.Disposed, Sub() joined.Remove(box)
+            Next
+        Next
+    End Sub
+
+    ' As Form.OnFormClosed does for a dialog that closes.
+    Private Sub EnableDisabledByDialog(dialog As Object, e As EventArgs)
+        joined.Remove(CType(dialog, Form))
+        Dim disabled As ArrayList = GetType(Form).GetField("disabled_by_showdialog", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
+        For Each f As Form In disabled
+            f.Enabled = True
+        Next
+        disabled.Clear()
+    End Sub
+
+    ' When the change came from the Checked setter, not from CheckState's (which raises both).
+    Private Sub RaiseCheckStateChanged(box As Object, e As EventArgs)
+        Dim setter As MethodBase = New StackTrace().GetFrames().Select(Function(frame) frame.GetMethod()).FirstOrDefault(Function(m) m.DeclaringType Is GetType(CheckBox) AndAlso (m.Name = "set_Checked" OrElse m.Name = "set_CheckState"))
+        If setter IsNot Nothing AndAlso setter.Name = "set_Checked" Then GetType(CheckBox).GetMethod("OnCheckStateChanged", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {e})
+    End Sub
 
     Public Sub FitGridRows(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms
-            For Each grid In FindGrids(f)
+            For Each grid In FindControls(Of DataGridView)(f)
                 If grid.AutoSizeRowsMode <> DataGridViewAutoSizeRowsMode.None AndAlso fittedGrids.Add(grid) Then
                     AddHandler grid.RowsAdded, Sub(g, added)
                                                    For i As Integer = added.RowIndex To added.RowIndex + added.RowCount - 1
@@ -37,8 +73,8 @@ Module MonoWinForms
         If row.Height < tallest + 8 Then row.Height = tallest + 8
     End Sub
 
-    Private Function FindGrids(parent As Control) As IEnumerable(Of DataGridView)
-        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is DataGridView, {CType(c, DataGridView)}, FindGrids(c)))
+    Private Function FindControls(Of T As Control)(parent As Control) As IEnumerable(Of T)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) If(TypeOf c Is T, {CType(c, T)}, FindControls(Of T)(c)))
     End Function
 
     Public Sub FillPrintableArea(ByVal document As PrintDocument)

@@ -106,7 +106,7 @@ Public Class frmImportExcel
 
 
                 'thêm stockInAdding
-                If (Not (row.Cells(1).Value = 0)) Then
+                If (Not (thsoluong = 0)) Then
                     sqL2 = model.AddStocksInAdding(setItemNo, thsoluong, thdongia, thphantram, 0, 0)
                     cmd2 = New OleDb.OleDbCommand(sqL2, conn)
                     cmd2.ExecuteNonQuery()

@@ -55,6 +55,7 @@ Public Class frmItem
                 txtUnitPrice.Text = Format(dr("UnitPrice"), "#,##0")
                 checkerVAT.Checked = Val(dr("VATck").ToString()) > 0
                 txtVATsp.Text = Val(dr("VATck").ToString()) & "%"
+                txtMoTaThem.Text = dr("MoTaThem").ToString()
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -250,6 +251,8 @@ Public Class frmItem
         End If
         checkUpdateKhohang = True
         frmItemStockIn.ShowDialog()
+        ' The next stock-in starts from a new dialog, for the item chosen then.
+        frmItemStockIn.Dispose()
         checkUpdateKhohang = False
         LoadItems(model.LoadItem())
     End Sub

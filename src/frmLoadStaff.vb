@@ -32,4 +32,9 @@ Public Class frmLoadStaff
         If frmStaff.search Then frmStaff.txtStaffID.Text = dgw.Rows(e.RowIndex).Cells("StaffID").Value.ToString()
         Me.Close()
     End Sub
+
+    ' frmStaff's search ends with the list, whether a staff was picked or not.
+    Private Sub frmLoadStaff_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        frmStaff.search = False
+    End Sub
 End Class

@@ -52,7 +52,9 @@ Public Class frmMain
         frmPOS.Show()
     End Sub
 
+    ' A list of its own: the sale screen shows the default one as a dialog.
     Private Sub btnItemGiaBan_Click(sender As Object, e As EventArgs) Handles btnItemGiaBan.Click
-        frmItemGiaBan.Show()
+        Dim list As New frmItemGiaBan
+        list.Show()
     End Sub
 End Class

@@ -18,6 +18,7 @@ Public Class ItemTests
                 For Each name In {"Cà phê", "Trà"}
                     item.btnAdd.PerformClick()
                     item.txtDescription.Text = name
+                    item.txtMoTaThem.Text = If(name = "Trà", "Loại nhỏ", "Hộp 180ml")
                     item.txtQuantity.Text = "10"
                     item.txtUnitPrice.Text = "20,000"
                     Assert.Equal({"Đã thêm hàng hóa: " & name}, Answering(Sub() item.btnSave.PerformClick()))
@@ -34,7 +35,7 @@ Public Class ItemTests
                 item.checkerVAT.Checked = True
                 item.txtVATsp.Text = "5%"
                 Assert.Equal({"Đã sửa hàng hóa: Trà xanh"}, Answering(Sub() item.btnSave.PerformClick()))
-                Assert.Equal({"Trà xanh", 20000.0, 5.0}, Query("SELECT IDescription, UnitPrice, VATck FROM Item WHERE ItemNo = 2").Single())
+                Assert.Equal({"Trà xanh", 20000.0, 5.0, "Loại nhỏ"}, Query("SELECT IDescription, UnitPrice, VATck, MoTaThem FROM Item WHERE ItemNo = 2").Single())
 
                 Execute(New ModelPos().sqLAddAllPosDetail("100000000", "1", "20000", "1", "0", "", "cái"))
                 Choose(item, "Cà")
@@ -50,35 +51,45 @@ Public Class ItemTests
     Public Sub StockInRaisesOnHandAndPrice()
         Execute(New ModelItem().AddItem("1", "SP1", "Cà phê", "10", "100", "10", ""))
         Execute(New ModelItem().AddStocksInAdding("1", "10", "100", "10", "0", "0"))
+        Execute(New ModelItem().AddItem("2", "SP2", "Gạo", "0", "30000", "0", ""))
         Run(Sub()
                 Dim item = Global.RenraVo.My.MyProject.Forms.frmItem
                 item.Show()
                 Choose(item, "Cà")
-                Dim stockIn = Global.RenraVo.My.MyProject.Forms.frmItemStockIn
-                Dim receive = Sub(quantity As String, price As String)
+                ' A new price is ticked and typed; unticked again, it is dropped.
+                Dim receive = Function(quantity As String, price As String, untick As Boolean) As List(Of String)
+                                  Dim texts As List(Of String) = Nothing
                                   Answering(Sub() item.btnStockIn.PerformClick(),
                                             screen:=Sub(f)
+                                                        Dim stockIn = CType(f, frmItemStockIn)
                                                         stockIn.txtQuantity.Text = quantity
                                                         If price <> "" Then
                                                             stockIn.CheckBoxTiente.Checked = True
                                                             stockIn.txtUnitPrice.Text = price
                                                             stockIn.checkerVAT.Checked = True
                                                             stockIn.txtVATsp.Text = "5%"
+                                                            If untick Then stockIn.CheckBoxTiente.Checked = False
                                                         End If
-                                                        Answering(Sub() stockIn.btnAdd.PerformClick(), DialogResult.Yes)
+                                                        texts = Answering(Sub() stockIn.btnAdd.PerformClick(), DialogResult.Yes)
                                                         If stockIn.Visible Then stockIn.Close()
                                                     End Sub)
-                              End Sub
-                receive("0", "")
-                Assert.Equal(10L, Query("SELECT StocksOnHand FROM Item").Single()(0))
-                receive("5", "")
-                Assert.Equal(15L, Query("SELECT StocksOnHand FROM Item").Single()(0))
+                                  Return texts
+                              End Function
+                receive("0", "", False)
+                Assert.Equal(10L, Query("SELECT StocksOnHand FROM Item WHERE ItemNo = 1").Single()(0))
+                receive("5", "", False)
+                Assert.Equal(15L, Query("SELECT StocksOnHand FROM Item WHERE ItemNo = 1").Single()(0))
                 Assert.Equal({10L, 5L, 1L}, Query("SELECT ItemQuantity, SLNhapHang, TrangThaiDel FROM StocksIn ORDER BY StocksInNo DESC").First())
-                receive("2", "120")
-                Assert.Equal({17L, 120.0, 5.0}, Query("SELECT StocksOnHand, UnitPrice, VATck FROM Item").Single())
+                receive("2", "120", False)
+                Assert.Equal({17L, 120.0, 5.0}, Query("SELECT StocksOnHand, UnitPrice, VATck FROM Item WHERE ItemNo = 1").Single())
+                ' Each stock-in starts from the chosen item, not from the last one's price.
+                Choose(item, "Gạo")
+                Assert.DoesNotContain("Bạn có muốn cập nhật lại giá mới không?", receive("3", "", False))
+                Assert.DoesNotContain("Bạn có muốn cập nhật lại giá mới không?", receive("4", "48000", True))
+                Assert.Equal({New Object() {3L, 30000.0, 0.0}, New Object() {4L, 30000.0, 0.0}}, Query("SELECT SLNhapHang, CurrentPrice, CurrentVATck FROM StocksIn WHERE ItemNo = 2 ORDER BY StocksInNo"))
                 Dim report As New frmReportStocksIn()
                 report.Show()
-                Assert.Equal(3, report.dgw.Rows.Count)
+                Assert.Equal(5, report.dgw.Rows.Count)
             End Sub)
     End Sub
 
@@ -87,10 +98,10 @@ Public Class ItemTests
         Dim app As New Microsoft.Office.Interop.Excel.Application()
         Dim book = app.Workbooks.Add()
         Dim sheet = book.Sheets("Sheet1")
-        Dim rows = {New Object() {"Tên sản phẩm", "Số lượng", "Đơn giá", "Vat (%)"}, New Object() {"Bánh", 5, 10000, 0}, New Object() {"Kẹo", 0, 2000, 10}, New Object() {"Sữa", 12, 8000, 5}}
+        Dim rows = {New Object() {"Tên sản phẩm", "Số lượng", "Đơn giá", "Vat (%)"}, New Object() {"Bánh", 5, 10000, 0}, New Object() {"Kẹo", Nothing, 2000, 10}, New Object() {"Sữa", 12, 8000, 5}}
         For r As Integer = 0 To rows.Length - 1
             For c As Integer = 0 To 3
-                sheet.Cells(r + 1, c + 1) = rows(r)(c)
+                If rows(r)(c) IsNot Nothing Then sheet.Cells(r + 1, c + 1) = rows(r)(c)
             Next
         Next
         sheet.SaveAs(IO.Path.Combine(Environment.CurrentDirectory, "hang.xlsx"))
@@ -112,6 +123,7 @@ Public Class ItemTests
                 Dim saved = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open("mau.xlsx").ActiveSheet
                 Assert.Equal("Vat (%)", saved.Cells(1, 4).Value)
                 Assert.Equal({"Thêm hàng hóa thành công"}, import("hang.xlsx"))
+                Assert.True(item.Enabled, "the item screen stays disabled after the import")
                 Assert.Equal({"Bánh", "Kẹo", "Sữa"}, Query("SELECT IDescription FROM Item ORDER BY ItemNo").Select(Function(r) r(0)))
                 Assert.Equal(2, Query("SELECT * FROM StocksIn").Count)
                 Assert.Equal(2, Query("SELECT * FROM ItemGiaBan").Count)

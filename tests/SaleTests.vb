@@ -207,7 +207,10 @@ Public Class SaleTests
                 pos.TextBox1.Text = "SP1"
                 pos.txtQuantity.Text = "2"
                 pos.btnAddDonHang.PerformClick()
-                ' From the item list, 1 at 20,000 with a 10% line discount.
+                ' From the item list, 1 at 20,000 with a 10% line discount, while the main window has one open.
+                Dim main = Global.RenraVo.My.MyProject.Forms.frmMain
+                main.Show()
+                main.btnItemGiaBan.PerformClick()
                 Answering(Sub() pos.btnSearch.PerformClick(),
                           screen:=Sub(f)
                                       Dim list = CType(f, frmItemGiaBan)

@@ -32,6 +32,11 @@ Public Class StaffTests
 
                 Pick(staff, "Trần")
                 Assert.Equal("Trần Thị Bình", staff.txtFullname.Text)
+                ' The list closed without a pick leaves "Thêm" as it was.
+                Answering(Sub() staff.btnSearch.PerformClick(), screen:=Sub(f) f.Close())
+                Assert.Empty(Answering(Sub() staff.btnAdd.PerformClick()))
+                staff.btnCancel.PerformClick()
+                Pick(staff, "Trần Thị")
                 staff.btnUpdate.PerformClick()
                 staff.txtPhone.Text = "0909123456"
                 staff.RdNu.Checked = True

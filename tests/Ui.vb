@@ -31,6 +31,8 @@ Public Module Ui
     Public Sub Run(test As Action)
         If screenThread Is Nothing Then
             screenThread = New Threading.Thread(Sub()
+                                                    ' What the program runs while idle, as it does from its start.
+                                                    Global.RenraVo.MonoWinForms.Install()
                                                     For Each work As Action In screens.GetConsumingEnumerable()
                                                         work()
                                                     Next

@@ -1,9 +1,9 @@
 Namespace My
     Partial Friend Class MyApplication
         ' Mono's application framework never raises Shutdown, where the settings are saved on exit.
-        ' FitGridRows: see MonoWinForms.
+        ' Install: see MonoWinForms.
         Protected Overrides Sub OnRun()
-            AddHandler Global.System.Windows.Forms.Application.Idle, AddressOf FitGridRows
+            Install()
             MyBase.OnRun()
             If SaveMySettingsOnExit Then My.Settings.Save()
         End Sub
