@@ -3,8 +3,9 @@ Imports System.Reflection
 
 ''' <summary>
 ''' What Mono's Windows Forms lack. Its DataGridView does not size rows to their cells
-''' (AutoSizeRowsMode), and text taller than its row is not drawn at all: FitGridRows, run while
-''' the program is idle, makes the rows of each grid of the open forms tall enough for their fonts.
+''' (AutoSizeRowsMode), and text taller than the room its row leaves is not drawn at all:
+''' FitGridRows, run while the program is idle, makes the rows of each grid of the open forms tall
+''' enough for their text (marks above and below Vietnamese letters measure taller than the font).
 ''' Printing: PageSettings.PrintableArea, by which the print screens lay
 ''' out their pages, is never filled: here it is the whole sheet (portrait), as on a PDF printer.
 ''' And on the printer's own graphics libgdiplus drops most text drawn into a rectangle, so the
@@ -52,7 +53,7 @@ Module MonoWinForms
     Public Sub FitGridRows(sender As Object, e As EventArgs)
         For Each f As Form In Application.OpenForms
             For Each grid In FindControls(Of DataGridView)(f)
-                If grid.AutoSizeRowsMode <> DataGridViewAutoSizeRowsMode.None AndAlso fittedGrids.Add(grid) Then
+                If fittedGrids.Add(grid) Then
                     AddHandler grid.RowsAdded, Sub(g, added)
                                                    For i As Integer = added.RowIndex To added.RowIndex + added.RowCount - 1
                                                        FitRow(grid.Rows(i))
@@ -67,10 +68,12 @@ Module MonoWinForms
         Next
     End Sub
 
+    ' The text is drawn only when its measured height fits inside the cell's padding, its borders
+    ' (2) and the 3 pixels that Mono keeps.
     Private Sub FitRow(row As DataGridViewRow)
-        row.DataGridView.AutoResizeRow(row.Index)
-        Dim tallest As Integer = row.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.InheritedStyle.Font.Height).DefaultIfEmpty(0).Max()
-        If row.Height < tallest + 8 Then row.Height = tallest + 8
+        If row.DataGridView.AutoSizeRowsMode <> DataGridViewAutoSizeRowsMode.None Then row.DataGridView.AutoResizeRow(row.Index)
+        Dim tallest As Integer = row.Cells.Cast(Of DataGridViewCell)().Select(Function(c) Math.Max(c.InheritedStyle.Font.Height + 8, TextRenderer.MeasureText(If(TryCast(c.FormattedValue, String), ""), c.InheritedStyle.Font).Height + c.InheritedStyle.Padding.Vertical + 5)).DefaultIfEmpty(0).Max()
+        If row.Height < tallest Then row.Height = tallest
     End Sub
 
     Private Function FindControls(Of T As Control)(parent As Control) As IEnumerable(Of T)

@@ -290,6 +290,8 @@ Public Class frmLoadBarcodePrint
     Private Sub frmLoadBarcodePrint_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         FillPrintableArea(PrintDocument1)
         LoadItemBarcode()
+        ' Sizing the rows to their cells, which Mono does not do as they are added.
+        dgw.AutoResizeRows()
         ' Print raises every PrintPage before it returns, so Close runs after the last page.
         PrintDocument1.Print()
         Me.Close()

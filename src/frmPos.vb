@@ -205,6 +205,7 @@ Public Class frmPOS
         lblTotalCost.Text = "0.00"
         lblDiscount.Text = 0
         lblCustomerNo.Text = 0
+        lblCustomerName.Text = "Khách vãng lai"
         totalCost = 0
         EnableInput()
         GetInvoiceNo()
@@ -316,6 +317,7 @@ Public Class frmPOS
         Button2.Enabled = False
     End Sub
     Private Sub EnableInput()
+        TextBox1.Enabled = True
         Button2.Enabled = True
         cmbDvt.Enabled = True
         btnSearchGiaBan.Enabled = True

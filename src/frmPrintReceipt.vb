@@ -227,6 +227,7 @@ Public Class frmPrintReceipt
         frmPOS.lblTotalCost.Text = "0.00"
         frmPOS.lblDiscount.Text = CInt(0)
         frmPOS.lblCustomerNo.Text = CInt(0)
+        frmPOS.lblCustomerName.Text = "Khách vãng lai"
         frmPOS.totalCost = 0
         EnableInput()
         GetInvoiceNo()
@@ -257,6 +258,8 @@ Public Class frmPrintReceipt
         End Try
     End Sub
     Private Sub EnableInput()
+        frmPOS.TextBox1.Enabled = True
+        frmPOS.dgw.Enabled = True
         frmPOS.btnSearchGiaBan.Enabled = True
         EnabledButtonnFolder(frmPOS.btnSearchGiaBan)
         frmPOS.txtQuantity.Enabled = True

@@ -244,6 +244,7 @@ Public Class frmPrintReceipt1
             .lblTotalCost.Text = "0.00"
             .lblDiscount.Text = 0
             .lblCustomerNo.Text = 0
+            .lblCustomerName.Text = "Khách vãng lai"
             .totalCost = 0
         End With
         EnableInput()
@@ -277,6 +278,8 @@ Public Class frmPrintReceipt1
     End Sub
 
     Private Sub EnableInput()
+        frmPOS.TextBox1.Enabled = True
+        frmPOS.dgw.Enabled = True
         frmPOS.btnSearchGiaBan.Enabled = True
         Template.EnabledButtonnFolder(frmPOS.btnSearchGiaBan)
         frmPOS.txtQuantity.Enabled = True

@@ -249,6 +249,7 @@ Public Class frmPrintReceipt2
         frmPOS.lblTotalCost.Text = "0.00"
         frmPOS.lblDiscount.Text = 0
         frmPOS.lblCustomerNo.Text = 0
+        frmPOS.lblCustomerName.Text = "Khách vãng lai"
         frmPOS.totalCost = 0
         EnableInput()
         GetInvoiceNo()
@@ -284,6 +285,8 @@ Public Class frmPrintReceipt2
         End Try
     End Sub
     Private Sub EnableInput()
+        frmPOS.TextBox1.Enabled = True
+        frmPOS.dgw.Enabled = True
         frmPOS.btnSearchGiaBan.Enabled = True
         Template.EnabledButtonnFolder(frmPOS.btnSearchGiaBan)
         frmPOS.txtQuantity.Enabled = True

@@ -90,7 +90,7 @@ Partial Class frmReportStocksInPrint
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(183, 22)
         Me.Label8.TabIndex = 6
-        Me.Label8.Text = "Tổng tiền trước thuế:"
+        Me.Label8.Text = "Tổng tiền thuế VAT:"
         '
         'Label1
         '
@@ -101,7 +101,7 @@ Partial Class frmReportStocksInPrint
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(173, 22)
         Me.Label1.TabIndex = 7
-        Me.Label1.Text = "Tổng tiền thuế VAT:"
+        Me.Label1.Text = "Tổng tiền trước thuế:"
         '
         'lblSumNhap
         '

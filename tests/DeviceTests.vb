@@ -52,7 +52,12 @@ Public Class DeviceTests
                 screen.TextBox1.Text = ""
                 Assert.Equal({"Bạn chưa chọn mặc hàng để in!!!"}, Answering(Sub() screen.printImgBarcode.PerformClick()))
                 screen.checkAll.CheckState = CheckState.Checked
+                ' Each label's code line is centered in its row, and the barcode is drawn 18 below the row's top.
+                Dim labels = Global.RenraVo.My.MyProject.Forms.frmLoadBarcodePrint
+                Dim codeLineBottom As Integer
+                AddHandler labels.PrintDocument1.PrintPage, Sub() codeLineBottom = (labels.dgw.Rows(0).Height + labels.dgw.Font.Height) \ 2
                 Assert.True(PrintsOnePdf(Sub() Answering(Sub() screen.printImgBarcode.PerformClick())), "no PDF was printed")
+                Assert.InRange(codeLineBottom, 1, 18)
                 Assert.Equal({"1", "2"}, screen.barcodes)
             End Sub)
     End Sub

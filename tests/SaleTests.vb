@@ -151,6 +151,26 @@ Public Class SaleTests
     End Sub
 
     <Fact>
+    Public Sub PriceListDrawsNamesWithStackedMarks()
+        Execute(New ModelItem().AddItem("4", "SP4", "Cà phê sữa", "1", "30000", "0", ""))
+        Run(Sub()
+                Dim inked As Boolean
+                Answering(Sub() Global.RenraVo.My.MyProject.Forms.frmItemGiaBan.ShowDialog(),
+                          screen:=Sub(f)
+                                      Dim grid = CType(f, frmItemGiaBan).dgw
+                                      Dim row As Integer = grid.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(2).Value) = "Cà phê sữa").Index
+                                      Dim cell = grid.GetCellDisplayRectangle(2, row, False)
+                                      Using image As New Drawing.Bitmap(grid.Width, grid.Height)
+                                          grid.DrawToBitmap(image, New Drawing.Rectangle(0, 0, image.Width, image.Height))
+                                          inked = Enumerable.Range(cell.Left + 2, cell.Width - 4).Any(Function(x) Enumerable.Range(cell.Top + 2, cell.Height - 4).Any(Function(y) image.GetPixel(x, y).GetBrightness() < 0.3))
+                                      End Using
+                                      f.Close()
+                                  End Sub)
+                Assert.True(inked, "the name is not drawn")
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub InvoicesSearchedPaidReprintedAndDeleted()
         Dim pos As New ModelPos()
         Execute("INSERT INTO Customer VALUES (5, 'Chị Lan')")
@@ -232,11 +252,17 @@ Public Class SaleTests
                 Assert.Equal(3, pos.dgw.Rows.Count)
                 ' 110,000 + 18,000 + 25,000
                 Assert.Equal("153,000", pos.lblTotalCost.Text)
-                ' And 10% off the whole order.
+                ' And 10% off the whole order, for a customer added from the sale.
                 Answering(Sub() pos.btnDiscount.PerformClick(), DialogResult.Yes, input:="10")
                 Assert.Equal("137,700", pos.lblTotalCost.Text)
+                pos.btnAddKhachHang.PerformClick()
+                Global.RenraVo.My.MyProject.Forms.frmCustomer.txtCustName.Text = "Chị Lan"
+                Answering(Sub() Global.RenraVo.My.MyProject.Forms.frmCustomer.btnSave.PerformClick())
                 Assert.True(PrintsOnePdf(Sub() Checkout(pos, "150000", DialogResult.Yes)), "no receipt was printed")
-                Assert.Equal(10.0, Query("SELECT Posgiamgia FROM POS").Single()(0))
+                Assert.Equal({10.0, 1L}, Query("SELECT Posgiamgia, CustomerNo FROM POS").Single())
+                ' The next sale starts for the walk-in customer, taking codes into its cart.
+                Assert.Equal({"0", "Khách vãng lai"}, {pos.lblCustomerNo.Text, pos.lblCustomerName.Text})
+                Assert.True(pos.TextBox1.Enabled AndAlso pos.dgw.Enabled, "the next sale cannot take a code")
                 Assert.Equal({"", "", "bộ"}, Query("SELECT gopgia FROM POSDetail ORDER BY POSDetailNo").Select(Function(r) r(0)))
                 Assert.Equal(10.0, Query("SELECT Discount FROM POSDetail WHERE ItemNo = 2").Single()(0))
                 Assert.Equal(3L, Query("SELECT StocksOnHand FROM Item WHERE ItemNo = 3").Single()(0))

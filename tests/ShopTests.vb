@@ -142,7 +142,10 @@ Public Class ShopTests
                 Assert.Equal("Đã xóa lịch sử sản phẩm sản phẩm: Cà phê", texts.Last())
                 Assert.Equal({10L, 100.0, 10.0}, Query("SELECT StocksOnHand, UnitPrice, VATck FROM Item WHERE ItemNo = 1").Single())
                 Assert.Equal(2, screen.dgw.Rows.Count)
+                Dim print = Global.RenraVo.My.MyProject.Forms.frmReportStocksInPrint
                 Assert.True(PrintsOnePdf(Sub() Answering(Sub() screen.Button1.PerformClick())), "no PDF was printed")
+                ' The captions printed beside the VAT sum and, below it, the sum before VAT.
+                Assert.Equal({"Tổng tiền thuế VAT:", "Tổng tiền trước thuế:"}, {print.Label8.Text, print.Label1.Text})
             End Sub)
     End Sub
 End Class

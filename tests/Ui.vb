@@ -70,6 +70,8 @@ Public Module Ui
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
             Sub()
+                ' The moment of idle a person leaves before acting, which Mono gives only when no X events wait.
+                GetType(Application).GetMethod("RaiseIdle", BindingFlags.Public Or BindingFlags.Static).Invoke(Nothing, {EventArgs.Empty})
                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                     If Not f.Modal OrElse answered.Contains(f) Then Continue For
                     Dim controls = AllControls(f)
