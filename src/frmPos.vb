@@ -429,6 +429,7 @@ stop1:
 
             btnPayment.Enabled = False
             btnPayment.BackgroundImage = Template.iconImgCalculatorCancel.GetThumbnailImage(50, 50, Nothing, IntPtr.Zero)
+            TextBox1.Focus()
         Else
             If dgw.RowCount > 0 Then
                 frmPayment.ShowDialog()

@@ -44,6 +44,7 @@ Public Class SaleTests
                 Assert.Equal(200000.0, Query("SELECT Thanhtoan FROM Payment").Single()(0))
                 Assert.Equal(8L, Query("SELECT StocksOnHand FROM Item WHERE ItemNo = 1").Single()(0))
                 Assert.Equal(0, pos.dgw.Rows.Count)
+                Assert.True(pos.TextBox1.Focused, "the code box has no focus after the receipt")
 
                 ' The next sale, right after a printed one, in bill template 3: above stock is refused.
                 Global.RenraVo.My.MySettings.Default.MauBill = 3
