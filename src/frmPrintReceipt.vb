@@ -209,10 +209,10 @@ Public Class frmPrintReceipt
             conn.Close()
         End Try
         frmPOS.TextBox1.Focus()
-        ' Print runs BeginPrint and every PrintPage call before it returns, so the receipt is
-        ' rendered before the form is disposed.
         ' Sizing the rows to their cells, which Mono does not do as they are added.
         dgw.AutoResizeRows()
+        ' Print runs BeginPrint and every PrintPage call before it returns, so the receipt is
+        ' rendered before the form is closed.
         PrintDocument1.Print()
         Me.Close()
     End Sub

@@ -222,9 +222,9 @@ Public Class frmPrintReceipt1
             conn.Close()
         End Try
         frmPOS.TextBox1.Focus()
-        'Print
         ' Sizing the rows to their cells, which Mono does not do as they are added.
         dgw.AutoResizeRows()
+        'Print
         PrintDocument1.Print()
         Me.Close()
     End Sub

@@ -224,11 +224,11 @@ Public Class frmPrintReceipt2
             conn.Close()
         End Try
         frmPOS.TextBox1.Focus()
+        ' Sizing the rows to their cells, which Mono does not do as they are added.
+        dgw.AutoResizeRows()
 
         ' Printing runs synchronously inside Load. The form is closed right after, which raises
         ' Closing and resets the POS screen.
-        ' Sizing the rows to their cells, which Mono does not do as they are added.
-        dgw.AutoResizeRows()
         PrintDocument1.Print()
         Me.Close()
     End Sub
