@@ -49,8 +49,9 @@ Public Class ModelPos
         Return sqL
     End Function
 
-    Function GetItemCodeInfo(ItemCode As String) As String
-        sqL = "SELECT ItemCode, IDescription, itemNo,VATck FROM ITEM Where ItemCode = '" & ItemCode & "'"
+    ' The item code goes in as a parameter.
+    Function GetItemCodeInfo() As String
+        sqL = "SELECT ItemCode, IDescription, itemNo,VATck FROM ITEM Where ItemCode = ?"
         Return sqL
     End Function
 
@@ -106,7 +107,8 @@ IIf (POSDetail.gopgia='',(POSDetail.itemPrice * (POSDetail.Quantity+(POSDetail.Q
                 FROM Customer INNER JOIN (Item INNER JOIN (POS INNER JOIN POSDetail ON POS.InvoiceNo = POSDetail.InvoiceNo) ON Item.ItemNo = POSDetail.ItemNo) ON Customer.CustomerNo = POS.CustomerNo
                 where not(POS.InvoiceNo = '') "
         Dim sqL2 As String = ""
-        If Not InvoiceNo = "" Then sqL2 = sqL2 & "AND POS.InvoiceNo like '%" & InvoiceNo & "%' or Customer.CustName like '%" & InvoiceNo & "%'"
+        ' The search text goes in as two parameters (invoice number, customer name), both "%text%".
+        If Not InvoiceNo = "" Then sqL2 = sqL2 & "AND (POS.InvoiceNo like ? or Customer.CustName like ?)"
         If chkDaily.CheckState = CheckState.Checked Then sqL2 = sqL2 & "AND DAY(POS.POSDate) =" & Format(Dttime, "dd") & " and MONTH(POS.POSDate)=" & Format(Dttime, "MM") & " and Year(POS.POSDate)=" & Format(Dttime, "yyyy")
         If chkMonthly.CheckState = CheckState.Checked Then sqL2 = sqL2 & "AND MONTH(POS.POSDate)=" & Format(Dttime, "MM") & " and Year(POS.POSDate)=" & Format(Dttime, "yyyy")
         Dim sqL3 As String = " Order By POS.InvoiceNo desc"

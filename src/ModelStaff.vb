@@ -19,21 +19,15 @@ Public Class ModelStaff
         Return sqL
     End Function
 
-    Function AddStaff(StaffID As String, Fullname As String, Thuongtru As String, Cutru As String, Phone As String, Ngaysinh As String, _
-                      GioiTinh As String, CMND As String, NgayCMND As String, TrinhDo As String, _
-                      ChuyenNganh As String, NgayLam As String, NgayNghi As String, LoaiHd As String, _
-                      Congviec As String, STKNganhang As String, TKNguoi As String, TKNganhang As String) As String
+    ' AddStaff, UpdateStaff and SearchStaff take their values as parameters, in the order of the ?.
+    Function AddStaff() As String
         sqL = "INSERT INTO Staff(StaffID,Fullname,Thuongtru, Cutru, Phone, Ngaysinh, GioiTinh, CMND, NgayCMND, TrinhDo, ChuyenNganh, NgayLam, NgayNghi, LoaiHd, Congviec, STKNganhang, TKNguoi, TKNganhang, Ngaytao) 
-               VALUES('" & StaffID & "','" & Fullname & "', '" & Thuongtru & "', '" & Cutru & "', '" & Phone & "', '" & Ngaysinh & "', " & GioiTinh & ", '" & CMND & "', '" _
-                & NgayCMND & "', '" & TrinhDo & "', '" & ChuyenNganh & "', '" & NgayLam & "', '" & NgayNghi & "', '" & LoaiHd & "', '" & Congviec & "', '" & STKNganhang & "', '" & TKNguoi & "', '" & TKNganhang & "',  '" & (DateTime.Now) & "')"
+               VALUES(?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?,  '" & (DateTime.Now) & "')"
         Return sqL
     End Function
-    Function UpdateStaff(Fullname As String, Thuongtru As String, Cutru As String, Phone As String, Ngaysinh As String, _
-                         GioiTinh As String, CMND As String, NgayCMND As String, TrinhDo As String, _
-                         ChuyenNganh As String, NgayLam As String, NgayNghi As String, LoaiHd As String, _
-                         Congviec As String, STKNganhang As String, TKNguoi As String, TKNganhang As String, StaffID As String) As String
+    Function UpdateStaff() As String
 
-        sqL = "Update Staff SET Fullname ='" & Fullname & "',Thuongtru='" & Thuongtru & "', Cutru ='" & Cutru & "', Phone ='" & Phone & "', Ngaysinh ='" & Ngaysinh & "', GioiTinh =" & GioiTinh & ", CMND ='" & CMND & "', NgayCMND ='" & NgayCMND & "', TrinhDo ='" & TrinhDo & "', ChuyenNganh ='" & ChuyenNganh & "', NgayLam ='" & NgayLam & "', NgayNghi ='" & NgayNghi & "', LoaiHd ='" & LoaiHd & "', Congviec ='" & Congviec & "', STKNganhang ='" & STKNganhang & "', TKNguoi ='" & TKNguoi & "', TKNganhang ='" & TKNganhang & "'  WHERE StaffID = " & StaffID
+        sqL = "Update Staff SET Fullname = ?,Thuongtru= ?, Cutru = ?, Phone = ?, Ngaysinh = ?, GioiTinh = ?, CMND = ?, NgayCMND = ?, TrinhDo = ?, ChuyenNganh = ?, NgayLam = ?, NgayNghi = ?, LoaiHd = ?, Congviec = ?, STKNganhang = ?, TKNguoi = ?, TKNganhang = ?  WHERE StaffID = ?"
         Return sqL
     End Function
 
@@ -52,8 +46,8 @@ Public Class ModelStaff
         Return sqL
     End Function
 
-    Function SearchStaff(Fullname As String) As String
-        sqL = "SELECT * FROM STAFF WHERE not(StaffID=0) and Fullname LIKE '" & Fullname & "%' Order by Phone desc"
+    Function SearchStaff() As String
+        sqL = "SELECT * FROM STAFF WHERE not(StaffID=0) and Fullname LIKE ? Order by Phone desc"
         Return sqL
     End Function
 

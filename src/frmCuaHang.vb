@@ -14,12 +14,12 @@ Public Class frmCuaHang
             cmd = New OleDbCommand(model.LoadInforCuaHang(1), conn)
             dr = cmd.ExecuteReader(CommandBehavior.CloseConnection)
             If dr.Read() Then
-                txtName.Text = dr("cuahang_name")
-                txtAddress.Text = dr("cuahang_diachi")
-                txtWebsite.Text = dr("cuahang_dienthoai")
-                txtHotline.Text = dr("cuahang_hotline")
-                txtZalo.Text = dr("cuahang_Zalo")
-                txtKhac.Text = dr("cuahang_khac")
+                txtName.Text = dr("cuahang_name").ToString()
+                txtAddress.Text = dr("cuahang_diachi").ToString()
+                txtWebsite.Text = dr("cuahang_dienthoai").ToString()
+                txtHotline.Text = dr("cuahang_hotline").ToString()
+                txtZalo.Text = dr("cuahang_Zalo").ToString()
+                txtKhac.Text = dr("cuahang_khac").ToString()
                 If dr("cuahang_logo").Equals(System.DBNull.Value) Then
                     PictureLogo.Image = Template.iconImgNoImages
                     fileNameDb = ""
@@ -129,6 +129,7 @@ Public Class frmCuaHang
             cmd = New OleDbCommand(sqL, conn)
             cmd.ExecuteNonQuery()
             PictureLogo.Image = Template.iconImgNoImages
+            filePathLogoOld = ""
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally

@@ -37,14 +37,14 @@ Public Class frmImportExcel
             Dim Save As New SaveFileDialog()
             Save.Filter = "Excel-2007|*.xlsx"
             Save.Title = "Save File"
-            Save.ShowDialog()
-            xlsheet.SaveAs(Save.FileName)
+            Dim saved As Boolean = Save.ShowDialog() = DialogResult.OK
+            If saved Then xlsheet.SaveAs(Save.FileName)
             xlbook.Close()
             xlapp.Quit()
             ReleaseObject(xlapp)
             ReleaseObject(xlbook)
             ReleaseObject(xlsheet)
-            MsgBox("Đã tạo mẫu cho  bạn", MsgBoxStyle.Information, "Thông báo!")
+            If saved Then MsgBox("Đã tạo mẫu cho  bạn", MsgBoxStyle.Information, "Thông báo!")
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

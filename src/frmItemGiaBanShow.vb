@@ -100,7 +100,7 @@ Public Class frmItemGiaBanShow
     End Sub
 
     Private Sub dgw_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgw.CellDoubleClick
-        If frmPOS.posSearchGiaBan = True Then
+        If frmPOS.posSearchGiaBan = True AndAlso dgw.CurrentRow IsNot Nothing Then
             frmPOS.txtItemGiaBan.Text = dgw.CurrentRow.Cells(2).Value
             ' Resetting the flag makes the next opening read lblIdHang instead.
             frmPOS.posSearchGiaBan = False

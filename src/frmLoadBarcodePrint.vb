@@ -242,6 +242,8 @@ Public Class frmLoadBarcodePrint
 
                         e.Graphics.DrawImage(imageBarcode,
                             New Rectangle(currentX + 7, currentY + 18, dgw.Columns(cellColumn).Width, 45))
+                        ' The image read from its file is let go, with the file.
+                        If imageBarcode IsNot Template.iconImgNoImages Then imageBarcode.Dispose()
 
                         Try
                             ' One query runs per label. CloseConnection ties the connection's
@@ -256,6 +258,7 @@ Public Class frmLoadBarcodePrint
                             Else
                                 price = 0
                             End If
+                            dr.Close()
 
                             ' Format(1234567, "#,##") gives "1,234,567" in the current culture's
                             ' grouping. A missing price of 0 prints nothing after "Giá:".

@@ -1,10 +1,12 @@
 Imports System.Data.OleDb
 Public Class frmLoadStaff
     Private model As New ModelStaff
-    Private Sub LoadStaff(ByVal sql As String)
+    ' search, when given, is the parameter of SearchStaff's query.
+    Private Sub LoadStaff(ByVal sql As String, Optional search As String = Nothing)
         Try
             ConnDB()
             cmd = New OleDbCommand(sql, conn)
+            If search IsNot Nothing Then cmd.Parameters.AddWithValue("?", search & "%")
             dr = cmd.ExecuteReader(CommandBehavior.CloseConnection)
             dgw.Rows.Clear()
             While dr.Read
@@ -23,7 +25,7 @@ Public Class frmLoadStaff
     End Sub
 
     Private Sub txtSearch_TextChanged(sender As Object, e As EventArgs) Handles txtSearch.TextChanged
-        LoadStaff(model.SearchStaff(txtSearch.Text))
+        LoadStaff(model.SearchStaff(), txtSearch.Text)
     End Sub
 
     ' The picked staff goes to frmStaff, which loads the record while its search is on.

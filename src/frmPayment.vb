@@ -101,6 +101,7 @@ Public Class frmPayment
             If (dr1.Read()) Then
                 txtCash.Text = dr1("Thanhtoan")
             End If
+            dr1.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally

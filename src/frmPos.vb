@@ -80,8 +80,9 @@ Public Class frmPOS
     Private Sub GetItemCodeInfo()
         Try
             Call ConnDB()
-            sqL = model.GetItemCodeInfo(TextBox1.Text)
+            sqL = model.GetItemCodeInfo()
             cmd = New OleDb.OleDbCommand(sqL, conn)
+            cmd.Parameters.AddWithValue("?", TextBox1.Text)
             dr = cmd.ExecuteReader(CommandBehavior.CloseConnection)
             If dr.Read() Then
                 txtSearch.Text = dr("IDescription")
@@ -400,6 +401,7 @@ stop1:
                 AddPayment()
             Catch ex As Exception
                 MsgBox("loi 5")
+                Exit Sub
             Finally
                 cmd.Dispose()
                 conn.close()
@@ -531,7 +533,7 @@ stop1:
                     dgw.Rows.RemoveAt(index)
                     Dim sumtotal As Double
                     sumtotal = 0
-                    If dgw.RowCount >= 0 Then
+                    If dgw.RowCount > 0 Then
                         EnableButtonPost()
                         For i As Integer = 0 To dgw.RowCount - 1
                             sumtotal += Convert.ToDouble(dgw.Rows(i).Cells(6).Value)
@@ -540,6 +542,7 @@ stop1:
                         totalCost = sumtotal
                     Else
                         lblTotalCost.Text = "0.00"
+                        totalCost = 0
                         'Nếu không có giá trị nào
                         DisableButtonPost()
                     End If
@@ -701,6 +704,7 @@ stop1:
             Else
                 tendvt = "cái"
             End If
+            dr5.Close()
         Catch ex As Exception
 
         End Try
@@ -723,6 +727,7 @@ stop1:
             Do While dr4.Read()
                 cmbDvt.Items.Add(New With {.Text = dr4("tendvt"), .Value = dr4("sttdvt")})
             Loop
+            dr4.Close()
         Catch ex As Exception
 
         End Try

@@ -134,8 +134,9 @@ Public Class frmPrintReceipt
         End While
         Dim Total As Double
         For i As Integer = 0 To dgw.RowCount - 1 Step 1
-            ' The loop also reaches the new-row placeholder, whose Nothing value adds 0.
-            Total += dgw.Rows(i).Cells(5).Value
+            ' The loop also reaches the new-row placeholder, whose Nothing value adds 0, as does the
+            ' empty text that "#,##" makes of a zero line total.
+            Total += If(dgw.Rows(i).Cells(5).Value = "", 0, dgw.Rows(i).Cells(5).Value)
         Next
         ' The appended total row shows the pre-discount sum. The discounted figure appears only in
         ' lblTotal.

@@ -137,7 +137,8 @@ Public Class frmPrintReceipt1
             TongcongtienT += dr2("TotalPrice")
         End While
         For i As Integer = 0 To dgw.RowCount - 1
-            tempTully += dgw.Rows.Item(i).Cells(4).Value
+            ' A zero line total is empty text under "#,##"; it adds 0.
+            tempTully += If(dgw.Rows.Item(i).Cells(4).Value = "", 0, dgw.Rows.Item(i).Cells(4).Value)
         Next
 
         ' The summary row is added after the summing loop, so it is not counted in its own total.

@@ -148,10 +148,11 @@ Public Class frmPrintReceipt2
             Tong = Tong + dr2("TotalPrice")
         End While
         Dim BillSum As Double
-        ' The loop also reaches the grid's empty new-row placeholder, whose value adds nothing.
+        ' The loop also reaches the grid's empty new-row placeholder, whose value adds nothing, as
+        ' does the empty text that "#,##" makes of a zero line total.
         ' The "Tổng cộng" row shows the sum before the discount.
         For i = 0 To dgw.RowCount - 1
-            BillSum += dgw.Rows(i).Cells(3).Value
+            BillSum += If(dgw.Rows(i).Cells(3).Value = "", 0, dgw.Rows(i).Cells(3).Value)
         Next
         dgw.Rows.Add("Tổng cộng", "", "", Format(BillSum, "#,##"))
 

@@ -7,10 +7,11 @@ Public Class frmReportSoldItems
         Dim sumTotal As Double
         Dim sumQuantity As Integer
         Dim chuaVAT As Double
-        Dim totalVat As Integer
+        Dim totalVat As Double
         Try
             ConnDB()
             cmd = New OleDb.OleDbCommand(model.LoadSoldItemsReport(InvoiceNoS, chkDaily1, chkMonthly1, Dttime), conn)
+            If Not InvoiceNoS = "" Then cmd.Parameters.AddWithValue("?", "%" & InvoiceNoS & "%") : cmd.Parameters.AddWithValue("?", "%" & InvoiceNoS & "%")
             dr = cmd.ExecuteReader(CommandBehavior.CloseConnection)
             dgw.Rows.Clear()
             sumTotal = 0
@@ -124,6 +125,8 @@ Public Class frmReportSoldItems
 
             MsgBox("Save file success")
         Else
+            wb.Close()
+            app.Quit()
             Return
         End If
         wb.Close()
@@ -155,6 +158,8 @@ Public Class frmReportSoldItems
     End Sub
 
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
+        ' Emptied by a period being checked, the search keeps that period.
+        If TextBox1.Text = "" Then Exit Sub
         chkDaily.CheckState = CheckState.Unchecked
         chkMonthly.CheckState = CheckState.Unchecked
     End Sub

@@ -14,9 +14,10 @@ Public Class frmReportSoldItemsPrint
 
             ConnDB()
             cmd = New OleDb.OleDbCommand(sqL, conn)
+            If Not frmReportSoldItems.TextBox1.Text = "" Then cmd.Parameters.AddWithValue("?", "%" & frmReportSoldItems.TextBox1.Text & "%") : cmd.Parameters.AddWithValue("?", "%" & frmReportSoldItems.TextBox1.Text & "%")
             dr = cmd.ExecuteReader(CommandBehavior.CloseConnection)
             Dim giaNhapTT As Double
-            Dim VAT As Integer
+            Dim VAT As Double
             Dim sumchuaVAT As Double
             Dim SumVAT As Integer
 

@@ -45,7 +45,9 @@ Public Class frmReportStocksIn
                     GhiChuDel = "No"
                     Colimg = inImgDelNo
                 End If
-                dgw.Rows.Add(dr("SIDate"), dr("IDescription"), OPrice, dr("CurrentVATck"), dr("SLNhapHang"), dr("CurrentPrice") * SoLuongNhap - OPrice * SoLuongNhap, OPrice * SoLuongNhap, dr("CurrentPrice") * SoLuongNhap, dr("StocksInNo"), dr("ItemNo"), dr("CurrentPrice"), GhiChuDel, dr("MoTaThem"), Colimg, dr("ItemQuantity"))
+                ' A record with no price counts at 0.
+                Dim CurrentPrice As Double = If(dr("CurrentPrice").Equals(DBNull.Value), 0, dr("CurrentPrice"))
+                dgw.Rows.Add(dr("SIDate"), dr("IDescription"), OPrice, dr("CurrentVATck"), SoLuongNhap, CurrentPrice * SoLuongNhap - OPrice * SoLuongNhap, OPrice * SoLuongNhap, CurrentPrice * SoLuongNhap, dr("StocksInNo"), dr("ItemNo"), dr("CurrentPrice"), GhiChuDel, dr("MoTaThem"), Colimg, dr("ItemQuantity"))
             End While
 
 
@@ -126,7 +128,7 @@ Public Class frmReportStocksIn
         If e.ColumnIndex = 1 Then
             If dgw.RowCount > 0 Then
                 Try
-                    dgw.Rows(e.RowIndex).Cells(1).ToolTipText = dgw.Rows(e.RowIndex).Cells(13).Value.ToString()
+                    dgw.Rows(e.RowIndex).Cells(1).ToolTipText = dgw.Rows(e.RowIndex).Cells(12).Value.ToString()
                 Catch ex As Exception
 
                 End Try
@@ -162,6 +164,7 @@ Public Class frmReportStocksIn
 
                                 Catch ex As Exception
                                     MsgBox("loi1111")
+                                    Exit Sub
                                 End Try
                                 sqL = model.DeleteItemStickIn(dgw.Rows(e.RowIndex).Cells("StocksInNo").Value)
                                 cmd = New OleDbCommand(sqL, conn)
@@ -214,6 +217,8 @@ Public Class frmReportStocksIn
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+        ' Emptied by a period being checked, the search keeps that period.
+        If TextBox1.Text = "" Then Exit Sub
         chkDaily.CheckState = CheckState.Unchecked
         chkMonthly.CheckState = CheckState.Unchecked
     End Sub

@@ -45,13 +45,15 @@ Public Class frmReportStocksInPrint
                         PriceTax = 0
                     End If
                 End If
-                'add to dgw
+                ' A record with no price counts at 0.
+                Dim CurrentPrice As Double = If(dr("CurrentPrice").Equals(DBNull.Value), 0, dr("CurrentPrice"))
+                'add to dgw; with no imported quantity, the quantity counted above
                 dgw.Rows.Add(dr("SIDate"), dr("ItemCode"),
                              dr("IDescription"),
                              PriceTax,
-                             dr("CurrentVATck"), dr("SLNhapHang"),
-                             ((dr("CurrentPrice") * TempNumSl) - (PriceTax * TempNumSl)), PriceTax * TempNumSl,
-                             dr("CurrentPrice") * TempNumSl)
+                             dr("CurrentVATck"), If(dr("SLNhapHang").Equals(DBNull.Value), TempNumSl, dr("SLNhapHang")),
+                             ((CurrentPrice * TempNumSl) - (PriceTax * TempNumSl)), PriceTax * TempNumSl,
+                             CurrentPrice * TempNumSl)
             End While
             ' Sizing the rows raises CellFormatting, which numbers the row headers the printout uses.
             dgw.AutoResizeRows()

@@ -56,9 +56,12 @@ Public Class frmStaff
             ConnDB()
             If RdNam.Checked = True Then Gioitinh = True Else If RdNu.Checked = True Then Gioitinh = False
 
-            sqL = model.AddStaff(txtStaffID.Text, txtFullname.Text, txtAddress.Text, txtAddressCutru.Text, txtPhone.Text, dtpNgaySinh.Value, Gioitinh, txtCMND.Text, dtpNgayCMND.Value, cbTrinhdo.Text, txtChuyenNganh.Text, dtpNgayLam.Value, dtpNgayNghi.Value, cbLoaiHd.Text, txtCongviec.Text, txtTKNH.Text, txtNhNguoi.Text, txtNganHang.Text)
+            sqL = model.AddStaff()
 
             cmd = New OleDbCommand(sqL, conn)
+            For Each value As Object In {txtStaffID.Text, txtFullname.Text, txtAddress.Text, txtAddressCutru.Text, txtPhone.Text, dtpNgaySinh.Value, Gioitinh, txtCMND.Text, dtpNgayCMND.Value, cbTrinhdo.Text, txtChuyenNganh.Text, dtpNgayLam.Value, dtpNgayNghi.Value, cbLoaiHd.Text, txtCongviec.Text, txtTKNH.Text, txtNhNguoi.Text, txtNganHang.Text}
+                cmd.Parameters.AddWithValue("?", value)
+            Next
             Dim queryOk As Integer = cmd.ExecuteNonQuery()
             If queryOk > 0 Then
                 MsgBox("Đã thêm nhân viên: " & txtFullname.Text, vbInformation, "Thêm nhân viên")
@@ -77,9 +80,12 @@ Public Class frmStaff
             ConnDB()
             If RdNam.Checked = True Then Gioitinh = True Else If RdNu.Checked = True Then Gioitinh = False
 
-            sqL = model.UpdateStaff(txtFullname.Text, txtAddress.Text, txtAddressCutru.Text, txtPhone.Text, dtpNgaySinh.Value, Gioitinh, txtCMND.Text, dtpNgayCMND.Value, cbTrinhdo.Text, txtChuyenNganh.Text, dtpNgayLam.Value, dtpNgayNghi.Value, cbLoaiHd.Text, txtCongviec.Text, txtTKNH.Text, txtNhNguoi.Text, txtNganHang.Text, txtStaffID.Text)
+            sqL = model.UpdateStaff()
 
             cmd = New OleDbCommand(sqL, conn)
+            For Each value As Object In {txtFullname.Text, txtAddress.Text, txtAddressCutru.Text, txtPhone.Text, dtpNgaySinh.Value, Gioitinh, txtCMND.Text, dtpNgayCMND.Value, cbTrinhdo.Text, txtChuyenNganh.Text, dtpNgayLam.Value, dtpNgayNghi.Value, cbLoaiHd.Text, txtCongviec.Text, txtTKNH.Text, txtNhNguoi.Text, txtNganHang.Text, txtStaffID.Text}
+                cmd.Parameters.AddWithValue("?", value)
+            Next
             Dim queryOk As Integer = cmd.ExecuteNonQuery()
             If queryOk > 0 Then
                 MsgBox("Đã sửa nhân viên: " & txtFullname.Text, vbInformation, "Sửa nhân viên")

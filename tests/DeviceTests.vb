@@ -83,6 +83,10 @@ Public Class DeviceTests
                 screen.TextBox1.Text = "Lan"
                 screen.Button3.PerformClick()
                 Assert.Equal("100000001", screen.dgw.Rows.Cast(Of DataGridViewRow)().Single().Cells(0).Value)
+                ' A search text with an apostrophe finds nothing, without an error.
+                screen.TextBox1.Text = "Lan'"
+                Assert.Empty(Answering(Sub() screen.Button3.PerformClick()))
+                Assert.Equal(0, screen.dgw.Rows.Count)
                 screen.TextBox1.Text = "100000000"
                 screen.Button3.PerformClick()
                 Assert.Equal("100000000", screen.dgw.Rows.Cast(Of DataGridViewRow)().Single().Cells(0).Value)
@@ -92,6 +96,9 @@ Public Class DeviceTests
                 Dim sheet = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open(file).ActiveSheet
                 Assert.Equal(screen.dgw.Columns(0).Name, sheet.Cells(1, 1).Value)
                 Assert.Equal("100000000", sheet.Cells(2, 1).Value)
+                ' Refreshing after a search reports this month again.
+                screen.btnRefresh.PerformClick()
+                Assert.True(screen.chkMonthly.Checked, "the refreshed report has no period")
             End Sub)
     End Sub
 End Class

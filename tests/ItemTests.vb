@@ -110,19 +110,21 @@ Public Class ItemTests
         Run(Sub()
                 Dim item = Global.RenraVo.My.MyProject.Forms.frmItem
                 item.Show()
-                Dim import = Function(file As String) As List(Of String)
+                Dim import = Function(file As String, template As String) As List(Of String)
                                  Dim texts As List(Of String) = Nothing
                                  Answering(Sub() item.btnImportExcel.PerformClick(), file:=IO.Path.Combine(Environment.CurrentDirectory, file),
                                            screen:=Sub(f)
-                                                       texts = Answering(Sub() CType(f, frmImportExcel).btnSave.PerformClick(), file:=IO.Path.Combine(Environment.CurrentDirectory, "mau.xlsx"))
+                                                       texts = Answering(Sub() CType(f, frmImportExcel).btnSave.PerformClick(), file:=If(template = "", "", IO.Path.Combine(Environment.CurrentDirectory, template)))
                                                        If f.Visible Then f.Close()
                                                    End Sub)
                                  Return texts
                              End Function
-                Assert.Equal({"Mẫu bạn chưa đúng để import CSDL lên database, vui lòng lưu mẫu dưới đây để sử dụng", "Đã tạo mẫu cho  bạn"}, import("khac.xlsx"))
+                Assert.Equal({"Mẫu bạn chưa đúng để import CSDL lên database, vui lòng lưu mẫu dưới đây để sử dụng", "Đã tạo mẫu cho  bạn"}, import("khac.xlsx", "mau.xlsx"))
+                ' The template's save dialog cancelled: nothing is saved, and no error.
+                Assert.Equal({"Mẫu bạn chưa đúng để import CSDL lên database, vui lòng lưu mẫu dưới đây để sử dụng"}, import("khac.xlsx", ""))
                 Dim saved = New Microsoft.Office.Interop.Excel.Application().Workbooks.Open("mau.xlsx").ActiveSheet
                 Assert.Equal("Vat (%)", saved.Cells(1, 4).Value)
-                Assert.Equal({"Thêm hàng hóa thành công"}, import("hang.xlsx"))
+                Assert.Equal({"Thêm hàng hóa thành công"}, import("hang.xlsx", "mau.xlsx"))
                 Assert.True(item.Enabled, "the item screen stays disabled after the import")
                 Assert.Equal({"Bánh", "Kẹo", "Sữa"}, Query("SELECT IDescription FROM Item ORDER BY ItemNo").Select(Function(r) r(0)))
                 Assert.Equal(2, Query("SELECT * FROM StocksIn").Count)

@@ -27,6 +27,7 @@ Public Class SaleTests
                 Global.RenraVo.My.MySettings.Default.MauBill = 1
                 Dim pos = Global.RenraVo.My.MyProject.Forms.frmPOS
                 pos.Show()
+                Assert.Empty(Answering(Sub() pos.TextBox1.Text = "SP1'"))
                 pos.TextBox1.Text = "SP1"
                 Assert.Equal("Cà phê", pos.txtSearch.Text)
                 Assert.Equal("50,000", pos.txtItemGiaBan.Text)
@@ -59,6 +60,14 @@ Public Class SaleTests
                 Assert.True(PrintsOnePdf(Sub() Checkout(pos, "20000", DialogResult.Yes)), "the second receipt was not printed")
                 Assert.Equal({second, 0L}, Query("SELECT InvoiceNo, CustomerNo FROM POS WHERE InvoiceNo = '" & second & "'").Single())
                 Assert.Equal(4L, Query("SELECT StocksOnHand FROM Item WHERE ItemNo = 2").Single()(0))
+
+                ' A sale the database fails to take is not reported as recorded.
+                Execute("ALTER TABLE Payment RENAME TO PaymentGone")
+                pos.TextBox1.Text = "SP3"
+                pos.txtQuantity.Text = "1"
+                pos.txtItemGiaBan.Text = "10000"
+                pos.btnAddDonHang.PerformClick()
+                Assert.Equal({"loi 5"}, Checkout(pos, "10000", DialogResult.No))
             End Sub)
     End Sub
 
@@ -178,6 +187,7 @@ Public Class SaleTests
         Execute(pos.AddPOS("100000000", "0", "0", "0"))
         Execute(pos.sqLAddAllPosDetail("100000000", "1", "50000", "2", "0", "", "cái"))
         Execute(pos.AddPAYMENT("100000000", "110000"))
+        Execute(pos.sqLAddAllPosDetail("100000000", "3", "10000", "1", "100", "", "cái"))
         Execute(pos.AddPOS("100000001", "5", "0", "10"))
         Execute(pos.sqLAddAllPosDetail("100000001", "2", "20000", "1", "0", "", "cái"))
         Execute(pos.sqLAddAllPosDetail("100000001", "1", "30000", "1", "0", "bộ", ""))
@@ -215,6 +225,12 @@ Public Class SaleTests
                     Assert.Empty(Query("SELECT * FROM " & table & " WHERE InvoiceNo = '100000001'"))
                 Next
                 Assert.Equal(1, invoices.dgw.Rows.Count)
+                ' A free line (100% off) on the receipt, in each template.
+                ClickCell(invoices.dgw, "InvoiceNo", 0)
+                For Each template In {1, 2, 3}
+                    Global.RenraVo.My.MySettings.Default.MauBill = template
+                    Assert.True(PrintsOnePdf(Sub() Assert.Empty(Answering(Sub() invoices.btnPrint.PerformClick()))), "no receipt in template " & template)
+                Next
             End Sub)
     End Sub
 

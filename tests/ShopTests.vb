@@ -1,4 +1,4 @@
-Imports System.IO
+﻿Imports System.IO
 Imports RenraVo
 
 Public Class ShopTests
@@ -146,6 +146,28 @@ Public Class ShopTests
                 Assert.True(PrintsOnePdf(Sub() Answering(Sub() screen.Button1.PerformClick())), "no PDF was printed")
                 ' The captions printed beside the VAT sum and, below it, the sum before VAT.
                 Assert.Equal({"Tổng tiền thuế VAT:", "Tổng tiền trước thuế:"}, {print.Label8.Text, print.Label1.Text})
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StockInReportTakesRecordsWithoutPriceQuantityOrVat()
+        ReceiveItemTwice()
+        ' Trà's record holds no price, VAT or received quantity; Cà phê's first record no VAT.
+        Execute("UPDATE StocksIn SET CurrentPrice = NULL, CurrentVATck = NULL, SLNhapHang = NULL, ItemQuantity = 4 WHERE ItemNo = 2")
+        Execute("UPDATE StocksIn SET CurrentVATck = NULL WHERE ItemNo = 1 AND TrangThaiDel = 0")
+        Run(Sub()
+                Dim screen = Global.RenraVo.My.MyProject.Forms.frmReportStocksIn
+                Assert.Empty(Answering(Sub() screen.Show()))
+                Assert.Equal(3, screen.dgw.Rows.Count)
+                Assert.Equal("19", screen.lblSumNhap.Text)
+                Dim print = Global.RenraVo.My.MyProject.Forms.frmReportStocksInPrint
+                Assert.True(PrintsOnePdf(Sub() Assert.Empty(Answering(Sub() screen.Button1.PerformClick()))), "no PDF was printed")
+                Assert.Equal("19", print.lblSumNhap.Text)
+                ' The record to go back to cannot be read, so the latest one is not deleted.
+                Dim latest As Integer = Enumerable.Range(0, 3).Single(Function(i) screen.dgw.Rows(i).Cells("CheckDel").Value = "Yes")
+                Assert.Equal("loi1111", Answering(Sub() ClickCell(screen.dgw, "btnDel", latest), DialogResult.Yes).Last())
+                Assert.Equal(2, Query("SELECT * FROM StocksIn WHERE ItemNo = 1").Count)
+                Assert.Equal({15L, 120.0}, Query("SELECT StocksOnHand, UnitPrice FROM Item WHERE ItemNo = 1").Single())
             End Sub)
     End Sub
 End Class

@@ -20,7 +20,7 @@ Public Class StaffTests
         Run(Sub()
                 Dim staff = Global.RenraVo.My.MyProject.Forms.frmStaff
                 staff.Show()
-                For Each name In {"Nguyễn Văn An", "Trần Thị Bình", "Lê Văn Cường"}
+                For Each name In {"Nguyễn Văn An", "Trần Thị Bình", "Lê Văn Cường", "H'Hen Niê"}
                     staff.btnAdd.PerformClick()
                     staff.txtFullname.Text = name
                     Assert.Equal({"Đã thêm nhân viên: " & name}, Answering(Sub() staff.btnSave.PerformClick()))
@@ -28,7 +28,7 @@ Public Class StaffTests
                 staff.btnAdd.PerformClick()
                 Assert.Equal({"Tên nhân viên là bắt buộc!!"}, Answering(Sub() staff.btnSave.PerformClick()))
                 staff.btnCancel.PerformClick()
-                Assert.Equal(3L, Query("SELECT COUNT(*) FROM Staff WHERE StaffID > 0").Single()(0))
+                Assert.Equal(4L, Query("SELECT COUNT(*) FROM Staff WHERE StaffID > 0").Single()(0))
 
                 Pick(staff, "Trần")
                 Assert.Equal("Trần Thị Bình", staff.txtFullname.Text)
@@ -42,6 +42,13 @@ Public Class StaffTests
                 staff.RdNu.Checked = True
                 Assert.Equal({"Đã sửa nhân viên: Trần Thị Bình"}, Answering(Sub() staff.btnSave.PerformClick()))
                 Assert.Equal({"0909123456", False}, Query("SELECT Phone, GioiTinh FROM Staff WHERE StaffID = 2").Single())
+                ' A name and an address with an apostrophe, searched and kept as typed.
+                Pick(staff, "H'Hen")
+                Assert.Equal("H'Hen Niê", staff.txtFullname.Text)
+                staff.btnUpdate.PerformClick()
+                staff.txtAddress.Text = "Buôn K'Mrơng"
+                Assert.Equal({"Đã sửa nhân viên: H'Hen Niê"}, Answering(Sub() staff.btnSave.PerformClick()))
+                Assert.Equal("Buôn K'Mrơng", Query("SELECT Thuongtru FROM Staff WHERE StaffID = 4").Single()(0))
 
                 Execute(New ModelUsers().AddUser("an", "x", "1", "1"))
                 Execute(New ModelPos().AddPOS("100000000", "0", "2", "0"))

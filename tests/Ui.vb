@@ -61,7 +61,7 @@ Public Module Ui
 
     ''' <summary>
     ''' Runs action; each dialog it opens is answered: a message box with answer (its text is
-    ''' returned), an input box with input, a file dialog with file, another dialog with its OK
+    ''' returned), an input box with input, a file dialog with file ("" cancels it), another dialog with its OK
     ''' button, and a screen of the program shown as a dialog by screen.
     ''' </summary>
     Public Function Answering(action As Action, Optional answer As DialogResult = DialogResult.OK, Optional input As String = Nothing, Optional file As String = Nothing, Optional screen As Action(Of Form) = Nothing) As List(Of String)
@@ -87,6 +87,7 @@ Public Module Ui
                     ElseIf file IsNot Nothing AndAlso controls.OfType(Of ComboBox)().Any() Then
                         ' A file dialog: the name typed into its box, then its Open/Save button.
                         answered.Add(f)
+                        If file = "" Then f.DialogResult = DialogResult.Cancel : Continue For
                         controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
                         controls.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
                     ElseIf screen IsNot Nothing AndAlso f.GetType().Assembly Is GetType(ModConVar).Assembly Then
