@@ -59,7 +59,7 @@ Public Class frmStaff
             sqL = model.AddStaff()
 
             cmd = New OleDbCommand(sqL, conn)
-            For Each value As Object In {txtStaffID.Text, txtFullname.Text, txtAddress.Text, txtAddressCutru.Text, txtPhone.Text, dtpNgaySinh.Value, Gioitinh, txtCMND.Text, dtpNgayCMND.Value, cbTrinhdo.Text, txtChuyenNganh.Text, dtpNgayLam.Value, dtpNgayNghi.Value, cbLoaiHd.Text, txtCongviec.Text, txtTKNH.Text, txtNhNguoi.Text, txtNganHang.Text}
+            For Each value As Object In New Object() {txtStaffID.Text, txtFullname.Text, txtAddress.Text, txtAddressCutru.Text, txtPhone.Text, dtpNgaySinh.Value, Gioitinh, txtCMND.Text, dtpNgayCMND.Value, cbTrinhdo.Text, txtChuyenNganh.Text, dtpNgayLam.Value, dtpNgayNghi.Value, cbLoaiHd.Text, txtCongviec.Text, txtTKNH.Text, txtNhNguoi.Text, txtNganHang.Text}
                 cmd.Parameters.AddWithValue("?", value)
             Next
             Dim queryOk As Integer = cmd.ExecuteNonQuery()
@@ -83,7 +83,7 @@ Public Class frmStaff
             sqL = model.UpdateStaff()
 
             cmd = New OleDbCommand(sqL, conn)
-            For Each value As Object In {txtFullname.Text, txtAddress.Text, txtAddressCutru.Text, txtPhone.Text, dtpNgaySinh.Value, Gioitinh, txtCMND.Text, dtpNgayCMND.Value, cbTrinhdo.Text, txtChuyenNganh.Text, dtpNgayLam.Value, dtpNgayNghi.Value, cbLoaiHd.Text, txtCongviec.Text, txtTKNH.Text, txtNhNguoi.Text, txtNganHang.Text, txtStaffID.Text}
+            For Each value As Object In New Object() {txtFullname.Text, txtAddress.Text, txtAddressCutru.Text, txtPhone.Text, dtpNgaySinh.Value, Gioitinh, txtCMND.Text, dtpNgayCMND.Value, cbTrinhdo.Text, txtChuyenNganh.Text, dtpNgayLam.Value, dtpNgayNghi.Value, cbLoaiHd.Text, txtCongviec.Text, txtTKNH.Text, txtNhNguoi.Text, txtNganHang.Text, txtStaffID.Text}
                 cmd.Parameters.AddWithValue("?", value)
             Next
             Dim queryOk As Integer = cmd.ExecuteNonQuery()

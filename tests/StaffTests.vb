@@ -47,8 +47,9 @@ Public Class StaffTests
                 Assert.Equal("H'Hen Niê", staff.txtFullname.Text)
                 staff.btnUpdate.PerformClick()
                 staff.txtAddress.Text = "Buôn K'Mrơng"
+                staff.RdNam.Checked = True
                 Assert.Equal({"Đã sửa nhân viên: H'Hen Niê"}, Answering(Sub() staff.btnSave.PerformClick()))
-                Assert.Equal("Buôn K'Mrơng", Query("SELECT Thuongtru FROM Staff WHERE StaffID = 4").Single()(0))
+                Assert.Equal({"Buôn K'Mrơng", True}, Query("SELECT Thuongtru, GioiTinh FROM Staff WHERE StaffID = 4").Single())
 
                 Execute(New ModelUsers().AddUser("an", "x", "1", "1"))
                 Execute(New ModelPos().AddPOS("100000000", "0", "2", "0"))
