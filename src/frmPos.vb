@@ -12,6 +12,8 @@ Public Class frmPOS
     Private totalDiscount As Double
     Public totalCost As Double
     Private disAmount As Double
+    ' The transaction that Ghi nhận saves the order in.
+    Private saveTransaction As OleDb.OleDbTransaction
     Public checkPrintHoadon As Boolean
     Public posSearch As Boolean
     Public posSearchGiaBan As Boolean
@@ -188,6 +190,7 @@ Public Class frmPOS
         For Each dr As DataGridViewRow In dgw.Rows
             sqL1 = model.sqLAddAllPosDetail(lblInvoiceNo.Text, dr.Cells("GetItemNo").Value, dr.Cells("UnitPrice").Value, dr.Cells("Quantity").Value, dr.Cells("GiamGia").Value * 100, dr.Cells("ckGop").Value, dr.Cells("dvt").Value)
             cmd1 = New OleDb.OleDbCommand(sqL1, conn)
+            cmd1.Transaction = saveTransaction
             cmd1.ExecuteNonQuery()
         Next
     End Sub
@@ -195,6 +198,7 @@ Public Class frmPOS
         For Each drres As DataGridViewRow In dgw.Rows
             sqL2 = model.sqLUpdatePostStocksOnHand(drres.Cells("Quantity").Value, drres.Cells("GetItemNo").Value)
             cmd2 = New OleDb.OleDbCommand(sqL2, conn)
+            cmd2.Transaction = saveTransaction
             cmd2.ExecuteNonQuery()
         Next
     End Sub
@@ -234,6 +238,7 @@ Public Class frmPOS
 
         sqL = model.AddPOS(lblInvoiceNo.Text, Val(lblCustomerNo.Text), frmMain.lblEmployeeNo.Text, lblDiscount.Text)
         cmd = New OleDb.OleDbCommand(sqL, conn)
+        cmd.Transaction = saveTransaction
         cmd.ExecuteNonQuery()
     End Sub
 
@@ -244,6 +249,7 @@ Public Class frmPOS
         Dim totalPaid As Double = CDbl(lblCast.Text.Replace(".", "").Replace(",", ""))
         sqL3 = model.AddPAYMENT(lblInvoiceNo.Text, totalPaid)
         cmd3 = New OleDb.OleDbCommand(sqL3, conn)
+        cmd3.Transaction = saveTransaction
         cmd3.ExecuteNonQuery()
     End Sub
     Private Sub designcheckbox()
@@ -395,14 +401,19 @@ stop1:
 
             Try
                 Call ConnDB()
+                ' The order, its lines, the stock and the payment are kept together or not at all.
+                saveTransaction = conn.BeginTransaction()
                 AddPOS()
                 AddPOSDetail()
                 UpdateStocksOnHandList()
                 AddPayment()
+                saveTransaction.Commit()
             Catch ex As Exception
+                If saveTransaction IsNot Nothing Then saveTransaction.Rollback()
                 MsgBox("loi 5")
                 Exit Sub
             Finally
+                saveTransaction = Nothing
                 cmd.Dispose()
                 conn.close()
             End Try

@@ -67,7 +67,12 @@ Public Class SaleTests
                 pos.txtQuantity.Text = "1"
                 pos.txtItemGiaBan.Text = "10000"
                 pos.btnAddDonHang.PerformClick()
+                Dim third As String = pos.lblInvoiceNo.Text
                 Assert.Equal({"loi 5"}, Checkout(pos, "10000", DialogResult.No))
+                ' Nothing of it is kept: no order, no lines, the stock as it was.
+                Assert.Empty(Query("SELECT * FROM POS WHERE InvoiceNo = '" & third & "'"))
+                Assert.Empty(Query("SELECT * FROM POSDetail WHERE InvoiceNo = '" & third & "'"))
+                Assert.Equal(6L, Query("SELECT StocksOnHand FROM Item WHERE ItemNo = 3").Single()(0))
             End Sub)
     End Sub
 

@@ -13,6 +13,7 @@ Namespace Global.System.Data.OleDb
         Public Property CommandText As String
         Public Property Connection As OleDbConnection
         Public ReadOnly Property Parameters As New OleDbParameterCollection
+        Public Property Transaction As OleDbTransaction
 
         Public Sub New()
         End Sub
@@ -24,6 +25,7 @@ Namespace Global.System.Data.OleDb
 
         Private Function Prepare() As SqliteCommand
             Dim command As New SqliteCommand(ExpandAliases(CommandText), Connection.Sqlite)
+            If Transaction IsNot Nothing Then command.Transaction = Transaction.Sqlite
             ' OleDb parameters are positional (?), whatever their names.
             For Each p As OleDbParameter In Parameters
                 Dim value As Object = p.Value

@@ -37,12 +37,33 @@ Namespace Global.System.Data.OleDb
             Sqlite.Open()
         End Sub
 
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction(Sqlite.BeginTransaction())
+        End Function
+
         Public Sub Close()
             If Sqlite IsNot Nothing Then Sqlite.Close()
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
             Close()
+        End Sub
+    End Class
+
+    ' Work done on the connection from BeginTransaction on is kept by Commit or undone by Rollback.
+    Public Class OleDbTransaction
+        Friend ReadOnly Sqlite As SqliteTransaction
+
+        Friend Sub New(transaction As SqliteTransaction)
+            Sqlite = transaction
+        End Sub
+
+        Public Sub Commit()
+            Sqlite.Commit()
+        End Sub
+
+        Public Sub Rollback()
+            Sqlite.Rollback()
         End Sub
     End Class
 
