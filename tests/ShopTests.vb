@@ -137,6 +137,7 @@ Public Class ShopTests
                 screen.Button3.PerformClick()
                 Assert.Equal(1, screen.dgw.Rows.Count)
                 screen.btnRefresh.PerformClick()
+                Assert.True(screen.chkMonthly.Checked, "the refreshed report has no period")
                 Dim latest As Integer = Enumerable.Range(0, 3).Single(Function(i) screen.dgw.Rows(i).Cells("CheckDel").Value = "Yes")
                 Dim texts = Answering(Sub() ClickCell(screen.dgw, "btnDel", latest), DialogResult.Yes)
                 Assert.Equal("Đã xóa lịch sử sản phẩm sản phẩm: Cà phê", texts.Last())
