@@ -108,7 +108,7 @@ Public Class frmDefaultPrinter
                 MsgBox("Printer name " + ComboBox1.Text + " is not valid!")
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class

@@ -85,20 +85,27 @@ Public Class frmItemStockIn
         'tính sl cần nhập hàng vào
         TongSLNhapHang = Val(txtQuantity.Text) + Val(QuantityCheck)
 
+        Dim stockInTransaction As OleDbTransaction = Nothing
         Try
 
             ConnDB()
+            ' The status change and the new record are kept together or not at all.
+            stockInTransaction = conn.BeginTransaction()
             'CMD 1 (update: trangthaidel > 0 : 1)
             'hoạt động bỏ trạng thái 0 của giá trị sản phẩm 
             sqL = model.UpdateStocksInOption(frmItem.txtItemNo.Text, "TrangThaiDel", "0")
             cmd = New OleDbCommand(sqL, conn)
+            cmd.Transaction = stockInTransaction
             cmd.ExecuteNonQuery()
 
             'CMD 2 (insert: TongSL - 1)
             'hoạt động tăng số lượng sản phẩm và tạo ra thêm một sản phẩm đã nhập kho
             sqL1 = model.AddStocksInUpdating(frmItem.txtItemNo.Text, QuantityCheck, UnitPriceCheck1, VATCheck1, txtQuantity.Text, "1")
             cmd1 = New OleDbCommand(sqL1, conn)
+            cmd1.Transaction = stockInTransaction
             Dim a As Integer = cmd1.ExecuteNonQuery()
+            stockInTransaction.Commit()
+            stockInTransaction = Nothing
 
             If a > 0 Then
                 MsgBox("Nhập kho thành công", MsgBoxStyle.Information, "Nhập kho")
@@ -106,6 +113,7 @@ Public Class frmItemStockIn
             End If
 
         Catch ex As Exception
+            If stockInTransaction IsNot Nothing Then stockInTransaction.Rollback()
             MsgBox(ex.Message)
         Finally
             cmd.Dispose()

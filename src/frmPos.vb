@@ -102,6 +102,7 @@ Public Class frmPOS
                         txtItemGiaBan.Text = 0
                     End If
                 Catch ex As Exception
+                    txtItemGiaBan.Text = 0
                 End Try
             End If
         Catch ex As Exception

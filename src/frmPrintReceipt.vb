@@ -482,7 +482,7 @@ Public Class frmPrintReceipt
 
                 rowHeader = New Rectangle(xpos - 33, ypos, dgw.Columns(i).Width, dgw.ColumnHeadersHeight)
                 ' Background
-                e.Graphics.FillRectangle(New SolidBrush(SystemColors.ControlLight), rowHeader)
+                e.Graphics.FillRectangle(SystemBrushes.ControlLight, rowHeader)
                 e.Graphics.DrawRectangle(Pens.White, rowHeader)
                 Dim format As StringFormat
                 If i < 1 Then

@@ -469,7 +469,7 @@ Public Class frmPrintReceipt1
             For n As Integer = pages(p).startCol To pages(p).startCol + pages(p).columns - 1
 
                 rect = New Rectangle(topStart - 33, leftStart, dgw.Columns(n).Width, dgw.ColumnHeadersHeight)
-                e.Graphics.FillRectangle(New SolidBrush(SystemColors.ControlLight), rect)
+                e.Graphics.FillRectangle(SystemBrushes.ControlLight, rect)
                 e.Graphics.DrawRectangle(Pens.White, rect)
 
                 Dim sf As StringFormat

@@ -531,7 +531,7 @@ Public Class frmPrintReceipt2
 
             For j As Integer = pages(p).startCol To pages(p).startCol + pages(p).columns - 1
                 nextArea = New Rectangle(pageWidth - 33, pageHeight, dgw.Columns(j).Width, dgw.ColumnHeadersHeight)
-                e.Graphics.FillRectangle(New SolidBrush(SystemColors.ControlLight), nextArea)
+                e.Graphics.FillRectangle(SystemBrushes.ControlLight, nextArea)
                 e.Graphics.DrawRectangle(Pens.White, nextArea)
 
                 ' The first header is left aligned and the others are centred.

@@ -170,14 +170,14 @@ Public Class frmReportSoldItemsPrint
 
             'Print row headers for current page
             pageCell = New Rectangle(x, y, dgw.RowHeadersWidth, dgw.ColumnHeadersHeight)
-            e.Graphics.FillRectangle(New SolidBrush(SystemColors.ControlLight), pageCell)
+            e.Graphics.FillRectangle(SystemBrushes.ControlLight, pageCell)
             e.Graphics.DrawRectangle(Pens.Black, pageCell)
             y += dgw.ColumnHeadersHeight
 
             'Loop through each row for the page
             For currentRow = pages(currentPage).startRow To pages(currentPage).startRow + pages(currentPage).rows - 1
                 pageCell = New Rectangle(x, y, dgw.RowHeadersWidth, dgw.Rows(currentRow).Height)
-                e.Graphics.FillRectangle(New SolidBrush(SystemColors.ControlLight), pageCell)
+                e.Graphics.FillRectangle(SystemBrushes.ControlLight, pageCell)
                 e.Graphics.DrawRectangle(Pens.Black, pageCell)
                 e.Graphics.DrawString(dgw.Rows(currentRow).HeaderCell.Value.ToString, dgw.Font, Brushes.Black, pageCell, headerFormat)
                 y += dgw.Rows(currentRow).Height
@@ -188,7 +188,7 @@ Public Class frmReportSoldItemsPrint
             'Add all the columns to this page
             For currentColumn = pages(currentPage).startCol To pages(currentPage).startCol + pages(currentPage).columns - 1
                 pageCell = New Rectangle(x, y, dgw.Columns(currentColumn).Width, dgw.ColumnHeadersHeight)
-                e.Graphics.FillRectangle(New SolidBrush(SystemColors.ControlLight), pageCell)
+                e.Graphics.FillRectangle(SystemBrushes.ControlLight, pageCell)
                 e.Graphics.DrawRectangle(Pens.Black, pageCell)
                 e.Graphics.DrawString(dgw.Columns(currentColumn).HeaderCell.Value.ToString, dgw.Font, Brushes.Black, pageCell, headerFormat)
                 x += dgw.Columns(currentColumn).Width

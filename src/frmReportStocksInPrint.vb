@@ -206,7 +206,7 @@ Public Class frmReportStocksInPrint
             ' it on the current page.
 
             r = New Rectangle(X, Y, dgw.RowHeadersWidth, dgw.ColumnHeadersHeight)
-            e.Graphics.FillRectangle(New SolidBrush(System.Drawing.SystemColors.ControlLight), r)
+            e.Graphics.FillRectangle(System.Drawing.SystemBrushes.ControlLight, r)
             e.Graphics.DrawRectangle(Pens.Black, r)
 
             Y = Y + dgw.ColumnHeadersHeight
@@ -215,7 +215,7 @@ Public Class frmReportStocksInPrint
                 'Create a rectangle to represent the row headers, then draw 
                 ' it on the current page.
                 r = New Rectangle(X, Y, dgw.RowHeadersWidth, dgw.Rows(i).Height)
-                e.Graphics.FillRectangle(New SolidBrush(System.Drawing.SystemColors.ControlLight), r)
+                e.Graphics.FillRectangle(System.Drawing.SystemBrushes.ControlLight, r)
                 e.Graphics.DrawRectangle(Pens.Black, r)
 
 
@@ -234,7 +234,7 @@ Public Class frmReportStocksInPrint
                 'Create a rectangle to represent the column header, then draw 
                 ' it on the current page.
                 r = New Rectangle(X, Y, dgw.Columns(j).Width, dgw.ColumnHeadersHeight)
-                e.Graphics.FillRectangle(New SolidBrush(System.Drawing.SystemColors.ControlLight), r)
+                e.Graphics.FillRectangle(System.Drawing.SystemBrushes.ControlLight, r)
                 e.Graphics.DrawRectangle(Pens.Black, r)
                 ' Draw the text of the column header string.
                 e.Graphics.DrawString(dgw.Columns(j).HeaderCell.Value.ToString(), dgw.Font,

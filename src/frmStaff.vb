@@ -390,7 +390,7 @@ Public Class frmStaff
             Catch ex As Exception
                 MsgBox(ex.Message)
             Finally
-                cmd.Dispose()
+                cmd3.Dispose()
                 conn.Close()
             End Try
             xlSheet1.Cells(15, 3) = txtFullname.Text
