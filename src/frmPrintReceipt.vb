@@ -142,8 +142,9 @@ Public Class frmPrintReceipt
         ' lblTotal.
         dgw.Rows.Add("Tổng cộng", "", "", "", "", Format(Total, "#,##"))
         ' Applies the whole-order discount percent to the sum of line totals. For example, 200,000
-        ' at 10% gives 200,000 * 90 / 100 = 180,000.
-        getTongcongtien = TotalAmount * (100 - getGiamgiaFull) / 100
+        ' at 10% gives 200,000 * 90 / 100 = 180,000. Rounded to whole đồng as printed, so that the
+        ' amount paid compares with it.
+        getTongcongtien = Math.Round(TotalAmount * (100 - getGiamgiaFull) / 100, MidpointRounding.AwayFromZero)
         lblTotal.Text = Format(getTongcongtien, "#,##")
         ' Strips the grouping and decimal separators so TienBangChu gets digits only, for example
         ' "180,000" becomes "180000". A zero total formats as an empty string under "#,##".

@@ -145,8 +145,9 @@ Public Class frmPrintReceipt1
         dgw.Rows.Add(New Object() {"Tổng cộng", "", "", "", Format(tempTully, "#,##")})
         ' The whole-invoice discount applies here and nowhere else. For example, 500,000 at 10%
         ' gives 450,000. The summary row above still shows the undiscounted sum. getGiamgiaFull
-        ' must already be set, so LoadInforDonHang has to run before this.
-        getTongcongtien = TongcongtienT * (100 - getGiamgiaFull) / 100
+        ' must already be set, so LoadInforDonHang has to run before this. Rounded to whole đồng as
+        ' printed, so that the amount paid compares with it.
+        getTongcongtien = Math.Round(TongcongtienT * (100 - getGiamgiaFull) / 100, MidpointRounding.AwayFromZero)
 
         lblTotal.Text = Format(getTongcongtien, "#,##")
 

@@ -156,8 +156,9 @@ Public Class frmPrintReceipt2
         Next
         dgw.Rows.Add("Tổng cộng", "", "", Format(BillSum, "#,##"))
 
-        ' Example: Tong 200,000 with Posgiamgia 10 gives 200,000 * 90 / 100 = 180,000.
-        getTongcongtien = Tong * (100 - getGiamgiaFull) / 100
+        ' Example: Tong 200,000 with Posgiamgia 10 gives 200,000 * 90 / 100 = 180,000. Rounded to
+        ' whole đồng as printed, so that the amount paid compares with it.
+        getTongcongtien = Math.Round(Tong * (100 - getGiamgiaFull) / 100, MidpointRounding.AwayFromZero)
 
         lblTotal.Text = Format(getTongcongtien, "#,##")
         ' The thousands separators are stripped so TienBangChu gets digits only, e.g. "180,000"

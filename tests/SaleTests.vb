@@ -235,6 +235,9 @@ Public Class SaleTests
                 For Each template In {1, 2, 3}
                     Global.RenraVo.My.MySettings.Default.MauBill = template
                     Assert.True(PrintsOnePdf(Sub() Assert.Empty(Answering(Sub() invoices.btnPrint.PerformClick()))), "no receipt in template " & template)
+                    ' 2 x 50,000 at 10% VAT comes to 110,000.00000000001 in doubles; 110,000 paid is paid in full.
+                    Dim receipt As Form = If(template = 1, Global.RenraVo.My.MyProject.Forms.frmPrintReceipt, If(template = 2, Global.RenraVo.My.MyProject.Forms.frmPrintReceipt1, Global.RenraVo.My.MyProject.Forms.frmPrintReceipt2))
+                    Assert.Equal("Thanh toán đủ", receipt.Controls.Find("lblChange", True).Single().Text)
                 Next
             End Sub)
     End Sub
