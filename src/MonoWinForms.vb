@@ -12,11 +12,14 @@ Imports System.Reflection
 ''' pages are drawn on images first and the images are printed.
 ''' Events: a CheckBox whose Checked is set in code raises CheckedChanged but not
 ''' CheckStateChanged, and a dialog disposed while it is shown leaves the forms that ShowDialog
-''' disabled disabled: JoinForms, also run while idle, makes up for both.
+''' disabled disabled: JoinForms, also run while idle, makes up for both. It also ends a dialog
+''' that closed itself while it loaded, which Mono refuses when the dialog was shown from another
+''' dialog (that one is still the active form).
 ''' </summary>
 Module MonoWinForms
     Private ReadOnly fittedGrids As New HashSet(Of DataGridView)
     Private ReadOnly joined As New HashSet(Of Control)
+    Private ReadOnly closedField As FieldInfo = GetType(Form).GetField("closed", BindingFlags.NonPublic Or BindingFlags.Instance)
 
     ''' <summary>What the program runs while idle, from the start (My/ApplicationEvents.vb).</summary>
     Public Sub Install()
@@ -25,8 +28,14 @@ Module MonoWinForms
     End Sub
 
     Public Sub JoinForms(sender As Object, e As EventArgs)
-        For Each f As Form In Application.OpenForms
-            If f.Modal AndAlso joined.Add(f) Then AddHandler f.Disposed, AddressOf EnableDisabledByDialog
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.Modal AndAlso joined.Add(f) Then
+                AddHandler f.Disposed, AddressOf EnableDisabledByDialog
+                ' Mono keeps a closed dialog marked closed when it is shown again; shown again, it is not.
+                AddHandler f.VisibleChanged, Sub() If Not f.Visible Then closedField.SetValue(f, False)
+            End If
+            ' Close called, the dialog still shown: its result ends it, as Close gives it on Windows.
+            If f.Modal AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None AndAlso CBool(closedField.GetValue(f)) Then f.DialogResult = DialogResult.Cancel
             For Each box In FindControls(Of CheckBox)(f).Where(Function(c) joined.Add(c))
                 AddHandler box.CheckedChanged, AddressOf RaiseCheckStateChanged
                 AddHandler box.Disposed, Sub() joined.Remove(box)
