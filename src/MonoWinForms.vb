@@ -20,6 +20,7 @@ Module MonoWinForms
     Private ReadOnly fittedGrids As New HashSet(Of DataGridView)
     Private ReadOnly joined As New HashSet(Of Control)
     Private ReadOnly closedField As FieldInfo = GetType(Form).GetField("closed", BindingFlags.NonPublic Or BindingFlags.Instance)
+    Private ReadOnly closingField As FieldInfo = GetType(Form).GetField("closing", BindingFlags.NonPublic Or BindingFlags.Instance)
 
     ''' <summary>What the program runs while idle, from the start (My/ApplicationEvents.vb).</summary>
     Public Sub Install()
@@ -31,11 +32,11 @@ Module MonoWinForms
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f.Modal AndAlso joined.Add(f) Then
                 AddHandler f.Disposed, AddressOf EnableDisabledByDialog
-                ' Mono keeps a closed dialog marked closed when it is shown again; shown again, it is not.
-                AddHandler f.VisibleChanged, Sub() If Not f.Visible Then closedField.SetValue(f, False)
+                ' Mono keeps a closed dialog marked closed when it is shown again (its window made anew).
+                AddHandler f.HandleCreated, Sub() closedField.SetValue(f, False)
             End If
-            ' Close called, the dialog still shown: its result ends it, as Close gives it on Windows.
-            If f.Modal AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None AndAlso CBool(closedField.GetValue(f)) Then f.DialogResult = DialogResult.Cancel
+            ' Close called, the dialog neither closing nor hidden: its result ends it, as Close gives it on Windows.
+            If f.Modal AndAlso f.Visible AndAlso CBool(closedField.GetValue(f)) AndAlso Not CBool(closingField.GetValue(f)) Then f.DialogResult = DialogResult.Cancel
             For Each box In FindControls(Of CheckBox)(f).Where(Function(c) joined.Add(c))
                 AddHandler box.CheckedChanged, AddressOf RaiseCheckStateChanged
                 AddHandler box.Disposed, Sub() joined.Remove(box)
