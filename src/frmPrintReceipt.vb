@@ -282,8 +282,8 @@ Public Class frmPrintReceipt
         ' The column budget comes from the printable Height, and the row budget from the printable
         ' Width minus 150 plus PanelTop.Height. For example, a printable area 280 wide and 1000
         ' tall gives a column budget of 1000 and a row budget of 280 - 150 + 268 = 398.
-        Dim pageHeightWidth As Integer = CInt(PrintDocument1.DefaultPageSettings.PrintableArea.Height) - 0
-        Dim pageHeightHeight As Integer = CInt(PrintDocument1.DefaultPageSettings.PrintableArea.Width) - 150 + PanelTop.Height
+        Dim printableWidth As Integer = CInt(PrintDocument1.DefaultPageSettings.PrintableArea.Height) - 0
+        Dim printableHeight As Integer = CInt(PrintDocument1.DefaultPageSettings.PrintableArea.Width) - 150 + PanelTop.Height
         Dim pageNo As Integer = 0
 
         pages.Add(pageNo, New pageDetails())
@@ -294,7 +294,7 @@ Public Class frmPrintReceipt
         Dim pageWidth As Integer = dgw.RowHeadersWidth
 
         For j As Integer = 0 To dgw.Columns.Count - 1
-            If (pageWidth + dgw.Columns(j).Width) < pageHeightWidth Then
+            If (pageWidth + dgw.Columns(j).Width) < printableWidth Then
                 ' column fits on page
                 pageWidth += dgw.Columns(j).Width
                 colCount += 1
@@ -344,7 +344,7 @@ Public Class frmPrintReceipt
         ' placeholder is not. PrintPage calls Value.ToString on every laid-out cell, and the
         ' placeholder's cells hold Nothing.
         For i As Integer = 0 To dgw.Rows.Count - 2
-            If (pageHeight + dgw.Rows(i).Height) < pageHeightHeight Then
+            If (pageHeight + dgw.Rows(i).Height) < printableHeight Then
                 ' row fits on page
                 pageHeight += dgw.Rows(i).Height
                 rowCount += 1

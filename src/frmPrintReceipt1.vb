@@ -317,8 +317,8 @@ Public Class frmPrintReceipt1
         'Set these values to reduce printing area.
         'You might prefer to bump up the values a bit to allow for paper-feed error and/or skewing of printing as it comes out of printer 
         'or to create a bigger margin. It's also possible to have different values for each margin if needed.
-        Dim pageHeight As Integer = CInt(PrintDocument1.DefaultPageSettings.PrintableArea.Height) - 0
-        Dim pageWidth As Integer = CInt(PrintDocument1.DefaultPageSettings.PrintableArea.Width) - 150 + PanelTop.Height
+        Dim printableWidth As Integer = CInt(PrintDocument1.DefaultPageSettings.PrintableArea.Height) - 0
+        Dim printableHeight As Integer = CInt(PrintDocument1.DefaultPageSettings.PrintableArea.Width) - 150 + PanelTop.Height
 
         Dim page As Integer
         page = 0
@@ -335,7 +335,7 @@ Public Class frmPrintReceipt1
         'Loop thru columns
         For col = 0 To dgw.Columns.Count - 1
             'Calculate whether the next column will fit on a page, record maximum data columns on page
-            If (x + dgw.Columns(col).Width) < pageHeight Then
+            If (x + dgw.Columns(col).Width) < printableWidth Then
                 x += dgw.Columns(col).Width
                 w = w + 1
             Else
@@ -369,7 +369,7 @@ Public Class frmPrintReceipt1
         'loop thru rows
         For row = 0 To dgw.Rows.Count - 2
             'Calculate whether the next row will fit on a page, record maximum data rows on page
-            If (y + dgw.Rows(row).Height) < pageWidth Then
+            If (y + dgw.Rows(row).Height) < printableHeight Then
                 y += dgw.Rows(row).Height
                 r = r + 1
             Else
@@ -454,22 +454,22 @@ Public Class frmPrintReceipt1
         g.DrawString(lblTimeDate.Text, lblTimeDate.Font, Brushes.Black, New Rectangle(TopLableInfor, 248 + heightLogo, PanelTop.Width, PanelTop.Height))
 
         g = Nothing
-        Dim topStart As Integer = -5
-        Dim leftStart As Integer = pageRec.Bottom
+        Dim xpos As Integer = -5
+        Dim ypos As Integer = pageRec.Bottom
         ' Static keeps the slice index between PrintPage calls, so the next call resumes where the
         ' last one stopped. It is reset to 0 after the last slice so a later print starts from the
         ' beginning.
         Static pageNo As Integer = 0
 
         For p As Integer = pageNo To pages.Count - 1
-            Dim rect As Rectangle = New Rectangle(topStart, leftStart, dgw.RowHeadersWidth, dgw.ColumnHeadersHeight)
+            Dim rect As Rectangle = New Rectangle(xpos, ypos, dgw.RowHeadersWidth, dgw.ColumnHeadersHeight)
 
-            topStart += rect.Width
-            leftStart = pageRec.Bottom
+            xpos += rect.Width
+            ypos = pageRec.Bottom
 
             For n As Integer = pages(p).startCol To pages(p).startCol + pages(p).columns - 1
 
-                rect = New Rectangle(topStart - 33, leftStart, dgw.Columns(n).Width, dgw.ColumnHeadersHeight)
+                rect = New Rectangle(xpos - 33, ypos, dgw.Columns(n).Width, dgw.ColumnHeadersHeight)
                 e.Graphics.FillRectangle(SystemBrushes.ControlLight, rect)
                 e.Graphics.DrawRectangle(Pens.White, rect)
 
@@ -481,13 +481,13 @@ Public Class frmPrintReceipt1
                 End If
 
                 e.Graphics.DrawString(dgw.Columns(n).HeaderCell.Value.ToString, dgw.Font, Brushes.Black, rect, sf)
-                topStart += dgw.Columns(n).Width
+                xpos += dgw.Columns(n).Width
             Next n
 
-            leftStart = pageRec.Bottom + dgw.ColumnHeadersHeight
+            ypos = pageRec.Bottom + dgw.ColumnHeadersHeight
 
             For r As Integer = pages(p).startRow To pages(p).startRow + pages(p).rows - 1
-                topStart = 0 + dgw.RowHeadersWidth
+                xpos = 0 + dgw.RowHeadersWidth
                 For c As Integer = pages(p).startCol To pages(p).startCol + pages(p).columns - 1
 
                     Dim sf As StringFormat
@@ -503,12 +503,12 @@ Public Class frmPrintReceipt1
                         End If
                     End If
 
-                    rect = New Rectangle(topStart - 35, leftStart, dgw.Columns(c).Width, dgw.Rows(r).Height)
+                    rect = New Rectangle(xpos - 35, ypos, dgw.Columns(c).Width, dgw.Rows(r).Height)
                     e.Graphics.DrawRectangle(Pens.White, rect)
                     e.Graphics.DrawString(dgw.Item(c, r).Value.ToString, dgw.DefaultCellStyle.Font, Brushes.Black, rect, sf)
-                    topStart += dgw.Columns(c).Width
+                    xpos += dgw.Columns(c).Width
                 Next c
-                leftStart = leftStart + dgw.Rows(r).Height
+                ypos = ypos + dgw.Rows(r).Height
             Next r
 
             ' Returning with HasMorePages set requests another page, so the bottom block is drawn
@@ -523,7 +523,7 @@ Public Class frmPrintReceipt1
         Next p
 
         ' The bottom block starts where the last grid row ended.
-        Dim bottomRect As Rectangle = New Rectangle(topStart, leftStart, dgw.RowHeadersWidth, dgw.ColumnHeadersHeight)
+        Dim bottomRect As Rectangle = New Rectangle(xpos, ypos, dgw.RowHeadersWidth, dgw.ColumnHeadersHeight)
 
         With e.Graphics
             .DrawString(lbGiamGiaFull.Text, lbGiamGiaFull.Font, Brushes.Black, BottomLable, bottomRect.Bottom + dieukienTp)

@@ -515,8 +515,8 @@ Public Class frmPrintReceipt2
         'giai phong bo nho
         G = Nothing
 
-        Dim pageWidth As Integer = -5
-        Dim pageHeight As Integer = printArea.Bottom
+        Dim xpos As Integer = -5
+        Dim ypos As Integer = printArea.Bottom
 
         ' Static so the page index survives between PrintPage calls in one job. It is set back to
         ' 0 on the last page so the next job starts at page 0.
@@ -526,12 +526,12 @@ Public Class frmPrintReceipt2
         For p As Integer = pageNumber To pages.Count - 1
 
             'Draw row header for this set of pages
-            Dim nextArea As Rectangle = New Rectangle(pageWidth, pageHeight, dgw.RowHeadersWidth, dgw.ColumnHeadersHeight)
-            pageWidth += nextArea.Width
-            pageHeight = printArea.Bottom
+            Dim nextArea As Rectangle = New Rectangle(xpos, ypos, dgw.RowHeadersWidth, dgw.ColumnHeadersHeight)
+            xpos += nextArea.Width
+            ypos = printArea.Bottom
 
             For j As Integer = pages(p).startCol To pages(p).startCol + pages(p).columns - 1
-                nextArea = New Rectangle(pageWidth - 33, pageHeight, dgw.Columns(j).Width, dgw.ColumnHeadersHeight)
+                nextArea = New Rectangle(xpos - 33, ypos, dgw.Columns(j).Width, dgw.ColumnHeadersHeight)
                 e.Graphics.FillRectangle(SystemBrushes.ControlLight, nextArea)
                 e.Graphics.DrawRectangle(Pens.White, nextArea)
 
@@ -543,12 +543,12 @@ Public Class frmPrintReceipt2
                 End If
 
                 e.Graphics.DrawString(Me.dgw.Columns(j).HeaderCell.Value.ToString, Me.dgw.Font, Brushes.Black, nextArea, cellFormat)
-                pageWidth += dgw.Columns(j).Width
+                xpos += dgw.Columns(j).Width
             Next
 
-            pageHeight = printArea.Bottom + dgw.ColumnHeadersHeight
+            ypos = printArea.Bottom + dgw.ColumnHeadersHeight
             For i As Integer = pages(p).startRow To pages(p).startRow + pages(p).rows - 1
-                pageWidth = 0 + dgw.RowHeadersWidth
+                xpos = 0 + dgw.RowHeadersWidth
 
                 For j As Integer = pages(p).startCol To pages(p).startCol + pages(p).columns - 1
 
@@ -567,15 +567,15 @@ Public Class frmPrintReceipt2
                     End If
 
                     'cell bounds
-                    nextArea = New Rectangle(pageWidth - 35, pageHeight, dgw.Columns(j).Width, dgw.Rows(i).Height)
+                    nextArea = New Rectangle(xpos - 35, ypos, dgw.Columns(j).Width, dgw.Rows(i).Height)
                     e.Graphics.DrawRectangle(Pens.White, nextArea)
 
                     'contents of cell
 
                     e.Graphics.DrawString(Me.dgw(j, i).Value.ToString(), Me.dgw.DefaultCellStyle.Font, Brushes.Black, nextArea, cellFormat)
-                    pageWidth += dgw.Columns(j).Width
+                    xpos += dgw.Columns(j).Width
                 Next
-                pageHeight += Me.dgw.Rows(i).Height
+                ypos += Me.dgw.Rows(i).Height
             Next
 
             ' Exit Sub ends this sheet, so the totals block below is drawn only after the last
@@ -595,7 +595,7 @@ Public Class frmPrintReceipt2
 
         Next
         'Draw bottom
-        Dim bottomArea As Rectangle = New Rectangle(pageWidth, pageHeight, dgw.RowHeadersWidth, dgw.ColumnHeadersHeight)
+        Dim bottomArea As Rectangle = New Rectangle(xpos, ypos, dgw.RowHeadersWidth, dgw.ColumnHeadersHeight)
         G = e.Graphics
 
         ' Every y offset here builds on dieukienTp and dieukienTpSub, so changing one line's

@@ -174,14 +174,14 @@ Public Class frmReportStocksInPrint
         g.DrawString(Label9.Text & " " & lblDate.Text, lblDate.Font, Brushes.Black, New Rectangle(972, 55, Panel8.Width, Panel8.Height))
         g = Nothing
 
-        Dim H2ecenterFormat As New StringFormat
-        With H2ecenterFormat
+        Dim leftFormat As New StringFormat
+        With leftFormat
             .Alignment = StringAlignment.Center
             .LineAlignment = StringAlignment.Center
             .Alignment = StringAlignment.Near
         End With
-        Dim ecenterFormat As New StringFormat
-        With ecenterFormat
+        Dim centerFormat As New StringFormat
+        With centerFormat
             .Alignment = StringAlignment.Center
             .LineAlignment = StringAlignment.Center
         End With
@@ -221,7 +221,7 @@ Public Class frmReportStocksInPrint
 
                 'Draw the row header strings.
                 e.Graphics.DrawString(dgw.Rows(i).HeaderCell.Value.ToString(), dgw.Font,
-                      Brushes.Black, r, ecenterFormat)
+                      Brushes.Black, r, centerFormat)
                 Y = Y + dgw.Rows(i).Height
             Next
 
@@ -238,7 +238,7 @@ Public Class frmReportStocksInPrint
                 e.Graphics.DrawRectangle(Pens.Black, r)
                 ' Draw the text of the column header string.
                 e.Graphics.DrawString(dgw.Columns(j).HeaderCell.Value.ToString(), dgw.Font,
-                    Brushes.Black, r, ecenterFormat)
+                    Brushes.Black, r, centerFormat)
                 X = X + dgw.Columns(j).Width
             Next
 
@@ -252,9 +252,9 @@ Public Class frmReportStocksInPrint
                 For M As Integer = pages(pageNum).startCol To pages(pageNum).startCol + pages(pageNum).columns - 1
                     If M < 6 Then
                         If M = 0 Or M = 2 Then
-                            CellFormat = H2ecenterFormat
+                            CellFormat = leftFormat
                         Else
-                            CellFormat = ecenterFormat
+                            CellFormat = centerFormat
                         End If
                     Else
                         CellFormat = rightFormat
@@ -281,33 +281,31 @@ Public Class frmReportStocksInPrint
             End If
         Next
 
-        Dim END1 As Rectangle
-        END1 = New Rectangle(X, Y, dgw.RowHeadersWidth, dgw.ColumnHeadersHeight)
-        Dim newEnd1 = e.Graphics
-        newEnd1.DrawString(Label8.Text, Label8.Font,
-                                  Brushes.Black, 188, END1.Bottom)
-        newEnd1.DrawString(lblSumVAT.Text, lblSumVAT.Font,
-                                  Brushes.Black, 380, END1.Bottom)
-        newEnd1.DrawString(Label1.Text, Label1.Font,
-                                  Brushes.Black, 188, END1.Bottom + 30)
-        newEnd1.DrawString(lblSumMua.Text, lblSumMua.Font,
-                                  Brushes.Black, 380, END1.Bottom + 30)
+        Dim sumCell As Rectangle
+        sumCell = New Rectangle(X, Y, dgw.RowHeadersWidth, dgw.ColumnHeadersHeight)
+        e.Graphics.DrawString(Label8.Text, Label8.Font,
+                                  Brushes.Black, 188, sumCell.Bottom)
+        e.Graphics.DrawString(lblSumVAT.Text, lblSumVAT.Font,
+                                  Brushes.Black, 380, sumCell.Bottom)
+        e.Graphics.DrawString(Label1.Text, Label1.Font,
+                                  Brushes.Black, 188, sumCell.Bottom + 30)
+        e.Graphics.DrawString(lblSumMua.Text, lblSumMua.Font,
+                                  Brushes.Black, 380, sumCell.Bottom + 30)
 
 
-        newEnd1.DrawString(Label2.Text, Label2.Font,
-                                   Brushes.Black, 588, END1.Bottom)
-        newEnd1.DrawString(lblSumNhap.Text, lblSumNhap.Font,
-                                  Brushes.Black, 760, END1.Bottom)
-        newEnd1.DrawString(Label10.Text, Label10.Font,
-                                   Brushes.Black, 588, END1.Bottom + 30)
-        newEnd1.DrawString(lblSumMuaVAT.Text, lblSumMuaVAT.Font,
-                                  Brushes.Black, 760, END1.Bottom + 30)
+        e.Graphics.DrawString(Label2.Text, Label2.Font,
+                                   Brushes.Black, 588, sumCell.Bottom)
+        e.Graphics.DrawString(lblSumNhap.Text, lblSumNhap.Font,
+                                  Brushes.Black, 760, sumCell.Bottom)
+        e.Graphics.DrawString(Label10.Text, Label10.Font,
+                                   Brushes.Black, 588, sumCell.Bottom + 30)
+        e.Graphics.DrawString(lblSumMuaVAT.Text, lblSumMuaVAT.Font,
+                                  Brushes.Black, 760, sumCell.Bottom + 30)
 
-        newEnd1.DrawString(Label7.Text, Label7.Font,
-                                   Brushes.Black, 868, END1.Bottom + 70)
-        newEnd1.DrawString(Label6.Text, Label6.Font,
-                                   Brushes.Black, 828, END1.Bottom + 150)
-        newEnd1 = Nothing
+        e.Graphics.DrawString(Label7.Text, Label7.Font,
+                                   Brushes.Black, 868, sumCell.Bottom + 70)
+        e.Graphics.DrawString(Label6.Text, Label6.Font,
+                                   Brushes.Black, 828, sumCell.Bottom + 150)
     End Sub
 
     'Determine how the grid will be broken up between pages.
@@ -329,7 +327,7 @@ Public Class frmReportStocksInPrint
 
         Dim pageCount As Integer = 0
         pages.Add(pageCount, New pageDetails)
-        Dim pageWidth As Integer = 0
+        Dim pageColumns As Integer = 0
         'Determine the page setup of the printed document
         ' Part 1. Determine how many columns can fit on one page.
         Dim columnAccumulation As Integer = dgw.RowHeadersWidth
@@ -338,13 +336,13 @@ Public Class frmReportStocksInPrint
             ' then increase the number of columns on current page
             If columnAccumulation + dgw.Columns(column).Width < width Then
                 columnAccumulation += dgw.Columns(column).Width
-                pageWidth += 1
+                pageColumns += 1
             Else
                 'Otherwise, the current page width + the width of the current column width  is greater than the width of the printable area 
                 'then set the next printing page
-                pages(pageCount) = New pageDetails With {.columns = pageWidth, .rows = 0, .startCol = pages(pageCount).startCol}
+                pages(pageCount) = New pageDetails With {.columns = pageColumns, .rows = 0, .startCol = pages(pageCount).startCol}
                 columnAccumulation = dgw.RowHeadersWidth + dgw.Columns(column).Width
-                pageWidth = 1
+                pageColumns = 1
                 pageCount += 1
                 pages.Add(pageCount, New pageDetails With {.startCol = column})
             End If
@@ -352,7 +350,7 @@ Public Class frmReportStocksInPrint
             'So we have to check if the last column total width is greater than the width of the printable area 
             If column = dgw.Columns.Count - 1 Then
                 If pages(pageCount).columns = 0 Then
-                    pages(pageCount) = New pageDetails With {.columns = pageWidth, .rows = 0, .startCol = pages(pageCount).startCol}
+                    pages(pageCount) = New pageDetails With {.columns = pageColumns, .rows = 0, .startCol = pages(pageCount).startCol}
                 End If
             End If
         Next
