@@ -74,7 +74,7 @@ Public Class frmLoadBarcode
         Dim b = New MessagingToolkit.Barcode.BarcodeEncoder
         b.CustomLabel = Txt
         Try
-            picBarcode.Image = New Bitmap(b.Encode(CType(13, MessagingToolkit.Barcode.BarcodeFormat), Txt))
+            picBarcode.Image = New Bitmap(b.Encode(MessagingToolkit.Barcode.BarcodeFormat.Code128, Txt))
         Catch ex As Exception
 
         End Try

@@ -1,6 +1,6 @@
 ' Stand-in for MessagingToolkit.Barcode, whose package is not served: the encoder the barcode
-' screen calls, over ZXing.Net. Format 13, which the screen asks for item codes such as "SP12",
-' is Code 128, which takes letters. The custom label is written under the bars.
+' screen calls, over ZXing.Net. The screen asks for Code 128 (format 13), which takes the
+' letters of item codes such as "SP12". The custom label is written under the bars.
 Imports ZXing
 
 Namespace Global.MessagingToolkit.Barcode
