@@ -80,8 +80,7 @@ Public Class frmItemGiaBanShow
                             ' Cell 0 must convert to an Integer or CInt throws.
                             sqL = model.DeleteItemBanHangShow(CInt(dgw.Rows(e.RowIndex).Cells(0).Value))
                             cmd = New OleDb.OleDbCommand(sqL, conn)
-                            Dim myAnser As Integer = cmd.ExecuteNonQuery
-                            If myAnser > 0 Then
+                            If cmd.ExecuteNonQuery > 0 Then
                                 MsgBox("Đã xóa", MsgBoxStyle.Information, "Xóa giá bán")
                                 GetItemRecordGiaBanShow()
                             End If

@@ -115,13 +115,13 @@ Public Class frmPayment
         Try
             ConnDB()
             Dim result As Integer
-            Dim Cast As Double
+            Dim Cash As Double
             If txtCash.Text = 0 Then
-                Cast = 0
+                Cash = 0
             Else
-                Cast = txtCash.Text.Replace(".", "").Replace(",", "")
+                Cash = txtCash.Text.Replace(".", "").Replace(",", "")
             End If
-            sqL = model.sqLUpdatePayment(getIdDonHang, Cast)
+            sqL = model.sqLUpdatePayment(getIdDonHang, Cash)
             cmd = New OleDbCommand(sqL, conn)
             result = cmd.ExecuteNonQuery()
             If (result > 0) Then

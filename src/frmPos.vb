@@ -234,7 +234,7 @@ Public Class frmPOS
         If lblDiscount.Text.Equals("") Or lblDiscount.Text.Equals("0") Then
             txtDiscount = 0
         Else
-            txtDiscount = Convert.ToDouble((CDbl(lblDiscount.Text)) / 100)
+            txtDiscount = CDbl(lblDiscount.Text) / 100
         End If
 
         sqL = model.AddPOS(lblInvoiceNo.Text, Val(lblCustomerNo.Text), frmMain.lblEmployeeNo.Text, lblDiscount.Text)

@@ -70,7 +70,7 @@ Public Class frmPrintReceipt
             ' the cash line from printing blank.
             If dr1.Item("Thanhtoan") = 0 Then
                 getTienthu = 0
-                lblCash.Text = CStr(0)
+                lblCash.Text = 0
             Else
                 getTienthu = dr1.Item("Thanhtoan")
                 lblCash.Text = Format(getTienthu, "#,##")
@@ -227,8 +227,8 @@ Public Class frmPrintReceipt
     Sub NewTransaction()
         frmPOS.dgw.Rows.Clear()
         frmPOS.lblTotalCost.Text = "0.00"
-        frmPOS.lblDiscount.Text = CInt(0)
-        frmPOS.lblCustomerNo.Text = CInt(0)
+        frmPOS.lblDiscount.Text = 0
+        frmPOS.lblCustomerNo.Text = 0
         frmPOS.lblCustomerName.Text = "Khách vãng lai"
         frmPOS.totalCost = 0
         EnableInput()
@@ -250,7 +250,7 @@ Public Class frmPrintReceipt
                 ' returns no row, numbering starts at 100000000.
                 frmPOS.lblInvoiceNo.Text = Val(dr(0)) + 1
             Else
-                frmPOS.lblInvoiceNo.Text = CInt(100000000)
+                frmPOS.lblInvoiceNo.Text = 100000000
             End If
         Catch ex As Exception
             MsgBox(ex.Message)

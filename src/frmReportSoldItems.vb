@@ -185,7 +185,7 @@ Public Class frmReportSoldItems
                         If (e.Value IsNot Nothing) Then
                             If e.RowIndex > 0 AndAlso dgw.Rows(e.RowIndex - 1).Cells(e.ColumnIndex).Value.ToString = e.Value.ToString Then
                             Else
-                                e.Graphics.DrawString(CType(e.Value, String), e.CellStyle.Font, System.Drawing.Brushes.Black, CType(e.CellBounds.X + 2, Single), CType(e.CellBounds.Y + 5, Single), System.Drawing.StringFormat.GenericDefault)
+                                e.Graphics.DrawString(CType(e.Value, String), e.CellStyle.Font, System.Drawing.Brushes.Black, e.CellBounds.X + 2, e.CellBounds.Y + 5, System.Drawing.StringFormat.GenericDefault)
                             End If
 
                         End If

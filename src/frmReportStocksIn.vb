@@ -25,12 +25,12 @@ Public Class frmReportStocksIn
                     SoLuongNhap = dr("SLNhapHang")
                 End If
                 If Not dr("CurrentVATck").Equals(DBNull.Value) Then
-                    GhichuVAT = CDbl(dr("CurrentVATck") / 100)
-                    OPrice = CDbl(dr("CurrentPrice") / (1 + GhichuVAT))
+                    GhichuVAT = dr("CurrentVATck") / 100
+                    OPrice = dr("CurrentPrice") / (1 + GhichuVAT)
                 Else
                     GhichuVAT = 0
                     If Not dr("CurrentPrice").Equals(DBNull.Value) Then
-                        OPrice = CDbl(dr("CurrentPrice") / (1 + GhichuVAT))
+                        OPrice = dr("CurrentPrice") / (1 + GhichuVAT)
                     Else
                         OPrice = 0
                     End If
@@ -97,17 +97,17 @@ Public Class frmReportStocksIn
         lblSumVAT.Text = TongTienVAT
         lblSumMuaVAT.Text = TongTienChi
         If TongTienMua = 0 Then
-            lblSumMua.Text = CInt(0)
+            lblSumMua.Text = 0
         Else
             lblSumMua.Text = Format(TongTienMua, "#,##")
         End If
         If TongTienVAT = 0 Then
-            lblSumVAT.Text = CInt(0)
+            lblSumVAT.Text = 0
         Else
             lblSumVAT.Text = Format(TongTienVAT, "#,##")
         End If
         If TongTienChi = 0 Then
-            lblSumMuaVAT.Text = CInt(0)
+            lblSumMuaVAT.Text = 0
         Else
             lblSumMuaVAT.Text = Format(TongTienChi, "#,##")
         End If
